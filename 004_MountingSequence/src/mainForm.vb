@@ -1,0 +1,305 @@
+Public Class mainForm
+    ''' <summary>
+    ''' The connection string is read from loginForm when this form is created; a later change on
+    ''' loginForm is not picked up here.
+    ''' </summary>
+    Public cnstr As String = loginForm.cnstr
+
+    Private Sub ManualToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        mcSeqForm.Show()
+    End Sub
+
+    ''' <summary>
+    ''' Closing the main window also closes the login form, so that form does not stay open after
+    ''' this one.
+    ''' </summary>
+    Private Sub mainForm_FormClosed(sender As Object, e As FormClosedEventArgs) Handles Me.FormClosed
+        loginForm.Close()
+    End Sub
+
+    Private Sub mainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.WindowState = FormWindowState.Maximized
+        ' The title shows the signed-in user name taken from loginForm.
+        Me.Text = "PCBA Issuance v2022.41.0 Current User - " & Mounting_Sequence.loginForm.username
+
+        ' Roles only hide items here and nothing in this form sets them visible, so a role not
+        ' listed keeps the visibility set in the designer.
+        Select Case Mounting_Sequence.loginForm.userType
+            Case "Operator"
+                Me.MaintenanceToolStripMenuItem.Visible = False
+                Me.CheckRequestsToolStripMenuItem.Visible = False
+                Me.AdministrationToolStripMenuItem.Visible = False
+            Case "Quality Control"
+                Me.AdministrationToolStripMenuItem.Visible = False
+                Me.CheckRequestsToolStripMenuItem.Visible = False
+            Case "Engineer"
+                Me.CheckRequestsToolStripMenuItem.Visible = False
+                Me.AdministrationToolStripMenuItem.Visible = False
+            Case "PPC"
+                Me.MountingToolStripMenuItem.Visible = False
+                Me.MaintenanceToolStripMenuItem.Visible = False
+                Me.AdministrationToolStripMenuItem.Visible = False
+        End Select
+        ' Reset Inventory is decided apart from the role Select above; the designer leaves it
+        ' visible, so the Else branch is what hides it from every other role.
+        If Mounting_Sequence.loginForm.userType = "Supervisor" Or Mounting_Sequence.loginForm.userType = "Super Administrator" Or Mounting_Sequence.loginForm.userType = "Administrator" Or Mounting_Sequence.loginForm.userType = "Admin PP" Then
+            Me.ResetInventoryToolStripMenuItem.Visible = True
+        Else
+            Me.ResetInventoryToolStripMenuItem.Visible = False
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Routes Close to the active child by its Name property, so each Case string must match the
+    ''' child form's Name, not its class; a child whose Name is not listed is left open.
+    ''' </summary>
+    Private Sub tsClose_Click(sender As Object, e As EventArgs) Handles tsClose.Click
+        Dim activeWin As String
+        Try
+            ' With no child open ActiveMdiChild is Nothing, so this line throws and the empty
+            ' Catch makes the button do nothing.
+            activeWin = ActiveMdiChild.Name
+            Select Case activeWin
+                Case "mcSeqForm"
+                    mcSeqForm.Close()
+                Case "uploadMcSeq"
+                    uploadMcSeq.Close()
+                Case "mountingForm"
+                    mountingForm.Close()
+                Case "machineForm"
+                    machineForm.Close()
+                Case "userForm"
+                    userForm.Close()
+                Case "requestForm"
+                    requestForm.Close()
+                Case "PPReceiveForm"
+                    PPReceiveForm.Close()
+                Case "PPReturnForm"
+                    PPReturnForm.Close()
+                Case "PPInventoryForm"
+                    PPInventoryForm.Close()
+                Case "PCBScanForm"
+                    PCBScanForm.Close()
+                Case "issuanceForm"
+                    issuanceForm.Close()
+                Case "Logs"
+                    Logs.Close()
+                Case "ThresholdMaintenance"
+                    ThresholdMaintenance.Close()
+                Case "ReworkIssuance"
+                    ReworkissuanceForm.Close()
+                Case "DIDhistory"
+                    DIDhistory.Close()
+                Case "DIDInquiry"
+                    DIDInquiry.Close()
+                Case "NewKitting"
+                    NewKitting.Close()
+            End Select
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+        Me.Close()
+    End Sub
+
+    Private Sub MountingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MountingToolStripMenuItem.Click
+        mountingForm.Show()
+    End Sub
+
+    Private Sub UsersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UsersToolStripMenuItem.Click
+        userForm.Show()
+
+    End Sub
+
+    ''' <summary>
+    ''' Record navigation applies only to machineForm and userForm; with any other child active the
+    ''' button does nothing.
+    ''' </summary>
+    Private Sub tsFirst_Click(sender As Object, e As EventArgs) Handles tsFirst.Click
+        Dim tsje As String
+        Try
+            tsje = ActiveMdiChild.Name
+            Select Case tsje
+                Case "machineForm"
+                    machineForm.moveFirst()
+                Case "userForm"
+                    userForm.moveFirst()
+            End Select
+        Catch ex As Exception
+
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Same routing as First: only machineForm and userForm respond, and a missing child is
+    ''' swallowed by the Catch.
+    ''' </summary>
+    Private Sub tsPrevious_Click(sender As Object, e As EventArgs) Handles tsPrevious.Click
+        Dim tsje As String
+        Try
+            tsje = ActiveMdiChild.Name
+            Select Case tsje
+                Case "machineForm"
+                    machineForm.movePrevious()
+                Case "userForm"
+                    userForm.movePrevious()
+            End Select
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Same routing as First: only machineForm and userForm respond, and a missing child is
+    ''' swallowed by the Catch.
+    ''' </summary>
+    Private Sub tsNext_Click(sender As Object, e As EventArgs) Handles tsNext.Click
+        Dim tsje As String
+        Try
+            tsje = ActiveMdiChild.Name
+            Select Case tsje
+                Case "machineForm"
+                    machineForm.moveNext()
+                Case "userForm"
+                    userForm.moveNext()
+            End Select
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    ''' <summary>
+    ''' Same routing as First: only machineForm and userForm respond, and a missing child is
+    ''' swallowed by the Catch.
+    ''' </summary>
+    Private Sub tsLast_Click(sender As Object, e As EventArgs) Handles tsLast.Click
+        Dim tsje As String
+        Try
+            tsje = ActiveMdiChild.Name
+            Select Case tsje
+                Case "machineForm"
+                    machineForm.moveLast()
+                Case "userForm"
+                    userForm.moveLast()
+            End Select
+        Catch ex As Exception
+        End Try
+    End Sub
+
+    Private Sub MachineToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MachineToolStripMenuItem.Click
+        machineForm.Show()
+    End Sub
+
+    Private Sub FileUploadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FileUploadToolStripMenuItem.Click
+        mcSeqForm.Show()
+    End Sub
+
+    Private Sub CheckRequestsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckRequestsToolStripMenuItem.Click
+        requestForm.Show()
+    End Sub
+
+    Private Sub ReceiveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReceiveToolStripMenuItem.Click
+        PPReceiveForm.Show()
+    End Sub
+
+    Private Sub ReturnToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReturnToolStripMenuItem.Click
+        PPReturnForm.Show()
+    End Sub
+
+    Private Sub InventoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InventoryToolStripMenuItem.Click
+
+    End Sub
+
+    Private Sub PCBScanningToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PCBScanningToolStripMenuItem.Click
+        PCBScanForm.Show()
+    End Sub
+
+    Private Sub PartNumbersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PartNumbersToolStripMenuItem.Click
+        partsForm.Show()
+    End Sub
+
+    Private Sub PlantToolStripMenuItem_Click(sender As Object, e As EventArgs)
+        PlantMaintenanceForm.Show()
+    End Sub
+
+    Private Sub IssuanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IssuanceToolStripMenuItem.Click
+        issuanceForm.Show()
+    End Sub
+
+    ''' <summary>
+    ''' The inventory is reset only when the user answers Yes; No leaves everything as it is.
+    ''' </summary>
+    Private Sub ResetInventoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ResetInventoryToolStripMenuItem.Click
+        If MessageBox.Show("Are you sure you want to reset the inventory?", "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
+            Dim reset As New PartsRecords()
+            ' PartsRecords.reset reports success as a Boolean, and False shows the error message.
+            If reset.reset() Then
+                MessageBox.Show("Inventory Successfully Reset!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            Else
+                MessageBox.Show("Something went wrong please contact your administrator!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
+        End If
+
+    End Sub
+
+    Private Sub SerialOnlyToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SerialOnlyToolStripMenuItem.Click
+        ' serialOnly is set before Show so it is in place when the form is displayed; the Part
+        ' Number item leaves the flag as it is.
+        PPInventoryForm.serialOnly = True
+        PPInventoryForm.Show()
+    End Sub
+
+    Private Sub PartNumberToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PartNumberToolStripMenuItem.Click
+        PPInventoryForm.Show()
+    End Sub
+
+    Private Sub InventoryLogsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InventoryLogsToolStripMenuItem.Click
+        Logs.Show()
+    End Sub
+
+    Private Sub ThresholdMaintenanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ThresholdMaintenanceToolStripMenuItem.Click
+        ThresholdMaintenance.Show()
+    End Sub
+
+    Private Sub SerialOnlyToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SerialOnlyToolStripMenuItem1.Click
+        ' Same order as the mobile Serial Only item, applied to PPInventoryForm2.
+        PPInventoryForm2.serialOnly = True
+        PPInventoryForm2.Show()
+    End Sub
+
+    Private Sub PartnumberToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PartnumberToolStripMenuItem1.Click
+        PPInventoryForm2.Show()
+    End Sub
+
+    Private Sub InventoryLogsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles InventoryLogsToolStripMenuItem1.Click
+        LogsEnterprise.Show()
+    End Sub
+
+    Private Sub DIDHistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DIDHistoryToolStripMenuItem.Click
+        DIDhistory.Show()
+    End Sub
+
+    Private Sub AllRegisteredToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AllRegisteredToolStripMenuItem.Click
+        DIDInquiry.Show()
+    End Sub
+
+    Private Sub ReworkIssuanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReworkIssuanceToolStripMenuItem.Click
+        ReworkissuanceForm.Show()
+    End Sub
+
+
+    Private Sub SPThawingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SPThawingToolStripMenuItem.Click
+        SPThawing.Show()
+    End Sub
+
+    Private Sub PartsStockInquiryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PartsStockInquiryToolStripMenuItem.Click
+        partsstock.Show()
+    End Sub
+
+    Private Sub KittingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KittingToolStripMenuItem.Click
+        NewKitting.Show()
+    End Sub
+
+    Private Sub TransactionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TransactionsToolStripMenuItem.Click
+
+    End Sub
+End Class

@@ -1,0 +1,342 @@
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class mainForm
+    Inherits System.Windows.Forms.Form
+
+    'Form overrides dispose to clean up the component list.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Required by the Windows Form Designer
+    Private components As System.ComponentModel.IContainer
+
+    'NOTE: The following procedure is required by the Windows Form Designer
+    'It can be modified using the Windows Form Designer.  
+    'Do not modify it using the code editor.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(mainForm))
+        Me.MenuStrip1 = New System.Windows.Forms.MenuStrip
+        Me.TransactionsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MountingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PCBScanningToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.CheckRequestsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PartsPreparationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ReceiveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ReturnToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.InventoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.KittingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.IssuanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MaintenanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.MachineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.FileUploadToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.AdministrationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.UsersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.PartNumbersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.ToolStrip1 = New System.Windows.Forms.ToolStrip
+        Me.tsFirst = New System.Windows.Forms.ToolStripButton
+        Me.tsPrevious = New System.Windows.Forms.ToolStripButton
+        Me.tsNext = New System.Windows.Forms.ToolStripButton
+        Me.tsLast = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator
+        Me.tsFind = New System.Windows.Forms.ToolStripButton
+        Me.tsClose = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator19 = New System.Windows.Forms.ToolStripSeparator
+        Me.tsPreview = New System.Windows.Forms.ToolStripButton
+        Me.tsPrint = New System.Windows.Forms.ToolStripButton
+        Me.ToolStripSeparator20 = New System.Windows.Forms.ToolStripSeparator
+        Me.MenuStrip1.SuspendLayout()
+        Me.ToolStrip1.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'MenuStrip1
+        '
+        Me.MenuStrip1.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.TransactionsToolStripMenuItem, Me.MaintenanceToolStripMenuItem, Me.AdministrationToolStripMenuItem})
+        Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
+        Me.MenuStrip1.Name = "MenuStrip1"
+        Me.MenuStrip1.Size = New System.Drawing.Size(670, 24)
+        Me.MenuStrip1.TabIndex = 0
+        Me.MenuStrip1.Text = "MenuStrip1"
+        '
+        'TransactionsToolStripMenuItem
+        '
+        Me.TransactionsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MountingToolStripMenuItem, Me.PCBScanningToolStripMenuItem, Me.CheckRequestsToolStripMenuItem, Me.PartsPreparationToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.TransactionsToolStripMenuItem.Name = "TransactionsToolStripMenuItem"
+        Me.TransactionsToolStripMenuItem.Size = New System.Drawing.Size(87, 20)
+        Me.TransactionsToolStripMenuItem.Text = "Transactions"
+        '
+        'MountingToolStripMenuItem
+        '
+        Me.MountingToolStripMenuItem.Name = "MountingToolStripMenuItem"
+        Me.MountingToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
+        Me.MountingToolStripMenuItem.Text = "Mounting"
+        '
+        'PCBScanningToolStripMenuItem
+        '
+        Me.PCBScanningToolStripMenuItem.Name = "PCBScanningToolStripMenuItem"
+        Me.PCBScanningToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
+        Me.PCBScanningToolStripMenuItem.Text = "PCB Scanning"
+        '
+        'CheckRequestsToolStripMenuItem
+        '
+        Me.CheckRequestsToolStripMenuItem.Name = "CheckRequestsToolStripMenuItem"
+        Me.CheckRequestsToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
+        Me.CheckRequestsToolStripMenuItem.Text = "Check Requests"
+        '
+        'PartsPreparationToolStripMenuItem
+        '
+        Me.PartsPreparationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReceiveToolStripMenuItem, Me.ReturnToolStripMenuItem, Me.InventoryToolStripMenuItem, Me.KittingToolStripMenuItem, Me.IssuanceToolStripMenuItem})
+        Me.PartsPreparationToolStripMenuItem.Name = "PartsPreparationToolStripMenuItem"
+        Me.PartsPreparationToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
+        Me.PartsPreparationToolStripMenuItem.Text = "Parts Preparation"
+        '
+        'ReceiveToolStripMenuItem
+        '
+        Me.ReceiveToolStripMenuItem.Name = "ReceiveToolStripMenuItem"
+        Me.ReceiveToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ReceiveToolStripMenuItem.Text = "Receive"
+        Me.ReceiveToolStripMenuItem.Visible = False
+        '
+        'ReturnToolStripMenuItem
+        '
+        Me.ReturnToolStripMenuItem.Name = "ReturnToolStripMenuItem"
+        Me.ReturnToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.ReturnToolStripMenuItem.Text = "Return"
+        Me.ReturnToolStripMenuItem.Visible = False
+        '
+        'InventoryToolStripMenuItem
+        '
+        Me.InventoryToolStripMenuItem.Name = "InventoryToolStripMenuItem"
+        Me.InventoryToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.InventoryToolStripMenuItem.Text = "Inventory"
+        '
+        'KittingToolStripMenuItem
+        '
+        Me.KittingToolStripMenuItem.Name = "KittingToolStripMenuItem"
+        Me.KittingToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.KittingToolStripMenuItem.Text = "Kitting"
+        '
+        'IssuanceToolStripMenuItem
+        '
+        Me.IssuanceToolStripMenuItem.Name = "IssuanceToolStripMenuItem"
+        Me.IssuanceToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.IssuanceToolStripMenuItem.Text = "Issuance"
+        '
+        'ExitToolStripMenuItem
+        '
+        Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
+        Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
+        Me.ExitToolStripMenuItem.Text = "Exit"
+        '
+        'MaintenanceToolStripMenuItem
+        '
+        Me.MaintenanceToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MachineToolStripMenuItem, Me.FileUploadToolStripMenuItem})
+        Me.MaintenanceToolStripMenuItem.Name = "MaintenanceToolStripMenuItem"
+        Me.MaintenanceToolStripMenuItem.Size = New System.Drawing.Size(91, 20)
+        Me.MaintenanceToolStripMenuItem.Text = "Maintenance"
+        '
+        'MachineToolStripMenuItem
+        '
+        Me.MachineToolStripMenuItem.Name = "MachineToolStripMenuItem"
+        Me.MachineToolStripMenuItem.Size = New System.Drawing.Size(181, 22)
+        Me.MachineToolStripMenuItem.Text = "Machine"
+        '
+        'FileUploadToolStripMenuItem
+        '
+        Me.FileUploadToolStripMenuItem.Name = "FileUploadToolStripMenuItem"
+        Me.FileUploadToolStripMenuItem.Size = New System.Drawing.Size(181, 22)
+        Me.FileUploadToolStripMenuItem.Text = "Mounting Sequence"
+        '
+        'AdministrationToolStripMenuItem
+        '
+        Me.AdministrationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UsersToolStripMenuItem, Me.PartNumbersToolStripMenuItem})
+        Me.AdministrationToolStripMenuItem.Name = "AdministrationToolStripMenuItem"
+        Me.AdministrationToolStripMenuItem.Size = New System.Drawing.Size(100, 20)
+        Me.AdministrationToolStripMenuItem.Text = "Administration"
+        '
+        'UsersToolStripMenuItem
+        '
+        Me.UsersToolStripMenuItem.Name = "UsersToolStripMenuItem"
+        Me.UsersToolStripMenuItem.Size = New System.Drawing.Size(147, 22)
+        Me.UsersToolStripMenuItem.Text = "Users"
+        '
+        'PartNumbersToolStripMenuItem
+        '
+        Me.PartNumbersToolStripMenuItem.Name = "PartNumbersToolStripMenuItem"
+        Me.PartNumbersToolStripMenuItem.Size = New System.Drawing.Size(147, 22)
+        Me.PartNumbersToolStripMenuItem.Text = "Part Numbers"
+        '
+        'ToolStrip1
+        '
+        Me.ToolStrip1.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ToolStrip1.GripStyle = System.Windows.Forms.ToolStripGripStyle.Hidden
+        Me.ToolStrip1.ImageScalingSize = New System.Drawing.Size(24, 24)
+        Me.ToolStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.tsFirst, Me.tsPrevious, Me.tsNext, Me.tsLast, Me.ToolStripSeparator1, Me.tsFind, Me.tsClose, Me.ToolStripSeparator19, Me.tsPreview, Me.tsPrint, Me.ToolStripSeparator20})
+        Me.ToolStrip1.LayoutStyle = System.Windows.Forms.ToolStripLayoutStyle.HorizontalStackWithOverflow
+        Me.ToolStrip1.Location = New System.Drawing.Point(0, 24)
+        Me.ToolStrip1.Name = "ToolStrip1"
+        Me.ToolStrip1.Size = New System.Drawing.Size(670, 45)
+        Me.ToolStrip1.TabIndex = 9
+        Me.ToolStrip1.Text = "ToolStrip1"
+        '
+        'tsFirst
+        '
+        Me.tsFirst.Image = CType(resources.GetObject("tsFirst.Image"), System.Drawing.Image)
+        Me.tsFirst.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.tsFirst.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsFirst.Name = "tsFirst"
+        Me.tsFirst.Size = New System.Drawing.Size(35, 42)
+        Me.tsFirst.Text = "First"
+        Me.tsFirst.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'tsPrevious
+        '
+        Me.tsPrevious.Image = CType(resources.GetObject("tsPrevious.Image"), System.Drawing.Image)
+        Me.tsPrevious.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.tsPrevious.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsPrevious.Name = "tsPrevious"
+        Me.tsPrevious.Size = New System.Drawing.Size(57, 42)
+        Me.tsPrevious.Text = "Previous"
+        Me.tsPrevious.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'tsNext
+        '
+        Me.tsNext.Image = CType(resources.GetObject("tsNext.Image"), System.Drawing.Image)
+        Me.tsNext.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.tsNext.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsNext.Name = "tsNext"
+        Me.tsNext.Size = New System.Drawing.Size(35, 42)
+        Me.tsNext.Text = "Next"
+        Me.tsNext.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'tsLast
+        '
+        Me.tsLast.Image = CType(resources.GetObject("tsLast.Image"), System.Drawing.Image)
+        Me.tsLast.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.tsLast.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsLast.Name = "tsLast"
+        Me.tsLast.Size = New System.Drawing.Size(33, 42)
+        Me.tsLast.Text = "Last"
+        Me.tsLast.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'ToolStripSeparator1
+        '
+        Me.ToolStripSeparator1.Name = "ToolStripSeparator1"
+        Me.ToolStripSeparator1.Size = New System.Drawing.Size(6, 45)
+        '
+        'tsFind
+        '
+        Me.tsFind.Image = CType(resources.GetObject("tsFind.Image"), System.Drawing.Image)
+        Me.tsFind.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.tsFind.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsFind.Name = "tsFind"
+        Me.tsFind.Size = New System.Drawing.Size(35, 42)
+        Me.tsFind.Text = "Find"
+        Me.tsFind.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'tsClose
+        '
+        Me.tsClose.Image = CType(resources.GetObject("tsClose.Image"), System.Drawing.Image)
+        Me.tsClose.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.tsClose.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsClose.Name = "tsClose"
+        Me.tsClose.Size = New System.Drawing.Size(41, 42)
+        Me.tsClose.Text = "Close"
+        Me.tsClose.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'ToolStripSeparator19
+        '
+        Me.ToolStripSeparator19.Name = "ToolStripSeparator19"
+        Me.ToolStripSeparator19.Size = New System.Drawing.Size(6, 45)
+        '
+        'tsPreview
+        '
+        Me.tsPreview.Image = CType(resources.GetObject("tsPreview.Image"), System.Drawing.Image)
+        Me.tsPreview.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.tsPreview.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsPreview.Name = "tsPreview"
+        Me.tsPreview.Size = New System.Drawing.Size(53, 42)
+        Me.tsPreview.Text = "Preview"
+        Me.tsPreview.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'tsPrint
+        '
+        Me.tsPrint.Enabled = False
+        Me.tsPrint.Image = CType(resources.GetObject("tsPrint.Image"), System.Drawing.Image)
+        Me.tsPrint.ImageScaling = System.Windows.Forms.ToolStripItemImageScaling.None
+        Me.tsPrint.ImageTransparentColor = System.Drawing.Color.Magenta
+        Me.tsPrint.Name = "tsPrint"
+        Me.tsPrint.Size = New System.Drawing.Size(36, 42)
+        Me.tsPrint.Text = "Print"
+        Me.tsPrint.TextImageRelation = System.Windows.Forms.TextImageRelation.ImageAboveText
+        '
+        'ToolStripSeparator20
+        '
+        Me.ToolStripSeparator20.Name = "ToolStripSeparator20"
+        Me.ToolStripSeparator20.Size = New System.Drawing.Size(6, 45)
+        '
+        'mainForm
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
+        Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Center
+        Me.ClientSize = New System.Drawing.Size(670, 528)
+        Me.Controls.Add(Me.ToolStrip1)
+        Me.Controls.Add(Me.MenuStrip1)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.IsMdiContainer = True
+        Me.MainMenuStrip = Me.MenuStrip1
+        Me.Name = "mainForm"
+        Me.Text = "Kanban System"
+        Me.MenuStrip1.ResumeLayout(False)
+        Me.MenuStrip1.PerformLayout()
+        Me.ToolStrip1.ResumeLayout(False)
+        Me.ToolStrip1.PerformLayout()
+        Me.ResumeLayout(False)
+        Me.PerformLayout()
+
+    End Sub
+    Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
+    Friend WithEvents MaintenanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FileUploadToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
+    Friend WithEvents tsFirst As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsPrevious As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsNext As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsLast As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsFind As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsClose As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator19 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents tsPreview As System.Windows.Forms.ToolStripButton
+    Friend WithEvents tsPrint As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator20 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents TransactionsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MountingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents AdministrationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents UsersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MachineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CheckRequestsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PartsPreparationToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReceiveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents InventoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ReturnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PCBScanningToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PartNumbersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KittingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IssuanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+
+End Class
