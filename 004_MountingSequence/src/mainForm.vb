@@ -4,6 +4,8 @@ Public Class mainForm
     ''' loginForm is not picked up here.
     ''' </summary>
     Public cnstr As String = loginForm.cnstr
+    ' The OleDb (spreadsheet) connection that Kanban_Button_Receipt shares.
+    Public excel As OleDb.OleDbConnection
 
     Private Sub ManualToolStripMenuItem_Click(sender As Object, e As EventArgs)
         mcSeqForm.Show()

@@ -673,6 +673,40 @@ Public Class mountingForm
     End Function
 
     ''' <summary>
+    ''' Returns True when KPARTS has a matching row. On a database error it shows the message and
+    ''' returns False, so the scan is treated as a lot number.
+    ''' </summary>
+    Public Shared Function IsPartNumber(ByVal sText As String) As Boolean
+        Dim state As Boolean = False
+        Dim connString As String = mainForm.cnstr
+        Dim conn As New SqlConnection(connString)
+        Dim comString As String = "SELECT * FROM KPARTS WHERE KPTPARTNUM = @partNum"
+        Dim comm As New SqlCommand(comString, conn)
+        comm.Parameters.AddWithValue("@partNum", sText)
+
+        Try
+            conn.Open()
+            Dim reader As SqlDataReader = comm.ExecuteReader()
+
+            If reader.HasRows Then
+                state = True
+            End If
+            conn.Close()
+
+        Catch ex As Exception
+            MessageBox.Show(ex.Message,
+                            "Error",
+                            MessageBoxButtons.OK,
+                            MessageBoxIcon.Error)
+            conn.Close()
+
+        End Try
+
+
+        Return state
+    End Function
+
+    ''' <summary>
     ''' Returns the description of the first matching part, or an empty string if there is no row or
     ''' the query fails.
     ''' </summary>

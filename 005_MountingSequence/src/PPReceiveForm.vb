@@ -187,13 +187,13 @@ Public Class PPReceiveForm
 
             num = Mid(start, 1, 1)
             ' Order matters here. An all-digit scan always becomes the quantity, even if it would
-            ' also pass IsSerialNumber. Anything neither numeric nor a serial number is taken as
+            ' also pass IsPartNumber. Anything neither numeric nor a part number is taken as
             ' the lot. A later scan of the same kind overwrites the earlier value.
             If IsNumeric(start) Then
                 txtQuantity.Text = start
                 txtStart.Text = String.Empty
                 txtStart.Focus()
-            ElseIf mountingForm.IsSerialNumber(start) Then
+            ElseIf mountingForm.IsPartNumber(start) Then
                 txtPartNo.Text = start
                 txtPartDesc.Text = mountingForm.getDesc(start)
                 txtStart.Text = String.Empty

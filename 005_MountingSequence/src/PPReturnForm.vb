@@ -163,7 +163,7 @@ Public Class PPReturnForm
                 txtQuantity.Text = Input
                 txtStart.Text = String.Empty
                 txtStart.Focus()
-            ElseIf (mountingForm.IsSerialNumber(Input) = True) Then
+            ElseIf (mountingForm.IsPartNumber(Input) = True) Then
                 txtPartNo.Text = Input
                 txtPartDesc.Text = mountingForm.getDesc(Input)
                 txtStart.Text = String.Empty

@@ -1,0 +1,86 @@
+''' <summary>
+''' Runs every Public Shared Sub of the classes whose names end in "Tests" on the UI thread, with
+''' a timer that answers the program's modal dialogs, and ends with "N passed, N failed".
+''' </summary>
+Public Module Runner
+    Private passed As Integer
+    Private failed As Integer
+
+    <STAThread()>
+    Public Function Main(args As String()) As Integer
+        Dim filter As String = If(args.Length > 0, args(0), "")
+        Dialogs.Start()
+        For Each t In GetType(Runner).Assembly.GetTypes().Where(Function(x) x.Name.EndsWith("Tests")).OrderBy(Function(x) x.Name)
+            For Each m In t.GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.DeclaredOnly)
+                Dim name As String = t.Name & "." & m.Name
+                If m.GetParameters().Length > 0 OrElse Not name.Contains(filter) Then Continue For
+                Dialogs.Reset()
+                Try
+                    m.Invoke(Nothing, Nothing)
+                    passed += 1
+                    Console.WriteLine("PASS " & name)
+                Catch ex As Exception
+                    failed += 1
+                    Dim inner As Exception = If(ex.InnerException, ex)
+                    Console.WriteLine("FAIL " & name & ": " & inner.Message)
+                    Console.WriteLine(inner.StackTrace)
+                End Try
+            Next
+        Next
+        Console.WriteLine(passed & " passed, " & failed & " failed")
+        Return If(failed = 0, 0, 1)
+    End Function
+
+    Public Sub Check(condition As Boolean, message As String)
+        If Not condition Then Throw New Exception(message)
+    End Sub
+
+    Public Sub Same(expected As Object, actual As Object, what As String)
+        If Not Object.Equals(expected, actual) Then Throw New Exception(what & ": expected <" & Convert.ToString(expected) & "> but was <" & Convert.ToString(actual) & ">")
+    End Sub
+End Module
+
+''' <summary>
+''' Answers every modal dialog the program opens (MessageBox and ShowDialog forms) so no run
+''' hangs: it records the dialog's caption and text, then closes it with the next queued answer
+''' (OK when none is queued).
+''' </summary>
+Public Module Dialogs
+    Public ReadOnly Seen As New List(Of String)
+    Public ReadOnly Answers As New Queue(Of DialogResult)
+    Private WithEvents timer As New Timer With {.Interval = 50}
+
+    Public Sub Start()
+        timer.Start()
+    End Sub
+
+    Public Sub Reset()
+        Seen.Clear()
+        Answers.Clear()
+    End Sub
+
+    Public Function SeenText(part As String) As Boolean
+        Return Seen.Any(Function(s) s.Contains(part))
+    End Function
+
+    Private Sub timer_Tick(sender As Object, e As EventArgs) Handles timer.Tick
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            Dim text As String = f.Text
+            Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If field IsNot Nothing Then text &= ": " & Convert.ToString(field.GetValue(f))
+            Seen.Add(text)
+            f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+            If f.Visible Then f.Close()
+        Next
+    End Sub
+
+    ''' <summary>Pumps the message loop for a while so timers and dialogs get their turn.</summary>
+    Public Sub Pump(Optional ms As Integer = 200)
+        Dim until = DateTime.Now.AddMilliseconds(ms)
+        While DateTime.Now < until
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        End While
+    End Sub
+End Module
