@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Shows every PartsThreshold row in the grid, ordered by part_number, and writes the grid rows
-''' back with INSERT on Save.
+''' back on Save: the table is emptied and every grid row inserted again.
 ''' </summary>
 Public Class ThresholdMaintenance
     Dim cnstr As String
@@ -18,8 +18,7 @@ Public Class ThresholdMaintenance
 
         cnstr = mainForm.cnstr
         conn = New SqlConnection(cnstr)
-        ' The connection is closed again once the grid is filled; the same conn object is reopened
-        ' by btnSave_Click.
+        ' The connection is closed again once the grid is filled; btnSave_Click opens its own.
         conn.Open()
 
         myQuery = "SELECT * FROM PartsThreshold ORDER BY part_number"
@@ -34,7 +33,10 @@ Public Class ThresholdMaintenance
 
     Private Sub btnSave_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSave.Click
         Try
+            conn = New SqlConnection(cnstr)
             conn.Open()
+            command = New SqlCommand("DELETE FROM PartsThreshold", conn)
+            command.ExecuteNonQuery()
             For i = 0 To DataGridView1.RowCount - 1
                 ' With no column list, the table must have exactly six columns, in the same order
                 ' as grid cells 0 to 5.

@@ -53,6 +53,7 @@ Partial Class mainForm
         Me.AdministrationToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.UsersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PartNumbersToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.PlantToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DIDHistoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AllRegisteredToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PartsStockInquiryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -248,7 +249,7 @@ Partial Class mainForm
         '
         'AdministrationToolStripMenuItem
         '
-        Me.AdministrationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UsersToolStripMenuItem, Me.PartNumbersToolStripMenuItem})
+        Me.AdministrationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.UsersToolStripMenuItem, Me.PartNumbersToolStripMenuItem, Me.PlantToolStripMenuItem})
         Me.AdministrationToolStripMenuItem.Name = "AdministrationToolStripMenuItem"
         Me.AdministrationToolStripMenuItem.Size = New System.Drawing.Size(100, 20)
         Me.AdministrationToolStripMenuItem.Text = "Administration"
@@ -265,6 +266,12 @@ Partial Class mainForm
         Me.PartNumbersToolStripMenuItem.Name = "PartNumbersToolStripMenuItem"
         Me.PartNumbersToolStripMenuItem.Size = New System.Drawing.Size(147, 22)
         Me.PartNumbersToolStripMenuItem.Text = "Part Numbers"
+        '
+        'PlantToolStripMenuItem
+        '
+        Me.PlantToolStripMenuItem.Name = "PlantToolStripMenuItem"
+        Me.PlantToolStripMenuItem.Size = New System.Drawing.Size(147, 22)
+        Me.PlantToolStripMenuItem.Text = "Plant"
         '
         'DIDHistoryToolStripMenuItem
         '
@@ -455,6 +462,7 @@ Partial Class mainForm
     Friend WithEvents ReturnToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PCBScanningToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PartNumbersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PlantToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KittingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IssuanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetInventoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

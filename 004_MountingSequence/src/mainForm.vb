@@ -219,7 +219,7 @@ Public Class mainForm
         partsForm.Show()
     End Sub
 
-    Private Sub PlantToolStripMenuItem_Click(sender As Object, e As EventArgs)
+    Private Sub PlantToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlantToolStripMenuItem.Click
         PlantMaintenanceForm.Show()
     End Sub
 

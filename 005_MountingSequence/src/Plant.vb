@@ -55,6 +55,10 @@ Public Class Plant
 
 #End Region
 
+    Public Sub New()
+        cnstr = mainForm.cnstr
+    End Sub
+
     ''' <summary>
     ''' Loads only the first row returned. There is no ORDER BY, so the server decides which plant
     ''' that is. With no rows, the properties are left unchanged.

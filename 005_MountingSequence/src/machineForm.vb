@@ -300,6 +300,7 @@ Public Class machineForm
             mch.model = txtMchModel.Text
             mch.plant = cmbPlant.SelectedItem
             mch.line = txtLine.Text
+            mch.active = cbActive.Checked
 
             If addMode Then
                 mch.add()

@@ -513,6 +513,8 @@ Public Class mcSeqForm
         Dim sequence As New Sequence
         Dim i As Integer = 0
         sequence.sequenceno = currseq
+        sequence.account = cmbSeq.SelectedItem
+        sequence.revision = cmbRev.SelectedItem
         sequence.checkby = String.Empty
         sequence.chkdate = Nothing
         ' Saving first clears checked-by and check date. Any saved edit therefore removes

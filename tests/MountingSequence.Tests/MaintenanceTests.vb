@@ -1,0 +1,151 @@
+''' <summary>Maintenance and Administration screens of parts 004/005, each opened from its mainForm menu.</summary>
+Public Class MaintenanceTests
+    Private Shared Function Main() As mainForm
+        Login("admin", "admin")
+        Return MyProject.Forms.mainForm
+    End Function
+
+    ' ---- Maintenance > Machine ----
+
+    ''' <summary>A machine added through machineForm is listed (mainForm's Last) and found, Active as ticked.</summary>
+    Public Shared Sub MachineAddedIsListedAndFound()
+        Main().MachineToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.machineForm
+        f.ts_new.PerformClick()
+        f.txtMchCode.Text = "MC-01"
+        f.txtMchName.Text = "Mounter 1"
+        f.txtMchModel.Text = "NXT"
+        f.cmbPlant.SelectedIndex = f.cmbPlant.Items.Count - 1
+        f.txtLine.Text = "3"
+        f.cbActive.Checked = True
+        f.ts_save.PerformClick()
+        f.Close()
+        MyProject.Forms.mainForm.MachineToolStripMenuItem.PerformClick()
+        Pump()
+        f = MyProject.Forms.machineForm
+        MyProject.Forms.mainForm.tsLast.PerformClick()
+        Same("MC-01", f.txtMchCode.Text, "last machine")
+        f.ts_find.PerformClick()
+        f.txtMchCode.Text = "MC-01"
+        f.btn_find.PerformClick()
+        Same("Mounter 1", f.txtMchName.Text, "found name")
+        Check(f.cbActive.Checked, "Active was not saved")
+        f.Close()
+    End Sub
+
+    ' ---- Maintenance > Mounting Sequence ----
+
+    Private Shared Function UploadAndFind() As mcSeqForm
+        Main().FileUploadToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.mcSeqForm
+        f.ts_new.PerformClick()
+        Pump()
+        Dim up = MyProject.Forms.uploadMcSeq
+        up.txtFName.Text = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "MountingSequence.txt"))
+        up.btn_upload.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Successfully uploaded"), "upload: " & String.Join(" | ", Dialogs.Seen))
+        up.Close()
+        f.cmbSeq.SelectedItem = "ACME"
+        f.cmbLine.SelectedItem = "3"
+        f.cmbModel.SelectedItem = "BRD-100"
+        f.cmbType.SelectedItem = "TOP"
+        f.cmbRev.SelectedItem = "R01"
+        Return f
+    End Function
+
+    ''' <summary>A sequence file uploaded comes back by account/line/model/type/revision and approves,
+    ''' which creates the sequence's view.</summary>
+    Public Shared Sub SequenceUploadedIsFoundAndApproves()
+        Dim f = UploadAndFind()
+        Same(2, f.dg_mtSeq.Rows.Count, "detail rows")
+        Same("CC0402-100N", f.dg_mtSeq.Rows(1).Cells(0).Value, "part of feeder 02")
+        Dim seqno = CStr(Scalar("SELECT KSEQUENCENO FROM KSEQUENCE_HEADER WHERE KSACCOUNT = @p0", "ACME"))
+        Same("A3-00001", seqno, "generated sequence number")
+        Check(f.btn_verify.Enabled, "Approve is not offered to an Administrator")
+        Dialogs.Answers.Enqueue(DialogResult.Yes)
+        f.btn_verify.PerformClick()
+        Pump()
+        Check(Not Dialogs.SeenText("Error"), "approve: " & String.Join(" | ", Dialogs.Seen))
+        Same(1, CInt(Scalar("SELECT KSQSTATUS FROM KSEQUENCE_HEADER WHERE KSEQUENCENO = @p0", seqno)), "status")
+        Same("admin", f.txtVerBy.Text, "approved by")
+        Same(0, CInt(Scalar("SELECT COUNT(*) FROM [CTSA3-00001]")), "rows of the approval view")
+        f.Close()
+    End Sub
+
+    ''' <summary>Saving an edit replaces the details and withdraws the approval; delete removes the sequence.</summary>
+    Public Shared Sub SequenceEditDisapprovesAndDeleteRemoves()
+        Dim f = UploadAndFind()
+        Dim seqno = CStr(Scalar("SELECT KSEQUENCENO FROM KSEQUENCE_HEADER WHERE KSACCOUNT = @p0", "ACME"))
+        Exec("UPDATE KSEQUENCE_HEADER SET KSQSTATUS = 1, KSQCHECKBY = 'qc' WHERE KSEQUENCENO = @p0", seqno)
+        f.ts_edit.PerformClick()
+        f.dg_mtSeq.Rows(0).Cells(9).Value = "moved"
+        Dialogs.Answers.Enqueue(DialogResult.Yes)
+        f.ts_save.PerformClick()
+        Pump()
+        Same("moved", Scalar("SELECT KSQREMARKS FROM KSEQUENCE_DETAIL WHERE KSEQUENCENO = @p0 AND KSQFEEDERNO = '01'", seqno), "edited remark")
+        Same(0, CInt(Scalar("SELECT KSQSTATUS FROM KSEQUENCE_HEADER WHERE KSEQUENCENO = @p0", seqno)), "status after edit")
+        Dialogs.Answers.Enqueue(DialogResult.Yes)
+        f.ts_delete.PerformClick()
+        Pump()
+        Same(0, CInt(Scalar("SELECT COUNT(*) FROM KSEQUENCE_DETAIL WHERE KSEQUENCENO = @p0", seqno)), "details left")
+        Same(0, CInt(Scalar("SELECT COUNT(*) FROM KSEQUENCE_HEADER WHERE KSEQUENCENO = @p0", seqno)), "header left")
+        f.Close()
+    End Sub
+
+    ' ---- Maintenance > Threshold Maintenance ----
+
+    ''' <summary>A threshold changed in the grid and saved reads back once, with the new value, also on a second save.</summary>
+    Public Shared Sub ThresholdSavedReadsBack()
+        Exec("INSERT INTO PartsThreshold VALUES ('TH-1', 5, 5, 5, 5, 5)")
+        Main().ThresholdMaintenanceToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.ThresholdMaintenance
+        Dim t = CType(f.DataGridView1.DataSource, DataTable)
+        t.Rows(0)("line3") = 7
+        f.btnSave.PerformClick()
+        t.Rows(0)("line4") = 9
+        f.btnSave.PerformClick()
+        Pump()
+        f.Close()
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM PartsThreshold WHERE part_number = @p0", "TH-1")), "rows of TH-1")
+        Same(7, CInt(Scalar("SELECT line3 FROM PartsThreshold WHERE part_number = @p0", "TH-1")), "line3")
+        Same(9, CInt(Scalar("SELECT line4 FROM PartsThreshold WHERE part_number = @p0", "TH-1")), "line4 of the second save")
+    End Sub
+
+    ' ---- Administration > Part Numbers ----
+
+    ''' <summary>A part number added through partsForm is found by its number.</summary>
+    Public Shared Sub PartNumberAddedIsFound()
+        Main().PartNumbersToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.partsForm
+        f.ts_new.PerformClick()
+        f.txtPartno.Text = "RC0603-1K"
+        f.txtDesc.Text = "RES 1K 0603"
+        f.ts_save.PerformClick()
+        f.ts_find.PerformClick()
+        f.txtPartno.Text = "RC0603-1K"
+        f.btn_find.PerformClick()
+        Same("RES 1K 0603", f.txtDesc.Text, "found description")
+        f.Close()
+    End Sub
+
+    ' ---- Administration > Plant ----
+
+    ''' <summary>A plant added through PlantMaintenanceForm (Administration > Plant) is listed in its grid.</summary>
+    Public Shared Sub PlantAddedIsListed()
+        Main().PlantToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.PlantMaintenanceForm
+        f.ts_new.PerformClick()
+        f.txtplant.Text = "P9"
+        f.ts_save.PerformClick()
+        Pump()
+        Check(Not Dialogs.SeenText("Error"), "add plant: " & String.Join(" | ", Dialogs.Seen))
+        Check(f.dg.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(0).Value) = "P9"), "P9 not listed")
+        f.Close()
+    End Sub
+End Class
