@@ -24,6 +24,7 @@ Public Module Runner
                     Dim inner As Exception = If(ex.InnerException, ex)
                     Console.WriteLine("FAIL " & name & ": " & inner.Message)
                     Console.WriteLine(inner.StackTrace)
+                    If Dialogs.Seen.Count > 0 Then Console.WriteLine("  dialogs: " & String.Join(" | ", Dialogs.Seen))
                 End Try
             Next
         Next
