@@ -241,7 +241,7 @@ Public Class userForm
     End Sub
 
     Public Sub save()
-        Dim myUser As New User(txtUsername.Text)
+        Dim myUser As New User(If(editMode, oldUserName, txtUsername.Text))
         If addMode Or editMode Then
             If txtPassword.Text = txtPassword2.Text Then
                 If addMode Then

@@ -21,7 +21,7 @@ Public Class UsersTests
     ''' mainForm's Last and First step through the list.</summary>
     Public Shared Sub AddedUserLogsIn()
         Dim f = AddUser("zoe", "s3cret", "s3cret", "Engineer")
-        Check(Dialogs.SeenText("System User"), "no save message")
+        Check(Dialogs.SeenText("Successfully Saved"), "no save message: " & String.Join(" | ", Dialogs.Seen))
         Dim main = MyProject.Forms.mainForm
         Same(f, main.ActiveMdiChild, "userForm is not mainForm's active child")
         main.tsLast.PerformClick()
@@ -37,11 +37,25 @@ Public Class UsersTests
     ''' <summary>The same name again is refused; differing passwords are refused before anything is stored.</summary>
     Public Shared Sub DuplicateAndMismatchRefused()
         AddUser("admin", "x", "x", "Operator").Close()
-        Check(Dialogs.SeenText("Error"), "an existing name was accepted")
+        Check(Dialogs.SeenText("User already exists"), "an existing name was accepted")
         Same(1, CInt(Scalar("SELECT COUNT(*) FROM Users WHERE username = @p0", "admin")), "admin rows")
         AddUser("yan", "one", "two", "Operator").Close()
-        Check(Dialogs.SeenText("User"), "no warning for differing passwords")
+        Check(Dialogs.SeenText("Passwords do not match"), "no warning for differing passwords")
         Same(0, CInt(Scalar("SELECT COUNT(*) FROM Users WHERE username = @p0", "yan")), "yan rows")
+    End Sub
+
+    ''' <summary>Edit renames the user shown (the row found by its old name), with the password typed again.</summary>
+    Public Shared Sub EditedUserLogsInUnderNewName()
+        Dim f = AddUser("wen", "a", "a", "Operator")
+        f.ts_edit.PerformClick()
+        f.txtUsername.Text = "wendy"
+        f.txtPassword.Text = "b"
+        f.txtPassword2.Text = "b"
+        f.ts_save.PerformClick()
+        f.Close()
+        Same(0, CInt(Scalar("SELECT COUNT(*) FROM Users WHERE username = @p0", "wen")), "rows under the old name")
+        Login("wendy", "b")
+        Same("wendy", MyProject.Forms.loginForm.username, "signed-in user")
     End Sub
 
     ''' <summary>A user deleted through userForm (after its confirmation) can no longer sign in.</summary>
