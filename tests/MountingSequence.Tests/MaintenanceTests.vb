@@ -36,19 +36,23 @@ Public Class MaintenanceTests
 
     ' ---- Maintenance > Mounting Sequence ----
 
-    Private Shared Function UploadAndFind() As mcSeqForm
+    ''' <summary>Uploads the test file (MountingSequence.txt) under the given account through
+    ''' mcSeqForm's New (uploadMcSeq), then picks that sequence in mcSeqForm's lists.</summary>
+    Private Shared Function UploadAndFind(account As String) As mcSeqForm
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), account & ".txt")
+        IO.File.WriteAllText(file, IO.File.ReadAllText(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "MountingSequence.txt")).Replace("ACME", account))
         Main().FileUploadToolStripMenuItem.PerformClick()
         Pump()
         Dim f = MyProject.Forms.mcSeqForm
         f.ts_new.PerformClick()
         Pump()
         Dim up = MyProject.Forms.uploadMcSeq
-        up.txtFName.Text = IO.Path.GetFullPath(IO.Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "..", "..", "..", "MountingSequence.txt"))
+        up.txtFName.Text = file
         up.btn_upload.PerformClick()
         Pump()
         Check(Dialogs.SeenText("Successfully uploaded"), "upload: " & String.Join(" | ", Dialogs.Seen))
         up.Close()
-        f.cmbSeq.SelectedItem = "ACME"
+        f.cmbSeq.SelectedItem = account
         f.cmbLine.SelectedItem = "3"
         f.cmbModel.SelectedItem = "BRD-100"
         f.cmbType.SelectedItem = "TOP"
@@ -59,11 +63,11 @@ Public Class MaintenanceTests
     ''' <summary>A sequence file uploaded comes back by account/line/model/type/revision and approves,
     ''' which creates the sequence's view.</summary>
     Public Shared Sub SequenceUploadedIsFoundAndApproves()
-        Dim f = UploadAndFind()
+        Dim f = UploadAndFind("ACME")
         Same(2, f.dg_mtSeq.Rows.Count, "detail rows")
         Same("CC0402-100N", f.dg_mtSeq.Rows(1).Cells(0).Value, "part of feeder 02")
         Dim seqno = CStr(Scalar("SELECT KSEQUENCENO FROM KSEQUENCE_HEADER WHERE KSACCOUNT = @p0", "ACME"))
-        Same("A3-00001", seqno, "generated sequence number")
+        Check(seqno Like "A3-#####", "generated sequence number " & seqno)
         Check(f.btn_verify.Enabled, "Approve is not offered to an Administrator")
         Dialogs.Answers.Enqueue(DialogResult.Yes)
         f.btn_verify.PerformClick()
@@ -71,14 +75,14 @@ Public Class MaintenanceTests
         Check(Not Dialogs.SeenText("Error"), "approve: " & String.Join(" | ", Dialogs.Seen))
         Same(1, CInt(Scalar("SELECT KSQSTATUS FROM KSEQUENCE_HEADER WHERE KSEQUENCENO = @p0", seqno)), "status")
         Same("admin", f.txtVerBy.Text, "approved by")
-        Same(0, CInt(Scalar("SELECT COUNT(*) FROM [CTSA3-00001]")), "rows of the approval view")
+        Same(0, CInt(Scalar("SELECT COUNT(*) FROM [CTS" & seqno & "]")), "rows of the approval view")
         f.Close()
     End Sub
 
     ''' <summary>Saving an edit replaces the details and withdraws the approval; delete removes the sequence.</summary>
     Public Shared Sub SequenceEditDisapprovesAndDeleteRemoves()
-        Dim f = UploadAndFind()
-        Dim seqno = CStr(Scalar("SELECT KSEQUENCENO FROM KSEQUENCE_HEADER WHERE KSACCOUNT = @p0", "ACME"))
+        Dim f = UploadAndFind("BETA")
+        Dim seqno = CStr(Scalar("SELECT KSEQUENCENO FROM KSEQUENCE_HEADER WHERE KSACCOUNT = @p0", "BETA"))
         Exec("UPDATE KSEQUENCE_HEADER SET KSQSTATUS = 1, KSQCHECKBY = 'qc' WHERE KSEQUENCENO = @p0", seqno)
         f.ts_edit.PerformClick()
         f.dg_mtSeq.Rows(0).Cells(9).Value = "moved"
