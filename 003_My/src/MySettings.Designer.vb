@@ -111,6 +111,54 @@ Namespace My
             End Set
         End Property
 
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/tmp/mounting_sequence/Material ID-Solvimex/")>  _
+        Public Property MaterialIDFolder() As String
+            Get
+                Return CType(Me("MaterialIDFolder"),String)
+            End Get
+            Set
+                Me("MaterialIDFolder") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/tmp/mounting_sequence/Shared/MaterialID/")>  _
+        Public Property SharedMaterialIDFolder() As String
+            Get
+                Return CType(Me("SharedMaterialIDFolder"),String)
+            End Get
+            Set
+                Me("SharedMaterialIDFolder") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/tmp/mounting_sequence/sample log/New folder/")>  _
+        Public Property KittingFolder() As String
+            Get
+                Return CType(Me("KittingFolder"),String)
+            End Get
+            Set
+                Me("KittingFolder") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/tmp/mounting_sequence/sample log/New folder (2)/")>  _
+        Public Property KittingFolder2() As String
+            Get
+                Return CType(Me("KittingFolder2"),String)
+            End Get
+            Set
+                Me("KittingFolder2") = value
+            End Set
+        End Property
+
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _

@@ -259,12 +259,12 @@ Public Class NewKitting
                             ' The four blank fields keep quantity in the tenth column.
                             If (lblFam.Text.Trim = "Enterprise") Then
 
-                                Dim path1 As String = "C:\Users\user01\Desktop\sample log\New folder\" & txtfinalSerial.Text & ".csv"
+                                Dim path1 As String = My.Settings.KittingFolder & txtfinalSerial.Text & ".csv"
                                 Dim writer As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, Encoding.ASCII)
                                 writer.WriteLine(txtfinalSerial.Text & "," & txtPN.Text & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & txtDesc.Text.Trim & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                 writer.Close()
 
-                                Dim path2 As String = "C:\Users\user01\Desktop\sample log\New folder (2)\" & txtfinalSerial.Text & ".csv"
+                                Dim path2 As String = My.Settings.KittingFolder2 & txtfinalSerial.Text & ".csv"
                                 Dim writer1 As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path2, False, Encoding.ASCII)
                                 writer1.WriteLine(txtfinalSerial.Text & "," & txtPN.Text & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & txtDesc.Text.Trim & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                 writer1.Close()

@@ -33,7 +33,7 @@ Public Class issuanceForm
                 End If
 
                 Try
-                    conn = New SqlConnection("Initial Catalog=Solvimex2; Data Source=192.168.1.41,1433; Persist Security Info = False;User ID=<user>;Password=<password>;")
+                    conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
                     conn.Open()
                     cmd = New SqlCommand("Select * from PartsRecords where SerialNum = @serial", conn)
                     cmd.Parameters.AddWithValue("@serial", txtSerial.Text)
@@ -637,14 +637,14 @@ Public Class issuanceForm
                                     Dim addline3 As String
                                     tosh = txtDesc.Text
                                     tosh = tosh.Trim
-                                    addline = "\\192.168.1.54\Material ID-Solvimex\" + txtSerial.Text + ".csv"
+                                    addline = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
                                     Dim sw As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(addline, False, System.Text.Encoding.ASCII)
                                     ' The fields are serial, part number, supplier PN, lot,
                                     ' trimmed description, maker code, three blank fields and
                                     ' quantity, joined by commas without quoting.
                                     sw.WriteLine(txtSerial.Text & "," & txtPN.Text & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & tosh & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                     sw.Close()
-                                    addline2 = "\\192.168.1.81\Shared\MaterialID\" + txtSerial.Text + ".csv"
+                                    addline2 = My.Settings.SharedMaterialIDFolder + txtSerial.Text + ".csv"
                                     Dim sw2 As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(addline2, False, System.Text.Encoding.ASCII)
                                     sw2.WriteLine(txtSerial.Text & "," & txtPN.Text & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & tosh & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                     sw2.Close()
@@ -679,11 +679,11 @@ Public Class issuanceForm
                                     textveri = arrstr(2) & arrstr(3) & arrstr(4) & arrstr(5) & arrstr(6) & arrstr(7) & arrstr(8) & arrstr(9) & arrstr(10) & arrstr(11) & arrstr(12) & arrstr(13)
                                     tosh = txtDesc.Text
                                     tosh = tosh.Trim
-                                    addline = "\\192.168.1.54\Material ID-Solvimex\" + txtSerial.Text + ".csv"
+                                    addline = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
                                     Dim sw As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(addline, False, System.Text.Encoding.ASCII)
                                     sw.WriteLine(txtSerial.Text & "," & textveri & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & tosh & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                     sw.Close()
-                                    addline2 = "\\192.168.1.81\Shared\MaterialID\" + txtSerial.Text + ".csv"
+                                    addline2 = My.Settings.SharedMaterialIDFolder + txtSerial.Text + ".csv"
                                     Dim sw2 As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(addline2, False, System.Text.Encoding.ASCII)
                                     sw2.WriteLine(txtSerial.Text & "," & textveri & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & tosh & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                     sw2.Close()

@@ -451,12 +451,12 @@ Public Class issuanceFormMobile
                                 Dim desc, str As String
                                 desc = txtDesc.Text
                                 desc = desc.Trim
-                                str = "\\192.168.1.54\Material ID-Solvimex\" + txtSerial.Text + ".csv"
+                                str = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
                                 Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str, False, System.Text.Encoding.ASCII)
                                 objWriter.WriteLine(txtSerial.Text + "," + txtPN.Text + "," + SupplierTextBox.Text + "," + txtLot.Text + "," + desc + "," + txtMC.Text + ", , , ," + txtQuantity.Text)
                                 objWriter.Close()
 
-                                str = "\\192.168.1.81\Shared\MaterialID\" + txtSerial.Text + ".csv"
+                                str = My.Settings.SharedMaterialIDFolder + txtSerial.Text + ".csv"
                                 Dim objWriter2 As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str, False, System.Text.Encoding.ASCII)
                                 objWriter2.WriteLine(txtSerial.Text + "," + txtPN.Text + "," + SupplierTextBox.Text + "," + txtLot.Text + "," + desc + "," + txtMC.Text + ", , , ," + txtQuantity.Text)
                                 objWriter2.Close()
@@ -469,12 +469,12 @@ Public Class issuanceFormMobile
                                 desc = desc.Trim
 
                                 Dim str As String
-                                str = "\\192.168.1.54\Material ID-Solvimex\" + txtSerial.Text + ".csv"
+                                str = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
                                 Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str, False, System.Text.Encoding.ASCII)
                                 objWriter.WriteLine(txtSerial.Text + "," + str2 + "," + SupplierTextBox.Text + "," + txtLot.Text + "," + desc + "," + txtMC.Text + ", , , ," + txtQuantity.Text)
                                 objWriter.Close()
 
-                                str = "\\192.168.1.81\Shared\MaterialID\" + txtSerial.Text + ".csv"
+                                str = My.Settings.SharedMaterialIDFolder + txtSerial.Text + ".csv"
                                 Dim objWriter2 As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str, False, System.Text.Encoding.ASCII)
                                 objWriter2.WriteLine(txtSerial.Text + "," + str2 + "," + SupplierTextBox.Text + "," + txtLot.Text + "," + desc + "," + txtMC.Text + ", , , ," + txtQuantity.Text)
                                 objWriter2.Close()

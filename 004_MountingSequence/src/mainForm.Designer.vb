@@ -42,6 +42,7 @@ Partial Class mainForm
         Me.InventoryLogsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.KittingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IssuanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.IssuanceMobileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SPThawingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ResetInventoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReworkIssuanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -114,7 +115,7 @@ Partial Class mainForm
         '
         'PartsPreparationToolStripMenuItem
         '
-        Me.PartsPreparationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReceiveToolStripMenuItem, Me.ReturnToolStripMenuItem, Me.InventoryToolStripMenuItem, Me.InventoryEnterpriseToolStripMenuItem, Me.KittingToolStripMenuItem, Me.IssuanceToolStripMenuItem, Me.SPThawingToolStripMenuItem, Me.ResetInventoryToolStripMenuItem, Me.ReworkIssuanceToolStripMenuItem})
+        Me.PartsPreparationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReceiveToolStripMenuItem, Me.ReturnToolStripMenuItem, Me.InventoryToolStripMenuItem, Me.InventoryEnterpriseToolStripMenuItem, Me.KittingToolStripMenuItem, Me.IssuanceToolStripMenuItem, Me.IssuanceMobileToolStripMenuItem, Me.SPThawingToolStripMenuItem, Me.ResetInventoryToolStripMenuItem, Me.ReworkIssuanceToolStripMenuItem})
         Me.PartsPreparationToolStripMenuItem.Name = "PartsPreparationToolStripMenuItem"
         Me.PartsPreparationToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.PartsPreparationToolStripMenuItem.Text = "Parts Preparation"
@@ -194,6 +195,12 @@ Partial Class mainForm
         Me.IssuanceToolStripMenuItem.Name = "IssuanceToolStripMenuItem"
         Me.IssuanceToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
         Me.IssuanceToolStripMenuItem.Text = "Issuance"
+        '
+        'IssuanceMobileToolStripMenuItem
+        '
+        Me.IssuanceMobileToolStripMenuItem.Name = "IssuanceMobileToolStripMenuItem"
+        Me.IssuanceMobileToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.IssuanceMobileToolStripMenuItem.Text = "Issuance (Mobile)"
         '
         'SPThawingToolStripMenuItem
         '
@@ -457,6 +464,7 @@ Partial Class mainForm
     Friend WithEvents PartNumbersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KittingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IssuanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IssuanceMobileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetInventoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SerialOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PartNumberToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

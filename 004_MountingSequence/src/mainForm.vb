@@ -84,6 +84,8 @@ Public Class mainForm
                     PCBScanForm.Close()
                 Case "issuanceForm"
                     issuanceForm.Close()
+                Case "issuanceFormMobile"
+                    issuanceFormMobile.Close()
                 Case "Logs"
                     Logs.Close()
                 Case "ThresholdMaintenance"
@@ -225,6 +227,10 @@ Public Class mainForm
 
     Private Sub IssuanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IssuanceToolStripMenuItem.Click
         issuanceForm.Show()
+    End Sub
+
+    Private Sub IssuanceMobileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IssuanceMobileToolStripMenuItem.Click
+        issuanceFormMobile.Show()
     End Sub
 
     ''' <summary>

@@ -12,7 +12,7 @@ Public Class makerCode
 
         Dim makercode As String = ""
 
-        conn = New SqlConnection("Initial Catalog=Solvimex2; Data Source=192.168.1.41; Persist Security Info = True;User ID=<username>;Password=<password>;")
+        conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
 
 
         ' Refills MAKERCODELIST_KANBAN with the part's distinct maker codes, then emits one result

@@ -38,7 +38,7 @@ Public Class verifymc
                         tempDesc = tempDesc.Trim
                         'label Receiver Exporter
                         Dim laberReceive As String
-                        laberReceive = labelPath("\\192.168.1.54\Material ID-Solvimex\", issuanceForm.txtSerial.Text)
+                        laberReceive = labelPath(My.Settings.MaterialIDFolder, issuanceForm.txtSerial.Text)
                         Dim outputLabel1 As System.IO.StreamWriter
                         ' Append is False, so an existing label file for the same serial is
                         ' overwritten. ASCII encoding writes any non-ASCII character as "?".
@@ -50,7 +50,7 @@ Public Class verifymc
                         outputLabel1.Close()
 
                         Dim laberReceive2 As String
-                        laberReceive2 = labelPath("\\192.168.1.81\Shared\MaterialID\", issuanceForm.txtSerial.Text)
+                        laberReceive2 = labelPath(My.Settings.SharedMaterialIDFolder, issuanceForm.txtSerial.Text)
                         Dim outputLabel2 As System.IO.StreamWriter
                         ' The second folder gets the same record. If the first write throws, this
                         ' one is never reached.
@@ -90,14 +90,14 @@ Public Class verifymc
                         Dim tempDesc As String = issuanceForm.txtDesc.Text
                         tempDesc = tempDesc.Trim
                         Dim laberReceive As String
-                        laberReceive = labelPath("\\192.168.1.54\Material ID-Solvimex\", issuanceForm.txtSerial.Text)
+                        laberReceive = labelPath(My.Settings.MaterialIDFolder, issuanceForm.txtSerial.Text)
                         Dim outputLabel1 As System.IO.StreamWriter
                         outputLabel1 = My.Computer.FileSystem.OpenTextFileWriter(laberReceive, False, System.Text.Encoding.ASCII)
                         outputLabel1.WriteLine(issuanceForm.txtSerial.Text + "," + checkPN2 + "," + issuanceForm.SupplierTextBox.Text + "," + issuanceForm.txtLot.Text + "," + tempDesc + "," + issuanceForm.txtMC.Text + ", , , ," + issuanceForm.txtQuantity.Text)
                         outputLabel1.Close()
 
                         Dim laberReceive2 As String
-                        laberReceive2 = labelPath("\\192.168.1.81\Shared\MaterialID\", issuanceForm.txtSerial.Text)
+                        laberReceive2 = labelPath(My.Settings.SharedMaterialIDFolder, issuanceForm.txtSerial.Text)
                         Dim outputLabel2 As System.IO.StreamWriter
                         outputLabel2 = My.Computer.FileSystem.OpenTextFileWriter(laberReceive2, False, System.Text.Encoding.ASCII)
                         outputLabel2.WriteLine(issuanceForm.txtSerial.Text + "," + checkPN2 + "," + issuanceForm.SupplierTextBox.Text + "," + issuanceForm.txtLot.Text + "," + tempDesc + "," + issuanceForm.txtMC.Text + ", , , ," + issuanceForm.txtQuantity.Text)

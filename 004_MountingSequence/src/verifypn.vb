@@ -72,7 +72,7 @@ Public Class verifypn
                             ' The file is named after the serial, and False means any earlier file
                             ' for the same serial is overwritten. ASCII encoding turns characters
                             ' outside ASCII into "?".
-                            Dim path As String = "\\192.168.1.54\Material ID-Solvimex\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
                             ' Ten unquoted columns: serial, part number, supplier, lot, trimmed
@@ -84,7 +84,7 @@ Public Class verifypn
 
                             ' The same row goes to a second share. If the first write throws, this
                             ' one is never reached.
-                            Dim path1 As String = "\\192.168.1.81\Shared\MaterialID\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
@@ -128,7 +128,7 @@ Public Class verifypn
                             Dim desc As String = issuanceForm.txtDesc.Text
                             desc = desc.Trim
 
-                            Dim path As String = "\\192.168.1.54\Material ID-Solvimex\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
                             ' The shortened part number goes in column two. The FIFO check below
@@ -137,7 +137,7 @@ Public Class verifypn
                             objWriterA.Close()
 
 
-                            Dim path1 As String = "\\192.168.1.81\Shared\MaterialID\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
@@ -225,14 +225,14 @@ Public Class verifypn
                             desc = desc.Trim
 
                             ' Overwrites the serial's file on the first share, ASCII only.
-                            Dim path As String = "\\192.168.1.54\Material ID-Solvimex\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
                             objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
-                            Dim path1 As String = "\\192.168.1.81\Shared\MaterialID\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
@@ -264,14 +264,14 @@ Public Class verifypn
                             Dim desc As String = issuanceForm.txtDesc.Text
                             desc = desc.Trim
 
-                            Dim path As String = "\\192.168.1.54\Material ID-Solvimex\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
                             objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
-                            Dim path1 As String = "\\192.168.1.81\Shared\MaterialID\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
@@ -351,14 +351,14 @@ Public Class verifypn
                             desc = desc.Trim
 
                             ' Overwrites the serial's file on the first share, ASCII only.
-                            Dim path As String = "\\192.168.1.54\Material ID-Solvimex\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
                             objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
-                            Dim path1 As String = "\\192.168.1.81\Shared\MaterialID\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
@@ -390,14 +390,14 @@ Public Class verifypn
                             Dim desc As String = issuanceForm.txtDesc.Text
                             desc = desc.Trim
 
-                            Dim path As String = "\\192.168.1.54\Material ID-Solvimex\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
                             objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
-                            Dim path1 As String = "\\192.168.1.81\Shared\MaterialID\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
@@ -482,14 +482,14 @@ Public Class verifypn
                             desc = desc.Trim
 
                             ' Overwrites the serial's file on the first share, ASCII only.
-                            Dim path As String = "\\192.168.1.54\Material ID-Solvimex\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
                             objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
-                            Dim path1 As String = "\\192.168.1.81\Shared\MaterialID\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
@@ -522,14 +522,14 @@ Public Class verifypn
                             Dim desc As String = issuanceForm.txtDesc.Text
                             desc = desc.Trim
 
-                            Dim path As String = "\\192.168.1.54\Material ID-Solvimex\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
                             objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
-                            Dim path1 As String = "\\192.168.1.81\Shared\MaterialID\" & issuanceForm.txtSerial.Text & ".csv"
+                            Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
