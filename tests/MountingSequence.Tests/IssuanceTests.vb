@@ -1,0 +1,193 @@
+''' <summary>
+''' Parts Preparation: issuance, SP thawing, kitting and rework issuance, through mainForm's menu
+''' and the forms' own handlers. Line 7 runs the sequence SEQ-ISS, whose feeder M1-F01 holds the
+''' part GRM1885ISS.
+''' </summary>
+Public Class IssuanceTests
+    Private Shared seeded As Boolean
+
+    ''' <summary>A WHS reel issued to line 7 becomes PDN with its partsPrepLog and PartsLog rows and both CSV files.</summary>
+    Public Shared Sub IssueToLineMakesReelPDN()
+        Dim f = OpenIssuance()
+        AddReel("ISS0000001", "GRM1885ISS", "AB1234567890", "WHS", "Mobile")
+        ScanAndPickLine(f, "ISS0000001")
+        Same("WHS", f.lblStatus.Text, "status shown")
+        InputAnswers.Answers.Enqueue("AB1234567890")
+        f.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
+        Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000001"), "status")
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM partsPrepLog WHERE lot_no = @p0 AND status = 'Issuance' AND line = '7'", "ISS0000001")), "partsPrepLog rows")
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0 AND Status = 'Issued' AND line = '7'", "ISS0000001")), "PartsLog rows")
+        For Each dir In {Folder("MaterialIDFolder"), Folder("SharedMaterialIDFolder")}
+            Dim csv = IO.File.ReadAllText(dir & "ISS0000001.csv")
+            Check(csv.StartsWith("ISS0000001,GRM1885ISS,SUP-1,LOT-1,"), "csv: " & csv)
+        Next
+    End Sub
+
+    ''' <summary>A scanned part label that does not match the reel is refused and nothing changes.</summary>
+    Public Shared Sub WrongPartNumberChangesNothing()
+        Dim f = OpenIssuance()
+        AddReel("ISS0000002", "GRM1885ISS", "AB1234567891", "WHS", "Mobile")
+        ScanAndPickLine(f, "ISS0000002")
+        InputAnswers.Answers.Enqueue("ZZ9999999999")
+        f.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Part Number Mismatch"), "no mismatch shown: " & String.Join(" | ", Dialogs.Seen))
+        Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000002"), "status")
+        Same(0, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0", "ISS0000002")), "PartsLog rows")
+        Same(0, CInt(Scalar("SELECT COUNT(*) FROM partsPrepLog WHERE lot_no = @p0", "ISS0000002")), "partsPrepLog rows")
+        Check(Not IO.File.Exists(Folder("MaterialIDFolder") & "ISS0000002.csv"), "csv written")
+    End Sub
+
+    ''' <summary>
+    ''' Solder paste is thawed on SP Thawing; issuance refuses it while the thaw is younger than two
+    ''' hours and issues it once the thaw time lies two hours back.
+    ''' </summary>
+    Public Shared Sub ThawedPasteIssuesAfterTwoHours()
+        Dim main = OpenMain()
+        AddReel("ISS0000003", "M705PCIS4000", "M705PCIS4000", "WHS", "Mobile")
+        main.SPThawingToolStripMenuItem.PerformClick()
+        Dim t = MyProject.Forms.SPThawing
+        Scan(t, "ISS0000003")
+        Check(t.btnThaw.Enabled, "Thaw not offered: " & String.Join(" | ", Dialogs.Seen))
+        t.btnThaw.PerformClick()
+        Pump()
+        Same("THAW", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000003"), "status after thawing")
+
+        Dim f = OpenIssuance()
+        ScanAndPickLine(f, "ISS0000003")
+        f.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Thawing time is not yet complete!"), "young thaw not refused")
+        Same("THAW", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000003"), "status after refusal")
+
+        Exec("UPDATE PartsRecords SET ThawDate = @p0 WHERE SerialNum = @p1", DateTime.Now.AddHours(-2).AddMinutes(-1), "ISS0000003")
+        ScanAndPickLine(f, "ISS0000003")
+        InputAnswers.Answers.Enqueue("M705PCIS4000")
+        f.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
+        Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000003"), "status after issue")
+    End Sub
+
+    ''' <summary>Feeder, operator and reel scanned on Kitting: the reel is PDN with remark KIT, logged Issued and Kit, its CSV written.</summary>
+    Public Shared Sub KittedReelIsPDNWithRemarkKIT()
+        Dim main = OpenMain()
+        AddReel("ISS0000004", "GRM1885ISS", "AB1234567892", "WHS", "Enterprise")
+        main.KittingToolStripMenuItem.PerformClick()
+        Dim k = MyProject.Forms.NewKitting
+        k.cmbLine.SelectedItem = k.cmbLine.Items.Cast(Of Object).First(Function(x) x.ToString = "7")
+        k.cmbModel.SelectedItem = "PETISS"
+        k.cmbType.SelectedItem = "TOP"
+        k.cmbRev.SelectedItem = "A1"
+        Same("SEQ-ISS", k.cmbSeq.Text, "sequence")
+        Scan(k, "*M1-F01")
+        Scan(k, "@OPK")
+        Scan(k, "ISS0000004")
+        Pump()
+        Check(Dialogs.SeenText("Parts Successfully Kit."), "no success: " & k.statuslabel.Text & " " & String.Join(" | ", Dialogs.Seen))
+        Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000004"), "status")
+        Same("KIT", Scalar("SELECT Remarks FROM PartsRecords WHERE SerialNum = @p0", "ISS0000004"), "remarks")
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0 AND Status = 'Kit'", "ISS0000004")), "Kit log")
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0 AND Status = 'Issued'", "ISS0000004")), "Issued log")
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM partsPrepLog WHERE lot_no = @p0 AND received = 'OPK'", "ISS0000004")), "partsPrepLog")
+        Check(IO.File.Exists(Folder("KittingFolder") & "ISS0000004.csv"), "kitting csv")
+        Check(IO.File.Exists(Folder("KittingFolder2") & "ISS0000004.csv"), "kitting csv 2")
+    End Sub
+
+    ''' <summary>Rework Issuance issues a WHS reel to REWORK: PDN, remark REWORK, both log rows with the operator.</summary>
+    Public Shared Sub ReworkIssueGoesToRework()
+        Dim main = OpenMain()
+        AddReel("ISS0000005", "GRM1885ISS", "AB1234567893", "WHS", "Mobile")
+        main.ReworkIssuanceToolStripMenuItem.PerformClick()
+        Dim r = MyProject.Forms.ReworkissuanceForm
+        Same("ReworkIssuance", r.Name, "Name that tsClose expects")
+        Scan(r, "ISS0000005")
+        r.txtOperator.Text = "OPR"
+        r.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
+        Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000005"), "status")
+        Same("REWORK", Scalar("SELECT Remarks FROM PartsRecords WHERE SerialNum = @p0", "ISS0000005"), "remarks")
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM partsPrepLog WHERE lot_no = @p0 AND line = 'REWORK' AND received = 'OPR'", "ISS0000005")), "partsPrepLog")
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0 AND Status = 'Issued' AND line = 'REWORK'", "ISS0000005")), "PartsLog")
+    End Sub
+
+    ' ---- steps ----
+
+    Private Shared Function OpenMain() As mainForm
+        If Not MyProject.Forms.mainForm.Visible Then Login("admin", "admin")
+        If Not seeded Then Seed()
+        Return MyProject.Forms.mainForm
+    End Function
+
+    Private Shared Function OpenIssuance() As issuanceForm
+        InputAnswers.Answers.Clear()
+        OpenMain().IssuanceToolStripMenuItem.PerformClick()
+        Pump()
+        Return MyProject.Forms.issuanceForm
+    End Function
+
+    ''' <summary>Line 7 with its sequence and model, and the folders the CSV files go to.</summary>
+    Private Shared Sub Seed()
+        seeded = True
+        Exec("INSERT INTO kanban_line (line) VALUES ('7')")
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSETTINGS] (line, ksequence) VALUES (7, 'SEQ-ISS')")
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQLINE, KSEQUENCENO) VALUES ('Solvimex', 'A1', 'TOP', 'PETISS', 1, 7, 'SEQ-ISS')")
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSQMODULE, KSQFEEDERNO, KSQPARTNO, KSEQUENCENO) VALUES ('M1', 'F01', 'GRM1885ISS', 'SEQ-ISS')")
+        Exec("INSERT INTO [Solvimex_cats].[dbo].[model] (modelno, modelDesc1, modelFamily, minRev, latestRev, active) VALUES ('MISS', 'PETISS', 'Mobile', 'A1', 'A1', 1)")
+        For Each dir In {Folder("MaterialIDFolder"), Folder("SharedMaterialIDFolder"), Folder("KittingFolder"), Folder("KittingFolder2")}
+            IO.Directory.CreateDirectory(dir)
+        Next
+        Application.AddMessageFilter(New InputAnswers())
+    End Sub
+
+    ''' <summary>A folder setting of the program (the base settings class is not visible here).</summary>
+    Private Shared Function Folder(name As String) As String
+        Return CStr(MySettings.Default(name))
+    End Function
+
+    Private Shared Sub AddReel(serial As String, pn As String, solvimexPN As String, status As String, family As String)
+        Dim printed = DateTime.Now.Date.AddHours(6)
+        Exec("INSERT INTO PartsRecords (SerialNum, JalvivexPN, SolvimexPN, SupplierPN, Description, LotNo, Qty, Status, MFGDate, RCVDate, PrintedDate, PrintedBy, Remarks, ModelCode, MakerCode, Family, ThawDate) " &
+             "VALUES (@p0, @p1, @p2, 'SUP-1', 'CHIP', 'LOT-1', 4000, @p3, @p4, @p4, @p4, 'clerk', '', 'PETISS', 'MK1', @p5, @p4)",
+             serial, pn, solvimexPN, status, printed, family)
+    End Sub
+
+    ''' <summary>Types a scan into the form's txtSerial and sends the scanner's Enter to its KeyPress handler.</summary>
+    Private Shared Sub Scan(f As Form, text As String)
+        Dim box = CType(f.Controls.Find("txtSerial", True)(0), TextBox)
+        box.Text = text
+        f.GetType().GetMethod("txtSerial_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {box, New KeyPressEventArgs(ChrW(13))})
+        Pump()
+    End Sub
+
+    Private Shared Sub ScanAndPickLine(f As issuanceForm, serial As String)
+        f.reset()
+        Scan(f, serial)
+        f.cmbLine.SelectedIndex = -1
+        f.cmbLine.SelectedItem = "7"
+        Pump()
+    End Sub
+
+    ''' <summary>
+    ''' Types the queued answers into the program's InputBox (a modal form with one TextBox) before
+    ''' any timer message is handled, so the Dialogs timer then accepts it with OK.
+    ''' </summary>
+    Private Class InputAnswers
+        Implements IMessageFilter
+        Public Shared ReadOnly Answers As New Queue(Of String)
+
+        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+                If Not f.Modal OrElse f.Tag IsNot Nothing Then Continue For
+                Dim box = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+                If box Is Nothing Then Continue For
+                f.Tag = "answered"
+                If Answers.Count > 0 Then box.Text = Answers.Dequeue()
+            Next
+            Return False
+        End Function
+    End Class
+End Class
