@@ -19,8 +19,8 @@ Public Class IssuanceTests
         Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000001"), "status")
         Same(1, CInt(Scalar("SELECT COUNT(*) FROM partsPrepLog WHERE lot_no = @p0 AND status = 'Issuance' AND line = '7'", "ISS0000001")), "partsPrepLog rows")
         Same(1, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0 AND Status = 'Issued' AND line = '7'", "ISS0000001")), "PartsLog rows")
-        For Each dir In {Folder("MaterialIDFolder"), Folder("SharedMaterialIDFolder")}
-            Dim csv = IO.File.ReadAllText(dir & "ISS0000001.csv")
+        For Each fldr In {Folder("MaterialIDFolder"), Folder("SharedMaterialIDFolder")}
+            Dim csv = IO.File.ReadAllText(fldr & "ISS0000001.csv")
             Check(csv.StartsWith("ISS0000001,GRM1885ISS,SUP-1,LOT-1,"), "csv: " & csv)
         Next
     End Sub
@@ -137,8 +137,8 @@ Public Class IssuanceTests
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQLINE, KSEQUENCENO) VALUES ('Solvimex', 'A1', 'TOP', 'PETISS', 1, 7, 'SEQ-ISS')")
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSQMODULE, KSQFEEDERNO, KSQPARTNO, KSEQUENCENO) VALUES ('M1', 'F01', 'GRM1885ISS', 'SEQ-ISS')")
         Exec("INSERT INTO [Solvimex_cats].[dbo].[model] (modelno, modelDesc1, modelFamily, minRev, latestRev, active) VALUES ('MISS', 'PETISS', 'Mobile', 'A1', 'A1', 1)")
-        For Each dir In {Folder("MaterialIDFolder"), Folder("SharedMaterialIDFolder"), Folder("KittingFolder"), Folder("KittingFolder2")}
-            IO.Directory.CreateDirectory(dir)
+        For Each fldr In {Folder("MaterialIDFolder"), Folder("SharedMaterialIDFolder"), Folder("KittingFolder"), Folder("KittingFolder2")}
+            IO.Directory.CreateDirectory(fldr)
         Next
         Application.AddMessageFilter(New InputAnswers())
     End Sub
