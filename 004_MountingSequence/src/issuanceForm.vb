@@ -33,7 +33,7 @@ Public Class issuanceForm
                 End If
 
                 Try
-                    conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
+                    conn = New SqlConnection(mainForm.cnstr)
                     conn.Open()
                     cmd = New SqlCommand("Select * from PartsRecords where SerialNum = @serial", conn)
                     cmd.Parameters.AddWithValue("@serial", txtSerial.Text)

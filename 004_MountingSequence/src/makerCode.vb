@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 Public Class makerCode
-    Dim cnstr As String
+    Dim cnstr As String = mainForm.cnstr
     Dim conn As SqlConnection
     Dim myQuery As String
     ''' <summary>
@@ -12,7 +12,7 @@ Public Class makerCode
 
         Dim makercode As String = ""
 
-        conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
+        conn = New SqlConnection(cnstr)
 
 
         ' Refills MAKERCODELIST_KANBAN with the part's distinct maker codes, then emits one result
