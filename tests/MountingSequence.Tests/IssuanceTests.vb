@@ -140,7 +140,7 @@ Public Class IssuanceTests
         For Each fldr In {Folder("MaterialIDFolder"), Folder("SharedMaterialIDFolder"), Folder("KittingFolder"), Folder("KittingFolder2")}
             IO.Directory.CreateDirectory(fldr)
         Next
-        Application.AddMessageFilter(New InputAnswers())
+        InputAnswers.Install()
     End Sub
 
     ''' <summary>A folder setting of the program (the base settings class is not visible here).</summary>
@@ -172,14 +172,21 @@ Public Class IssuanceTests
     End Sub
 
     ''' <summary>
-    ''' Types the queued answers into the program's InputBox (a modal form with one TextBox) before
-    ''' any timer message is handled, so the Dialogs timer then accepts it with OK.
+    ''' Types the queued answers into the program's InputBox (a modal form with one TextBox). It runs
+    ''' on the Dialogs timer just before Dialogs' own handler, which then closes the box with OK.
     ''' </summary>
     Private Class InputAnswers
-        Implements IMessageFilter
         Public Shared ReadOnly Answers As New Queue(Of String)
 
-        Public Function PreFilterMessage(ByRef m As Message) As Boolean Implements IMessageFilter.PreFilterMessage
+        Public Shared Sub Install()
+            Dim p = GetType(Dialogs).GetProperty("timer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+            Dim t = CType(p.GetValue(Nothing), Timer)
+            AddHandler t.Tick, AddressOf Fill
+            ' Setting the WithEvents property again moves Dialogs' handler behind this one.
+            p.SetValue(Nothing, t)
+        End Sub
+
+        Private Shared Sub Fill(sender As Object, e As EventArgs)
             For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
                 If Not f.Modal OrElse f.Tag IsNot Nothing Then Continue For
                 Dim box = f.Controls.OfType(Of TextBox)().FirstOrDefault()
@@ -187,7 +194,6 @@ Public Class IssuanceTests
                 f.Tag = "answered"
                 If Answers.Count > 0 Then box.Text = Answers.Dequeue()
             Next
-            Return False
-        End Function
+        End Sub
     End Class
 End Class
