@@ -420,8 +420,6 @@ Partial Public Class DorvoNix
     Partial Public Class PartsRecordsRow
         Inherits Global.System.Data.DataRow
         
-        Private tablePartsRecords As PartsRecordsDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)

@@ -6,57 +6,6 @@ Partial Public Class DorvoNix
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property status() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tabledefectQCHist.statusColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'status' in table 'defectQCHist' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledefectQCHist.statusColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property lastupdate() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tabledefectQCHist.lastupdateColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'lastupdate' in table 'defectQCHist' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledefectQCHist.lastupdateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property lastupdatedby() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tabledefectQCHist.lastupdatedbyColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'lastupdatedby' in table 'defectQCHist' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tabledefectQCHist.lastupdatedbyColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IsdefectCodeNull() As Boolean
-            Return Me.IsNull(Me.tabledefectQCHist.defectCodeColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Sub SetdefectCodeNull()
             Me(Me.tabledefectQCHist.defectCodeColumn) = Global.System.Convert.DBNull
         End Sub

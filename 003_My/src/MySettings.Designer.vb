@@ -41,7 +41,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("192.168.1.41")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1,14330")>  _
         Public Property server() As String
             Get
                 Return CType(Me("server"),String)
@@ -65,7 +65,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("<username>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("sa")>  _
         Public Property username() As String
             Get
                 Return CType(Me("username"),String)
@@ -77,7 +77,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("standin")>  _
         Public Property password() As String
             Get
                 Return CType(Me("password"),String)
@@ -114,8 +114,8 @@ Namespace My
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=192.168.1.41;Initial Catalog=Solvimex2;Persist Security Info=False;" &  _
-            "User ID=<username>;Password=<password>;Connect Timeout=0")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=Solvimex2;Persist Security Info=False;" &  _
+            "User ID=sa;Password=standin;Connect Timeout=0")>  _
         Public ReadOnly Property MivolixConnectionString() As String
             Get
                 Return CType(Me("MivolixConnectionString"),String)

@@ -7,8 +7,6 @@ Partial Public Class DorvoNix
     Partial Public Class po_header_backupRow
         Inherits Global.System.Data.DataRow
         
-        Private tablepo_header_backup As po_header_backupDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Public Function IsFild2Null() As Boolean
@@ -359,8 +357,6 @@ Partial Public Class DorvoNix
     Partial Public Class po_orig_detailRow
         Inherits Global.System.Data.DataRow
         
-        Private tablepo_orig_detail As po_orig_detailDataTable
-        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
         Friend Sub New(ByVal rb As Global.System.Data.DataRowBuilder)
@@ -412,186 +408,6 @@ Partial Public Class DorvoNix
                 Me(Me.tablepo_orig_detail.soLineColumn) = value
             End Set
         End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property targetDate() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.targetDateColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'targetDate' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.targetDateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property lineComments() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.lineCommentsColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'lineComments' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.lineCommentsColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property custPartNumber() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.custPartNumberColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'custPartNumber' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.custPartNumberColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property quantity() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.quantityColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'quantity' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.quantityColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property unitPrice() As Integer
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.unitPriceColumn),Integer)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'unitPrice' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.unitPriceColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property custPartNo() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.custPartNoColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'custPartNo' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.custPartNoColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property dueDate() As Date
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.dueDateColumn),Date)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'dueDate' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.dueDateColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property custPart() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.custPartColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'custPart' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.custPartColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property custPartGif() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.custPartGifColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'custPartGif' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.custPartGifColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Property custPartDesc() As String
-            Get
-                Try 
-                    Return CType(Me(Me.tablepo_orig_detail.custPartDescColumn),String)
-                Catch e As Global.System.InvalidCastException
-                    Throw New Global.System.Data.StrongTypingException("The value for column 'custPartDesc' in table 'po_orig_detail' is DBNull.", e)
-                End Try
-            End Get
-            Set
-                Me(Me.tablepo_orig_detail.custPartDescColumn) = value
-            End Set
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IspoNumberNull() As Boolean
-            Return Me.IsNull(Me.tablepo_orig_detail.poNumberColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetpoNumberNull()
-            Me(Me.tablepo_orig_detail.poNumberColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IspoLineNull() As Boolean
-            Return Me.IsNull(Me.tablepo_orig_detail.poLineColumn)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Sub SetpoLineNull()
-            Me(Me.tablepo_orig_detail.poLineColumn) = Global.System.Convert.DBNull
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "4.0.0.0")>  _
-        Public Function IssoLineNull() As Boolean
-            Return Me.IsNull(Me.tablepo_orig_detail.soLineColumn)
-        End Function
         
     End Class
     

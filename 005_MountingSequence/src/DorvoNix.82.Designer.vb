@@ -443,10 +443,6 @@ Partial Public Class DorvoNix
         
         Private columnCustPO As Global.System.Data.DataColumn
         
-        Private columnAlvSO As Global.System.Data.DataColumn
-        
-        Private columnAlvSOLine As Global.System.Data.DataColumn
-        
         Private columnFlag3 As Global.System.Data.DataColumn
         
         Private columnmodel As Global.System.Data.DataColumn

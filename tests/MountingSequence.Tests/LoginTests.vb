@@ -6,8 +6,8 @@ Public Class LoginTests
         Check(main.Visible, "mainForm is not shown")
         Check(main.Text.EndsWith("Current User - admin"), "title: " & main.Text)
         Same("Administrator", MyProject.Forms.loginForm.userType, "userType")
-        Check(main.ResetInventoryToolStripMenuItem.Visible, "Reset Inventory hidden for an Administrator")
-        Check(main.AdministrationToolStripMenuItem.Visible, "Administration hidden for an Administrator")
+        Check(main.ResetInventoryToolStripMenuItem.Available, "Reset Inventory hidden for an Administrator")
+        Check(main.AdministrationToolStripMenuItem.Available, "Administration hidden for an Administrator")
     End Sub
 
     ''' <summary>A wrong password and an unknown user are refused and the login window stays.</summary>

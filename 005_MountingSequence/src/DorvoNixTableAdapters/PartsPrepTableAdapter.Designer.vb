@@ -153,8 +153,8 @@ Namespace DorvoNixTableAdapters
             Me._adapter.InsertCommand.Connection = Me.Connection
             Me._adapter.InsertCommand.CommandText = "INSERT INTO [dbo].[PartsPrep] ([Jalvivex_PN], [Mivolix_PN], [Supplier_PN], [Descripti"& _ 
                 "on], [Rack], [Com_Type], [ModelCode]) VALUES (@Jalvivex_PN, @Mivolix_PN, @Supplier_P"& _ 
-                "N, @Description, @Rack, @Com_Type, @ModelCode);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Control_ID, Jalvivex_PN, Epso"& _ 
-                "n_PN, Supplier_PN, Description, Rack, Com_Type, ModelCode FROM PartsPrep WHERE "& _ 
+                "N, @Description, @Rack, @Com_Type, @ModelCode);"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Control_ID, Jalvivex_PN, Mivolix_PN"& _ 
+                ", Supplier_PN, Description, Rack, Com_Type, ModelCode FROM PartsPrep WHERE "& _ 
                 "(Control_ID = SCOPE_IDENTITY())"
             Me._adapter.InsertCommand.CommandType = Global.System.Data.CommandType.Text
             Me._adapter.InsertCommand.Parameters.Add(New Global.System.Data.SqlClient.SqlParameter("@Jalvivex_PN", Global.System.Data.SqlDbType.VarChar, 0, Global.System.Data.ParameterDirection.Input, 0, 0, "Jalvivex_PN", Global.System.Data.DataRowVersion.Current, false, Nothing, "", "", ""))
@@ -169,8 +169,8 @@ Namespace DorvoNixTableAdapters
             Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[PartsPrep] SET [Jalvivex_PN] = @Jalvivex_PN, [Mivolix_PN] = @Mivolix_PN, ["& _ 
                 "Supplier_PN] = @Supplier_PN, [Description] = @Description, [Rack] = @Rack, [Com"& _ 
                 "_Type] = @Com_Type, [ModelCode] = @ModelCode WHERE (([Control_ID] = @Original_Co"& _ 
-                "ntrol_ID) AND ([Jalvivex_PN] = @Original_Jalvivex_PN) AND ([Mivolix_PN] = @Original_Ep"& _ 
-                "son_PN) AND ([Supplier_PN] = @Original_Supplier_PN) AND ([Rack] = @Original_Rack"& _ 
+                "ntrol_ID) AND ([Jalvivex_PN] = @Original_Jalvivex_PN) AND ([Mivolix_PN] = @Original_Mivolix_PN"& _ 
+                ") AND ([Supplier_PN] = @Original_Supplier_PN) AND ([Rack] = @Original_Rack"& _ 
                 ") AND ([Com_Type] = @Original_Com_Type));"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"SELECT Control_ID, Jalvivex_PN, Mivolix_P"& _ 
                 "N, Supplier_PN, Description, Rack, Com_Type, ModelCode FROM PartsPrep WHERE (Con"& _ 
                 "trol_ID = @Control_ID)"
