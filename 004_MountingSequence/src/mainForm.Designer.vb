@@ -41,6 +41,7 @@ Partial Class mainForm
         Me.PartnumberToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.InventoryLogsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.KittingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KittingListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IssuanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SPThawingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ResetInventoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -114,7 +115,7 @@ Partial Class mainForm
         '
         'PartsPreparationToolStripMenuItem
         '
-        Me.PartsPreparationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReceiveToolStripMenuItem, Me.ReturnToolStripMenuItem, Me.InventoryToolStripMenuItem, Me.InventoryEnterpriseToolStripMenuItem, Me.KittingToolStripMenuItem, Me.IssuanceToolStripMenuItem, Me.SPThawingToolStripMenuItem, Me.ResetInventoryToolStripMenuItem, Me.ReworkIssuanceToolStripMenuItem})
+        Me.PartsPreparationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReceiveToolStripMenuItem, Me.ReturnToolStripMenuItem, Me.InventoryToolStripMenuItem, Me.InventoryEnterpriseToolStripMenuItem, Me.KittingToolStripMenuItem, Me.KittingListToolStripMenuItem, Me.IssuanceToolStripMenuItem, Me.SPThawingToolStripMenuItem, Me.ResetInventoryToolStripMenuItem, Me.ReworkIssuanceToolStripMenuItem})
         Me.PartsPreparationToolStripMenuItem.Name = "PartsPreparationToolStripMenuItem"
         Me.PartsPreparationToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.PartsPreparationToolStripMenuItem.Text = "Parts Preparation"
@@ -188,6 +189,12 @@ Partial Class mainForm
         Me.KittingToolStripMenuItem.Name = "KittingToolStripMenuItem"
         Me.KittingToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
         Me.KittingToolStripMenuItem.Text = "Kitting"
+        '
+        'KittingListToolStripMenuItem
+        '
+        Me.KittingListToolStripMenuItem.Name = "KittingListToolStripMenuItem"
+        Me.KittingListToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.KittingListToolStripMenuItem.Text = "Kitting List"
         '
         'IssuanceToolStripMenuItem
         '
@@ -456,6 +463,7 @@ Partial Class mainForm
     Friend WithEvents PCBScanningToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PartNumbersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KittingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KittingListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IssuanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetInventoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SerialOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
