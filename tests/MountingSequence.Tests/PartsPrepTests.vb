@@ -49,6 +49,7 @@ Public Class PartsPrepTests
         Scan(rcv.txtStart, "NO-SUCH-PART")
         Same("NO-SUCH-PART", rcv.txtLotNum.Text, "lot")
         Same("", rcv.txtPartNo.Text, "part")
+        Check(Dialogs.Seen.Count = 0, "messages shown: " & String.Join(" | ", Dialogs.Seen))
     End Sub
 
     ''' <summary>A scanned PCB serial is stored in KPCB with the user and the time.</summary>
