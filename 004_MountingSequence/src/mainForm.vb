@@ -82,6 +82,10 @@ Public Class mainForm
                     PPInventoryForm.Close()
                 Case "PCBScanForm"
                     PCBScanForm.Close()
+                Case "kittingForm"
+                    kittingForm.Close()
+                Case "kittedReportForm"
+                    kittedReportForm.Close()
                 Case "issuanceForm"
                     issuanceForm.Close()
                 Case "Logs"
@@ -299,6 +303,10 @@ Public Class mainForm
 
     Private Sub KittingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KittingToolStripMenuItem.Click
         NewKitting.Show()
+    End Sub
+
+    Private Sub KittingListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KittingListToolStripMenuItem.Click
+        kittingForm.Show()
     End Sub
 
     Private Sub TransactionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TransactionsToolStripMenuItem.Click

@@ -36,6 +36,8 @@ Public Class kittingForm
     ''' </summary>
     Private Sub initializeDG()
         Dim part, description, usage, machine, feeder, spq, qty, eoh As New DataGridViewTextBoxColumn
+        ' Under Mono, setting MdiParent in Load runs Load a second time; starting empty keeps eight columns.
+        dgKitting.Columns.Clear()
         part.HeaderText = "Part Number"
         machine.HeaderText = "Machine"
         feeder.HeaderText = "Feeder"

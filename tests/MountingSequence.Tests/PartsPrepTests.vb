@@ -18,6 +18,7 @@ Public Class PartsPrepTests
         main.ReceiveToolStripMenuItem.PerformClick()
         Dim rcv = MyProject.Forms.PPReceiveForm
         Check(rcv.MdiParent Is main, "Receive is not an MDI child of mainForm")
+        Same(6, rcv.dg_inventory.ColumnCount, "columns of the receive list")
         Scan(rcv.txtStart, "PP-RCV-1")
         Same("Resistor 10k", rcv.txtPartDesc.Text, "description")
         Scan(rcv.txtStart, "25")

@@ -1,0 +1,56 @@
+''' <summary>Parts Preparation > Kitting List: the list of a sequence's parts, its export and its report.</summary>
+Public Class KittingTests
+    ''' <summary>
+    ''' A sequence's parts are listed with loading quantity times usage, the export writes those
+    ''' cells to the file named, and Print saves the list to KITTING, where kittedReportForm's
+    ''' adapter reads it back.
+    ''' </summary>
+    Public Shared Sub KittingListIsExportedSavedAndReported()
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSEQUENCENO, KSACCOUNT, KSQLINE, KSQMODEL, KSQPCBSIDE, KSQREVISION, KSQSTATUS) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1)",
+             "KT-SEQ", "KT-ACC", 1, "M1", "TOP", "R1")
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSEQUENCENO, KSQPARTNO, KSQMODULE, KSQFEEDERNO, KSQDESC1, KSQFSBSQTY) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
+             "KT-SEQ", "KT-P1", "MC1", "F01", "Capacitor 1uF", 2)
+        Exec("INSERT INTO [I-Report].[SYS21].[dbo].[Item_Costing] ([Item_Code]) VALUES (@p0)", "KT-P1")
+        Login("admin", "admin")
+        Dim main = MyProject.Forms.mainForm
+        main.KittingListToolStripMenuItem.PerformClick()
+        Dim f = MyProject.Forms.kittingForm
+        Check(f.MdiParent Is main, "kittingForm is not an MDI child of mainForm")
+        f.txtLoading.Text = "50"
+        f.cmbSeq.SelectedItem = "KT-ACC"
+        f.cmbLine.SelectedItem = "1"
+        f.cmbModel.SelectedItem = "M1"
+        f.cmbType.SelectedItem = "TOP"
+        f.cmbRev.SelectedItem = "R1"
+        Same(1, f.dgKitting.RowCount, "rows listed")
+        Same(100.0, f.dgKitting(6, 0).Value, "initial quantity")
+
+        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "kitting-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        f.SaveFileDialog.FileName = file
+        GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.SaveFileDialog, {New ComponentModel.CancelEventArgs()})
+        Dim sheet As New Xml.XmlDocument
+        Using zip As New IO.Compression.ZipArchive(IO.File.OpenRead(file))
+            sheet.Load(zip.GetEntry("xl/worksheets/sheet1.xml").Open())
+        End Using
+        IO.File.Delete(file)
+        Dim ns As New Xml.XmlNamespaceManager(sheet.NameTable)
+        ns.AddNamespace("x", "http://schemas.openxmlformats.org/spreadsheetml/2006/main")
+        Dim cell = Function(r As String) sheet.SelectSingleNode("//x:c[@r='" & r & "']/x:is/x:t", ns).InnerText
+        Same("Part No", cell("A1"), "A1")
+        Same("KT-P1", cell("A2"), "A2")
+        Same("Capacitor 1uF", cell("D2"), "D2")
+        Same("100", cell("G2"), "G2")
+
+        f.btnPrint.PerformClick()
+        Pump()
+        Dim report = MyProject.Forms.kittedReportForm
+        Check(report.Visible, "the report is not shown")
+        Check(Dialogs.Seen.Count = 0, "messages shown: " & String.Join(" | ", Dialogs.Seen))
+        Dim rows = report.DorvoNix.KITTING.Select("PARTNO = 'KT-P1'")
+        Same(1, rows.Length, "KITTING rows read back")
+        Same("KT-ACC", rows(0)("ACCOUNT"), "account")
+        Same("MC1", rows(0)("MACHINE"), "machine")
+        Same(100.0, CDbl(rows(0)("QTY")), "quantity")
+        Same("admin", rows(0)("OPERATOR"), "operator")
+    End Sub
+End Class
