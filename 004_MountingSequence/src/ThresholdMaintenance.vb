@@ -26,6 +26,8 @@ Public Class ThresholdMaintenance
         da = New SqlDataAdapter(myQuery, conn)
         da.Fill(ds, "PartsThreshold")
 
+        ' Mono's DataGridView cannot size AllCells columns while binding adds them (index out of range).
+        DataGridView1.AutoSizeColumnsMode = DataGridViewAutoSizeColumnsMode.None
         DataGridView1.DataSource = ds.Tables(0)
 
         conn.Close()
