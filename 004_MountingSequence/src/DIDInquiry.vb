@@ -19,7 +19,7 @@ Public Class DIDInquiry
         ' Cleared first so each search replaces, rather than appends to, the previous results.
         dg.Rows.Clear()
         Try
-            conn = New SqlConnection("data source=192.168.1.41;initial catalog=Solvimex2;user=<db-user>;password=<db-password>;Integrated Security=false")
+            conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
             conn.Open()
             ' Picker text is parsed under the current culture; only the date part is sent.
             Dim datefromtext As DateTime = datefrom.Text

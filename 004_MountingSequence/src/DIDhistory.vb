@@ -33,7 +33,7 @@ Public Class DIDhistory
         ' rows.
         dg.Rows.Clear()
         Try
-            conn = New SqlClient.SqlConnection("data source=192.168.1.41;initial catalog=Solvimex2;user=YOUR_DB_USER;password=YOUR_DB_PASSWORD;Integrated Security=false")
+            conn = New SqlClient.SqlConnection(My.MySettings.Default.MivolixConnectionString)
             conn.Open()
             ' Oldest movement first, so the grid reads as a timeline.
             cmd = New SqlClient.SqlCommand("Select * from PartsLog where MaterialID = @MaterialID order by lastupdated asc", conn)
@@ -64,7 +64,7 @@ Public Class DIDhistory
         ' whole current text.
         dg.Rows.Clear()
         Try
-            conn = New SqlClient.SqlConnection("data source=192.168.1.41;initial catalog=Solvimex2;user=YOUR_DB_USER;password=YOUR_DB_PASSWORD;Integrated Security=false")
+            conn = New SqlClient.SqlConnection(My.MySettings.Default.MivolixConnectionString)
             conn.Open()
             cmd = New SqlClient.SqlCommand("Select * from PartsLog where MaterialID = @MaterialID order by lastupdated asc", conn)
             cmd.Parameters.AddWithValue("@MaterialID", txtDid.Text)

@@ -101,7 +101,7 @@ Partial Class LogsEnterprise
         Me.ControlBox = False
         Me.Controls.Add(Me.GroupBox2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
-        Me.Name = "Logs"
+        Me.Name = "LogsEnterprise"
         Me.Text = "Logs"
         Me.Panel1.ResumeLayout(False)
         Me.Panel1.PerformLayout()

@@ -114,7 +114,7 @@ Partial Class PPInventoryForm
         Me.Controls.Add(Me.GroupBox2)
         Me.Font = New System.Drawing.Font("Calibri", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.Name = "DIDhistory"
+        Me.Name = "PPInventoryForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Parts Preparation Inventory"
         Me.GroupBox2.ResumeLayout(False)

@@ -355,13 +355,14 @@ Public Class PPInventoryForm2
         Me.partnumber = partnumber
         Me.statuses = status
 
-        myQuery = "SELECT [SerialNum],[JalvivexPN],[SolvimexPN],[SupplierPN] AS [Supplier_Name],[Qty],d.[KSQLINE] AS [Line],d.[KSQREVISION] AS [Model],d.[KMTDATE] AS [Date],d.[KMTOPERATOR] AS [Operator],[InvoiceNum] FROM PartsRecords k LEFT JOIN (SELECT b.KSQLINE ,a.KMTOPERATOR,b.KSQREVISION ,[KMTLABEL],a.KMTDATE  FROM [dbo].[KMOUNTING] a  INNER JOIN [dbo].[KSEQUENCE_HEADER] b ON a.KSEQUENCENO = b.KSEQUENCENO where KMT3PL = 'op-pass' GROUP BY  b.KSQLINE,a.KMTLABEL,b.KSQREVISION,a.KMTOPERATOR,a.KMTDATE ) d ON d.KMTLABEL = k.SerialNum WHERE [JalvivexPN] = @partnumber AND k.[Family] = 'Enterprise'"
+        myQuery = "SELECT [SerialNum],[JalvivexPN],[SolvimexPN],[SupplierPN] AS [Supplier_Name],[Qty],d.[KSQLINE] AS [Line],d.[KSQREVISION] AS [Model],d.[KMTDATE] AS [Date],d.[KMTOPERATOR] AS [Operator],[InvoiceNum] FROM PartsRecords k LEFT JOIN (SELECT b.KSQLINE ,a.KMTOPERATOR,b.KSQREVISION ,[KMTLABEL],a.KMTDATE  FROM [dbo].[KMOUNTING] a  INNER JOIN [dbo].[KSEQUENCE_HEADER] b ON a.KSEQUENCENO = b.KSEQUENCENO where KMT3PL = 'op-pass' GROUP BY  b.KSQLINE,a.KMTLABEL,b.KSQREVISION,a.KMTOPERATOR,a.KMTDATE ) d ON d.KMTLABEL = k.SerialNum WHERE [JalvivexPN] = @partnumber AND [Status] = @status AND k.[Family] = 'Enterprise'"
 
 
         myCommand = New SqlCommand(myQuery, myConnection)
         ' Nothing is replaced with an empty string because a parameter whose value is Nothing is
         ' sent without a value, and SQL Server rejects the command.
         myCommand.Parameters.AddWithValue("@partnumber", If(partnumber, String.Empty))
+        myCommand.Parameters.AddWithValue("@status", If(status, String.Empty))
         Try
 
             myConnection.Open()

@@ -96,21 +96,18 @@ Partial Class mainForm
         Me.MountingToolStripMenuItem.Name = "MountingToolStripMenuItem"
         Me.MountingToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.MountingToolStripMenuItem.Text = "Mounting"
-        Me.MountingToolStripMenuItem.Visible = False
         '
         'PCBScanningToolStripMenuItem
         '
         Me.PCBScanningToolStripMenuItem.Name = "PCBScanningToolStripMenuItem"
         Me.PCBScanningToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.PCBScanningToolStripMenuItem.Text = "PCB Scanning"
-        Me.PCBScanningToolStripMenuItem.Visible = False
         '
         'CheckRequestsToolStripMenuItem
         '
         Me.CheckRequestsToolStripMenuItem.Name = "CheckRequestsToolStripMenuItem"
         Me.CheckRequestsToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.CheckRequestsToolStripMenuItem.Text = "Check Requests"
-        Me.CheckRequestsToolStripMenuItem.Visible = False
         '
         'PartsPreparationToolStripMenuItem
         '
@@ -124,14 +121,12 @@ Partial Class mainForm
         Me.ReceiveToolStripMenuItem.Name = "ReceiveToolStripMenuItem"
         Me.ReceiveToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
         Me.ReceiveToolStripMenuItem.Text = "Receive"
-        Me.ReceiveToolStripMenuItem.Visible = False
         '
         'ReturnToolStripMenuItem
         '
         Me.ReturnToolStripMenuItem.Name = "ReturnToolStripMenuItem"
         Me.ReturnToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
         Me.ReturnToolStripMenuItem.Text = "Return"
-        Me.ReturnToolStripMenuItem.Visible = False
         '
         'InventoryToolStripMenuItem
         '
@@ -225,14 +220,12 @@ Partial Class mainForm
         Me.MaintenanceToolStripMenuItem.Name = "MaintenanceToolStripMenuItem"
         Me.MaintenanceToolStripMenuItem.Size = New System.Drawing.Size(91, 20)
         Me.MaintenanceToolStripMenuItem.Text = "Maintenance"
-        Me.MaintenanceToolStripMenuItem.Visible = False
         '
         'MachineToolStripMenuItem
         '
         Me.MachineToolStripMenuItem.Name = "MachineToolStripMenuItem"
         Me.MachineToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
         Me.MachineToolStripMenuItem.Text = "Machine"
-        Me.MachineToolStripMenuItem.Visible = False
         '
         'FileUploadToolStripMenuItem
         '
@@ -252,7 +245,6 @@ Partial Class mainForm
         Me.AdministrationToolStripMenuItem.Name = "AdministrationToolStripMenuItem"
         Me.AdministrationToolStripMenuItem.Size = New System.Drawing.Size(100, 20)
         Me.AdministrationToolStripMenuItem.Text = "Administration"
-        Me.AdministrationToolStripMenuItem.Visible = False
         '
         'UsersToolStripMenuItem
         '

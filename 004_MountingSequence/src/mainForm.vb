@@ -80,12 +80,16 @@ Public Class mainForm
                     PPReturnForm.Close()
                 Case "PPInventoryForm"
                     PPInventoryForm.Close()
+                Case "PPInventoryForm2"
+                    PPInventoryForm2.Close()
                 Case "PCBScanForm"
                     PCBScanForm.Close()
                 Case "issuanceForm"
                     issuanceForm.Close()
                 Case "Logs"
                     Logs.Close()
+                Case "LogsEnterprise"
+                    LogsEnterprise.Close()
                 Case "ThresholdMaintenance"
                     ThresholdMaintenance.Close()
                 Case "ReworkIssuance"

@@ -12,7 +12,7 @@ Public Class partsstock
         ' results.
         dg.Rows.Clear()
         Try
-            conn = New SqlConnection("data source=192.168.1.41;initial catalog=Solvimex2;user=<db-user>;password=<db-password>;Integrated Security=false")
+            conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
             conn.Open()
             ' Only rows with status WHS in the chosen family are listed, newest PrintedDate first.
             cmd = New SqlCommand("SELECT * from [PartsRecords] WHERE SolvimexPN = @pn AND Status = 'WHS' AND Family = @family ORDER BY PrintedDate desc", conn)
@@ -55,7 +55,7 @@ Public Class partsstock
             End If
             dg.Rows.Clear()
             Try
-                conn = New SqlConnection("data source=192.168.1.41;initial catalog=Solvimex2;user=<db-user>;password=<db-password>;Integrated Security=false")
+                conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
                 conn.Open()
                 cmd = New SqlCommand("SELECT * from [PartsRecords] WHERE SolvimexPN = @pn AND Status = 'WHS' AND Family = @family ORDER BY PrintedDate desc", conn)
                 cmd.Parameters.AddWithValue("@pn", txtpn.Text)
