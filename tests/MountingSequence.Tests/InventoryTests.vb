@@ -7,7 +7,8 @@ Public Class InventoryTests
     End Property
 
     Private Shared Sub Reel(serial As String, pn As String, status As String, qty As Integer, family As String)
-        Exec("INSERT INTO PartsRecords (SerialNum,JalvivexPN,SolvimexPN,SupplierPN,Status,Qty,Family,PrintedDate) VALUES (@p0,@p1,@p1,'SUP',@p2,@p3,@p4,GETDATE())",
+        Exec("INSERT INTO PartsRecords (SerialNum,JalvivexPN,SolvimexPN,SupplierPN,Description,LotNo,Qty,Status,MFGDate,RCVDate,PrintedDate,PrintedBy," &
+             "Remarks,ModelCode,MakerCode,Family,ThawDate) VALUES (@p0,@p1,@p1,'SUP','REEL','LOT1',@p3,@p2,GETDATE(),GETDATE(),GETDATE(),'admin','','','MK',@p4,GETDATE())",
              serial, pn, status, qty, family)
     End Sub
 
