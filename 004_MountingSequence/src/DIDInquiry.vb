@@ -19,7 +19,7 @@ Public Class DIDInquiry
         ' Cleared first so each search replaces, rather than appends to, the previous results.
         dg.Rows.Clear()
         Try
-            conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
+            conn = New SqlConnection(mainForm.cnstr)
             conn.Open()
             ' Picker text is parsed under the current culture; only the date part is sent.
             Dim datefromtext As DateTime = datefrom.Text

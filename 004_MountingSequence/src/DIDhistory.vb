@@ -33,7 +33,7 @@ Public Class DIDhistory
         ' rows.
         dg.Rows.Clear()
         Try
-            conn = New SqlClient.SqlConnection(My.MySettings.Default.MivolixConnectionString)
+            conn = New SqlClient.SqlConnection(mainForm.cnstr)
             conn.Open()
             ' Oldest movement first, so the grid reads as a timeline.
             cmd = New SqlClient.SqlCommand("Select * from PartsLog where MaterialID = @MaterialID order by lastupdated asc", conn)
@@ -64,7 +64,7 @@ Public Class DIDhistory
         ' whole current text.
         dg.Rows.Clear()
         Try
-            conn = New SqlClient.SqlConnection(My.MySettings.Default.MivolixConnectionString)
+            conn = New SqlClient.SqlConnection(mainForm.cnstr)
             conn.Open()
             cmd = New SqlClient.SqlCommand("Select * from PartsLog where MaterialID = @MaterialID order by lastupdated asc", conn)
             cmd.Parameters.AddWithValue("@MaterialID", txtDid.Text)

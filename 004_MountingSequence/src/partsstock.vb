@@ -2,7 +2,7 @@ Imports System.Data.SqlClient
 
 Public Class partsstock
 
-    Dim cnstr As String
+    Dim cnstr As String = mainForm.cnstr
     Dim conn As SqlConnection
     Dim cmd As SqlCommand
     Dim reader As SqlDataReader
@@ -12,7 +12,7 @@ Public Class partsstock
         ' results.
         dg.Rows.Clear()
         Try
-            conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
+            conn = New SqlConnection(cnstr)
             conn.Open()
             ' Only rows with status WHS in the chosen family are listed, newest PrintedDate first.
             cmd = New SqlCommand("SELECT * from [PartsRecords] WHERE SolvimexPN = @pn AND Status = 'WHS' AND Family = @family ORDER BY PrintedDate desc", conn)
@@ -55,7 +55,7 @@ Public Class partsstock
             End If
             dg.Rows.Clear()
             Try
-                conn = New SqlConnection(My.MySettings.Default.MivolixConnectionString)
+                conn = New SqlConnection(cnstr)
                 conn.Open()
                 cmd = New SqlCommand("SELECT * from [PartsRecords] WHERE SolvimexPN = @pn AND Status = 'WHS' AND Family = @family ORDER BY PrintedDate desc", conn)
                 cmd.Parameters.AddWithValue("@pn", txtpn.Text)
