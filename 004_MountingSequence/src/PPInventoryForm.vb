@@ -67,18 +67,18 @@ Public Class PPInventoryForm
         hold.HeaderText = "Hold"
         scrap.HeaderText = "Scrap"
 
-        received.LinkColor = Color.Black
-        mounted.LinkColor = Color.Black
-        issued.LinkColor = Color.Black
-        hold.LinkColor = Color.Black
-        scrap.LinkColor = Color.Black
-
         dg_inventory.Columns.Add(part_number)
         dg_inventory.Columns.Add(received)
         dg_inventory.Columns.Add(issued)
         dg_inventory.Columns.Add(mounted)
         dg_inventory.Columns.Add(hold)
         dg_inventory.Columns.Add(scrap)
+        ' Set once the columns are in the grid: Mono's LinkColor setter reads the column's grid.
+        received.LinkColor = Color.Black
+        mounted.LinkColor = Color.Black
+        issued.LinkColor = Color.Black
+        hold.LinkColor = Color.Black
+        scrap.LinkColor = Color.Black
 
         dg_inventory.Columns(0).ReadOnly = True
         dg_inventory.Columns(1).ReadOnly = True

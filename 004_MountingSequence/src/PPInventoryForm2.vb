@@ -70,12 +70,6 @@ Public Class PPInventoryForm2
         Dim column6 As New DataGridViewLinkColumn
         column6.HeaderText = "Scrap"
 
-        column2.LinkColor = Color.Black
-        column3.LinkColor = Color.Black
-        column4.LinkColor = Color.Black
-        column5.LinkColor = Color.Black
-        column6.LinkColor = Color.Black
-
         dg_inventory.Columns.Add(column1)
         dg_inventory.Columns.Add(column2)
         ' column4 (Issued) is added before column3 (Mounted) so the grid order follows the status
@@ -84,6 +78,12 @@ Public Class PPInventoryForm2
         dg_inventory.Columns.Add(column3)
         dg_inventory.Columns.Add(column5)
         dg_inventory.Columns.Add(column6)
+        ' Set once the columns are in the grid: Mono's LinkColor setter reads the column's grid.
+        column2.LinkColor = Color.Black
+        column3.LinkColor = Color.Black
+        column4.LinkColor = Color.Black
+        column5.LinkColor = Color.Black
+        column6.LinkColor = Color.Black
 
         dg_inventory.Columns(0).ReadOnly = True
         dg_inventory.Columns(1).ReadOnly = True
