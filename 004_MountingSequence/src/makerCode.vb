@@ -1,7 +1,7 @@
 Imports System.Data.SqlClient
 
 Public Class makerCode
-    Dim cnstr As String
+    Dim cnstr As String = mainForm.cnstr
     Dim conn As SqlConnection
     Dim myQuery As String
     ''' <summary>
@@ -12,7 +12,7 @@ Public Class makerCode
 
         Dim makercode As String = ""
 
-        conn = New SqlConnection("Initial Catalog=Solvimex2; Data Source=192.168.1.41; Persist Security Info = True;User ID=<username>;Password=<password>;")
+        conn = New SqlConnection(cnstr)
 
 
         ' Refills MAKERCODELIST_KANBAN with the part's distinct maker codes, then emits one result
