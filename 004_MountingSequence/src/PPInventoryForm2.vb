@@ -70,12 +70,6 @@ Public Class PPInventoryForm2
         Dim column6 As New DataGridViewLinkColumn
         column6.HeaderText = "Scrap"
 
-        column2.LinkColor = Color.Black
-        column3.LinkColor = Color.Black
-        column4.LinkColor = Color.Black
-        column5.LinkColor = Color.Black
-        column6.LinkColor = Color.Black
-
         dg_inventory.Columns.Add(column1)
         dg_inventory.Columns.Add(column2)
         ' column4 (Issued) is added before column3 (Mounted) so the grid order follows the status
@@ -84,6 +78,12 @@ Public Class PPInventoryForm2
         dg_inventory.Columns.Add(column3)
         dg_inventory.Columns.Add(column5)
         dg_inventory.Columns.Add(column6)
+        ' Set once the columns are in the grid: Mono's LinkColor setter reads the column's grid.
+        column2.LinkColor = Color.Black
+        column3.LinkColor = Color.Black
+        column4.LinkColor = Color.Black
+        column5.LinkColor = Color.Black
+        column6.LinkColor = Color.Black
 
         dg_inventory.Columns(0).ReadOnly = True
         dg_inventory.Columns(1).ReadOnly = True
@@ -355,13 +355,14 @@ Public Class PPInventoryForm2
         Me.partnumber = partnumber
         Me.statuses = status
 
-        myQuery = "SELECT [SerialNum],[JalvivexPN],[SolvimexPN],[SupplierPN] AS [Supplier_Name],[Qty],d.[KSQLINE] AS [Line],d.[KSQREVISION] AS [Model],d.[KMTDATE] AS [Date],d.[KMTOPERATOR] AS [Operator],[InvoiceNum] FROM PartsRecords k LEFT JOIN (SELECT b.KSQLINE ,a.KMTOPERATOR,b.KSQREVISION ,[KMTLABEL],a.KMTDATE  FROM [dbo].[KMOUNTING] a  INNER JOIN [dbo].[KSEQUENCE_HEADER] b ON a.KSEQUENCENO = b.KSEQUENCENO where KMT3PL = 'op-pass' GROUP BY  b.KSQLINE,a.KMTLABEL,b.KSQREVISION,a.KMTOPERATOR,a.KMTDATE ) d ON d.KMTLABEL = k.SerialNum WHERE [JalvivexPN] = @partnumber AND k.[Family] = 'Enterprise'"
+        myQuery = "SELECT [SerialNum],[JalvivexPN],[SolvimexPN],[SupplierPN] AS [Supplier_Name],[Qty],d.[KSQLINE] AS [Line],d.[KSQREVISION] AS [Model],d.[KMTDATE] AS [Date],d.[KMTOPERATOR] AS [Operator],[InvoiceNum] FROM PartsRecords k LEFT JOIN (SELECT b.KSQLINE ,a.KMTOPERATOR,b.KSQREVISION ,[KMTLABEL],a.KMTDATE  FROM [dbo].[KMOUNTING] a  INNER JOIN [dbo].[KSEQUENCE_HEADER] b ON a.KSEQUENCENO = b.KSEQUENCENO where KMT3PL = 'op-pass' GROUP BY  b.KSQLINE,a.KMTLABEL,b.KSQREVISION,a.KMTOPERATOR,a.KMTDATE ) d ON d.KMTLABEL = k.SerialNum WHERE [JalvivexPN] = @partnumber AND [Status] = @status AND k.[Family] = 'Enterprise'"
 
 
         myCommand = New SqlCommand(myQuery, myConnection)
         ' Nothing is replaced with an empty string because a parameter whose value is Nothing is
         ' sent without a value, and SQL Server rejects the command.
         myCommand.Parameters.AddWithValue("@partnumber", If(partnumber, String.Empty))
+        myCommand.Parameters.AddWithValue("@status", If(status, String.Empty))
         Try
 
             myConnection.Open()

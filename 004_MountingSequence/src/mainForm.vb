@@ -80,6 +80,8 @@ Public Class mainForm
                     PPReturnForm.Close()
                 Case "PPInventoryForm"
                     PPInventoryForm.Close()
+                Case "PPInventoryForm2"
+                    PPInventoryForm2.Close()
                 Case "PCBScanForm"
                     PCBScanForm.Close()
                 Case "kittingForm"
@@ -92,6 +94,8 @@ Public Class mainForm
                     issuanceFormMobile.Close()
                 Case "Logs"
                     Logs.Close()
+                Case "LogsEnterprise"
+                    LogsEnterprise.Close()
                 Case "ThresholdMaintenance"
                     ThresholdMaintenance.Close()
                 Case "ReworkIssuance"
