@@ -182,7 +182,7 @@ Public Class Mounting
                 query = "INSERT INTO [Solvimex_kanban].[dbo].[KMOUNTING] VALUES (@date,@machine,@revision,@feeder,@partno,@quantity,@lot,@operator,@verify,'op-" & pass & "',@seqno,@serial) INSERT INTO [Solvimex_kanban].[dbo].[KMOUNTING] VALUES (@date,@machine,@revision,@feeder,@partno,0,@lot,@operator,@verify,'qa-" & pass & "',@seqno,@serial) "
             Else
                 query = "INSERT INTO [Solvimex_kanban].[dbo].[KMOUNTING] VALUES (@date,@machine,@revision,@feeder,@partno,0,@lot,@operator,@verify,'qa-" & pass & "',@seqno,@serial)"
-                query = "INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
+                If status Then query &= " INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
                 ' Read from mountingForm's default instance at call time, so the form must already
                 ' hold the current part, line and revision.
                 logDesc = mountingForm.txtPartDesc.Text
@@ -197,7 +197,7 @@ Public Class Mounting
 
             Else
                 query = "INSERT INTO [Solvimex_kanban].[dbo].[KMOUNTING] VALUES (@date,@machine,@revision,@feeder,@partno,@quantity,@lot,@operator,@verify,'op-" & pass & "',@seqno,@serial)"
-                query = "INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
+                If status Then query &= " INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
                 logDesc = mountingForm.txtPartDesc.Text
                 logLine = mountingForm.cmbLine.Text
                 logModel = mountingForm.cmbRev.Text
