@@ -41,7 +41,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("192.168.1.41")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("127.0.0.1,14330")>  _
         Public Property server() As String
             Get
                 Return CType(Me("server"),String)
@@ -65,7 +65,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("<username>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("sa")>  _
         Public Property username() As String
             Get
                 Return CType(Me("username"),String)
@@ -77,7 +77,7 @@ Namespace My
 
         <Global.System.Configuration.UserScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("<password>")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("standin")>  _
         Public Property password() As String
             Get
                 Return CType(Me("password"),String)
@@ -111,11 +111,59 @@ Namespace My
             End Set
         End Property
 
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/tmp/mounting_sequence/Material ID-Solvimex/")>  _
+        Public Property MaterialIDFolder() As String
+            Get
+                Return CType(Me("MaterialIDFolder"),String)
+            End Get
+            Set
+                Me("MaterialIDFolder") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/tmp/mounting_sequence/Shared/MaterialID/")>  _
+        Public Property SharedMaterialIDFolder() As String
+            Get
+                Return CType(Me("SharedMaterialIDFolder"),String)
+            End Get
+            Set
+                Me("SharedMaterialIDFolder") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/tmp/mounting_sequence/sample log/New folder/")>  _
+        Public Property KittingFolder() As String
+            Get
+                Return CType(Me("KittingFolder"),String)
+            End Get
+            Set
+                Me("KittingFolder") = value
+            End Set
+        End Property
+
+        <Global.System.Configuration.UserScopedSettingAttribute(),  _
+         Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.Configuration.DefaultSettingValueAttribute("/tmp/mounting_sequence/sample log/New folder (2)/")>  _
+        Public Property KittingFolder2() As String
+            Get
+                Return CType(Me("KittingFolder2"),String)
+            End Get
+            Set
+                Me("KittingFolder2") = value
+            End Set
+        End Property
+
         <Global.System.Configuration.ApplicationScopedSettingAttribute(),  _
          Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.Configuration.SpecialSettingAttribute(Global.System.Configuration.SpecialSetting.ConnectionString),  _
-         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=192.168.1.41;Initial Catalog=Solvimex2;Persist Security Info=False;" &  _
-            "User ID=<username>;Password=<password>;Connect Timeout=0")>  _
+         Global.System.Configuration.DefaultSettingValueAttribute("Data Source=127.0.0.1,14330;Initial Catalog=Solvimex2;Persist Security Info=False;" &  _
+            "User ID=sa;Password=standin;Connect Timeout=0")>  _
         Public ReadOnly Property MivolixConnectionString() As String
             Get
                 Return CType(Me("MivolixConnectionString"),String)

@@ -41,7 +41,9 @@ Partial Class mainForm
         Me.PartnumberToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.InventoryLogsToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.KittingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.KittingListToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.IssuanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.IssuanceMobileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SPThawingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ResetInventoryToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReworkIssuanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -96,25 +98,22 @@ Partial Class mainForm
         Me.MountingToolStripMenuItem.Name = "MountingToolStripMenuItem"
         Me.MountingToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.MountingToolStripMenuItem.Text = "Mounting"
-        Me.MountingToolStripMenuItem.Visible = False
         '
         'PCBScanningToolStripMenuItem
         '
         Me.PCBScanningToolStripMenuItem.Name = "PCBScanningToolStripMenuItem"
         Me.PCBScanningToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.PCBScanningToolStripMenuItem.Text = "PCB Scanning"
-        Me.PCBScanningToolStripMenuItem.Visible = False
         '
         'CheckRequestsToolStripMenuItem
         '
         Me.CheckRequestsToolStripMenuItem.Name = "CheckRequestsToolStripMenuItem"
         Me.CheckRequestsToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.CheckRequestsToolStripMenuItem.Text = "Check Requests"
-        Me.CheckRequestsToolStripMenuItem.Visible = False
         '
         'PartsPreparationToolStripMenuItem
         '
-        Me.PartsPreparationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReceiveToolStripMenuItem, Me.ReturnToolStripMenuItem, Me.InventoryToolStripMenuItem, Me.InventoryEnterpriseToolStripMenuItem, Me.KittingToolStripMenuItem, Me.IssuanceToolStripMenuItem, Me.SPThawingToolStripMenuItem, Me.ResetInventoryToolStripMenuItem, Me.ReworkIssuanceToolStripMenuItem})
+        Me.PartsPreparationToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ReceiveToolStripMenuItem, Me.ReturnToolStripMenuItem, Me.InventoryToolStripMenuItem, Me.InventoryEnterpriseToolStripMenuItem, Me.KittingToolStripMenuItem, Me.KittingListToolStripMenuItem, Me.IssuanceToolStripMenuItem, Me.IssuanceMobileToolStripMenuItem, Me.SPThawingToolStripMenuItem, Me.ResetInventoryToolStripMenuItem, Me.ReworkIssuanceToolStripMenuItem})
         Me.PartsPreparationToolStripMenuItem.Name = "PartsPreparationToolStripMenuItem"
         Me.PartsPreparationToolStripMenuItem.Size = New System.Drawing.Size(167, 22)
         Me.PartsPreparationToolStripMenuItem.Text = "Parts Preparation"
@@ -124,14 +123,12 @@ Partial Class mainForm
         Me.ReceiveToolStripMenuItem.Name = "ReceiveToolStripMenuItem"
         Me.ReceiveToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
         Me.ReceiveToolStripMenuItem.Text = "Receive"
-        Me.ReceiveToolStripMenuItem.Visible = False
         '
         'ReturnToolStripMenuItem
         '
         Me.ReturnToolStripMenuItem.Name = "ReturnToolStripMenuItem"
         Me.ReturnToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
         Me.ReturnToolStripMenuItem.Text = "Return"
-        Me.ReturnToolStripMenuItem.Visible = False
         '
         'InventoryToolStripMenuItem
         '
@@ -189,11 +186,23 @@ Partial Class mainForm
         Me.KittingToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
         Me.KittingToolStripMenuItem.Text = "Kitting"
         '
+        'KittingListToolStripMenuItem
+        '
+        Me.KittingListToolStripMenuItem.Name = "KittingListToolStripMenuItem"
+        Me.KittingListToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.KittingListToolStripMenuItem.Text = "Kitting List"
+        '
         'IssuanceToolStripMenuItem
         '
         Me.IssuanceToolStripMenuItem.Name = "IssuanceToolStripMenuItem"
         Me.IssuanceToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
         Me.IssuanceToolStripMenuItem.Text = "Issuance"
+        '
+        'IssuanceMobileToolStripMenuItem
+        '
+        Me.IssuanceMobileToolStripMenuItem.Name = "IssuanceMobileToolStripMenuItem"
+        Me.IssuanceMobileToolStripMenuItem.Size = New System.Drawing.Size(183, 22)
+        Me.IssuanceMobileToolStripMenuItem.Text = "Issuance (Mobile)"
         '
         'SPThawingToolStripMenuItem
         '
@@ -225,14 +234,12 @@ Partial Class mainForm
         Me.MaintenanceToolStripMenuItem.Name = "MaintenanceToolStripMenuItem"
         Me.MaintenanceToolStripMenuItem.Size = New System.Drawing.Size(91, 20)
         Me.MaintenanceToolStripMenuItem.Text = "Maintenance"
-        Me.MaintenanceToolStripMenuItem.Visible = False
         '
         'MachineToolStripMenuItem
         '
         Me.MachineToolStripMenuItem.Name = "MachineToolStripMenuItem"
         Me.MachineToolStripMenuItem.Size = New System.Drawing.Size(204, 22)
         Me.MachineToolStripMenuItem.Text = "Machine"
-        Me.MachineToolStripMenuItem.Visible = False
         '
         'FileUploadToolStripMenuItem
         '
@@ -252,7 +259,6 @@ Partial Class mainForm
         Me.AdministrationToolStripMenuItem.Name = "AdministrationToolStripMenuItem"
         Me.AdministrationToolStripMenuItem.Size = New System.Drawing.Size(100, 20)
         Me.AdministrationToolStripMenuItem.Text = "Administration"
-        Me.AdministrationToolStripMenuItem.Visible = False
         '
         'UsersToolStripMenuItem
         '
@@ -456,7 +462,9 @@ Partial Class mainForm
     Friend WithEvents PCBScanningToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PartNumbersToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KittingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KittingListToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents IssuanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents IssuanceMobileToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ResetInventoryToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SerialOnlyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PartNumberToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

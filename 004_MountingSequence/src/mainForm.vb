@@ -80,12 +80,22 @@ Public Class mainForm
                     PPReturnForm.Close()
                 Case "PPInventoryForm"
                     PPInventoryForm.Close()
+                Case "PPInventoryForm2"
+                    PPInventoryForm2.Close()
                 Case "PCBScanForm"
                     PCBScanForm.Close()
+                Case "kittingForm"
+                    kittingForm.Close()
+                Case "kittedReportForm"
+                    kittedReportForm.Close()
                 Case "issuanceForm"
                     issuanceForm.Close()
+                Case "issuanceFormMobile"
+                    issuanceFormMobile.Close()
                 Case "Logs"
                     Logs.Close()
+                Case "LogsEnterprise"
+                    LogsEnterprise.Close()
                 Case "ThresholdMaintenance"
                     ThresholdMaintenance.Close()
                 Case "ReworkIssuance"
@@ -227,6 +237,10 @@ Public Class mainForm
         issuanceForm.Show()
     End Sub
 
+    Private Sub IssuanceMobileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IssuanceMobileToolStripMenuItem.Click
+        issuanceFormMobile.Show()
+    End Sub
+
     ''' <summary>
     ''' The inventory is reset only when the user answers Yes; No leaves everything as it is.
     ''' </summary>
@@ -299,6 +313,10 @@ Public Class mainForm
 
     Private Sub KittingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KittingToolStripMenuItem.Click
         NewKitting.Show()
+    End Sub
+
+    Private Sub KittingListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KittingListToolStripMenuItem.Click
+        kittingForm.Show()
     End Sub
 
     Private Sub TransactionsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles TransactionsToolStripMenuItem.Click
