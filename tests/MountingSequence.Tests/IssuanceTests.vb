@@ -12,7 +12,7 @@ Public Class IssuanceTests
         AddReel("ISS0000001", "GRM1885ISS", "AB1234567890", "WHS", "Mobile")
         ScanAndPickLine(f, "ISS0000001")
         Same("WHS", f.lblStatus.Text, "status shown")
-        InputAnswers.Answers.Enqueue("AB1234567890")
+        Dialogs.Inputs.Enqueue("AB1234567890")
         f.btnIssue.PerformClick()
         Pump()
         Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
@@ -30,7 +30,7 @@ Public Class IssuanceTests
         Dim f = OpenIssuance()
         AddReel("ISS0000002", "GRM1885ISS", "AB1234567891", "WHS", "Mobile")
         ScanAndPickLine(f, "ISS0000002")
-        InputAnswers.Answers.Enqueue("ZZ9999999999")
+        Dialogs.Inputs.Enqueue("ZZ9999999999")
         f.btnIssue.PerformClick()
         Pump()
         Check(Dialogs.SeenText("Part Number Mismatch"), "no mismatch shown: " & String.Join(" | ", Dialogs.Seen))
@@ -64,7 +64,7 @@ Public Class IssuanceTests
 
         Exec("UPDATE PartsRecords SET ThawDate = @p0 WHERE SerialNum = @p1", DateTime.Now.AddHours(-2).AddMinutes(-1), "ISS0000003")
         ScanAndPickLine(f, "ISS0000003")
-        InputAnswers.Answers.Enqueue("M705PCIS4000")
+        Dialogs.Inputs.Enqueue("M705PCIS4000")
         f.btnIssue.PerformClick()
         Pump()
         Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
@@ -123,7 +123,7 @@ Public Class IssuanceTests
     End Function
 
     Private Shared Function OpenIssuance() As issuanceForm
-        InputAnswers.Answers.Clear()
+        Dialogs.Inputs.Clear()
         OpenMain().IssuanceToolStripMenuItem.PerformClick()
         Pump()
         Return MyProject.Forms.issuanceForm
@@ -140,7 +140,6 @@ Public Class IssuanceTests
         For Each fldr In {Folder("MaterialIDFolder"), Folder("SharedMaterialIDFolder"), Folder("KittingFolder"), Folder("KittingFolder2")}
             IO.Directory.CreateDirectory(fldr)
         Next
-        InputAnswers.Install()
     End Sub
 
     ''' <summary>A folder setting of the program (the base settings class is not visible here).</summary>
@@ -170,30 +169,4 @@ Public Class IssuanceTests
         f.cmbLine.SelectedItem = "7"
         Pump()
     End Sub
-
-    ''' <summary>
-    ''' Types the queued answers into the program's InputBox (a modal form with one TextBox). It runs
-    ''' on the Dialogs timer just before Dialogs' own handler, which then closes the box with OK.
-    ''' </summary>
-    Private Class InputAnswers
-        Public Shared ReadOnly Answers As New Queue(Of String)
-
-        Public Shared Sub Install()
-            Dim p = GetType(Dialogs).GetProperty("timer", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
-            Dim t = CType(p.GetValue(Nothing), Timer)
-            AddHandler t.Tick, AddressOf Fill
-            ' Setting the WithEvents property again moves Dialogs' handler behind this one.
-            p.SetValue(Nothing, t)
-        End Sub
-
-        Private Shared Sub Fill(sender As Object, e As EventArgs)
-            For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-                If Not f.Modal OrElse f.Tag IsNot Nothing Then Continue For
-                Dim box = f.Controls.OfType(Of TextBox)().FirstOrDefault()
-                If box Is Nothing Then Continue For
-                f.Tag = "answered"
-                If Answers.Count > 0 Then box.Text = Answers.Dequeue()
-            Next
-        End Sub
-    End Class
 End Class

@@ -44,11 +44,12 @@ End Module
 ''' <summary>
 ''' Answers every modal dialog the program opens (MessageBox and ShowDialog forms) so no run
 ''' hangs: it records the dialog's caption and text, then closes it with the next queued answer
-''' (OK when none is queued).
+''' (OK when none is queued); an input box first gets the next queued text.
 ''' </summary>
 Public Module Dialogs
     Public ReadOnly Seen As New List(Of String)
     Public ReadOnly Answers As New Queue(Of DialogResult)
+    Public ReadOnly Inputs As New Queue(Of String)
     Private WithEvents timer As New Timer With {.Interval = 50}
 
     Public Sub Start()
@@ -58,6 +59,7 @@ Public Module Dialogs
     Public Sub Reset()
         Seen.Clear()
         Answers.Clear()
+        Inputs.Clear()
     End Sub
 
     Public Function SeenText(part As String) As Boolean
@@ -71,6 +73,8 @@ Public Module Dialogs
             Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If field IsNot Nothing Then text &= ": " & Convert.ToString(field.GetValue(f))
             Seen.Add(text)
+            Dim box = f.Controls.OfType(Of TextBox)().FirstOrDefault()
+            If box IsNot Nothing AndAlso Inputs.Count > 0 Then box.Text = Inputs.Dequeue()
             f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
             If f.Visible Then f.Close()
         Next
