@@ -552,8 +552,8 @@ Public Class Mounting
     End Function
 
     ''' <summary>
-    ''' True only when the newest passing archive row for this machine, feeder, revision and
-    ''' sequence has the same part number.
+    ''' True only when the newest passing KMOUNTING row (the reel Mounting.add last logged) for this
+    ''' machine, feeder, revision and sequence has the same part number.
     ''' </summary>
     Function checkOldLabel(ByVal part_no As String, ByVal label As String, ByVal machine As String, ByVal feeder As String, ByVal rev As String, ByVal kseqno As String) As Boolean
         Dim cnx As New SqlConnection(cnstr)
@@ -564,7 +564,7 @@ Public Class Mounting
         Dim pn As String
         ' '%-pass' matches status values ending in -pass, such as 'op-pass', 'qa-pass' and
         ' 'reload-pass', and excludes any -fail row.
-        query = "SELECT TOP 1 * from [Solvimex_kanban].[dbo].[KMOUNTING_ARCHIVE] WHERE  KMTMACHINE = @machine AND KMTFEEDER = @feeder AND KMTREVISION = @rev AND KMT3PL like '%-pass' and KSEQUENCENO = @kseqno ORDER BY kmtdate desc"
+        query = "SELECT TOP 1 * from [Solvimex_kanban].[dbo].[KMOUNTING] WHERE  KMTMACHINE = @machine AND KMTFEEDER = @feeder AND KMTREVISION = @rev AND KMT3PL like '%-pass' and KSEQUENCENO = @kseqno ORDER BY kmtdate desc"
 
         Dim cmd As New SqlCommand(query, cnx)
         cmd.Parameters.AddWithValue("@machine", NoNull(machine))

@@ -23,6 +23,26 @@ Public Class MountingTests
         End Using
     End Sub
 
+    ''' <summary>Reloading a feeder with a new reel of the part last mounted there passes and mounts it.</summary>
+    Public Shared Sub ReloadWithSamePartPasses()
+        Using relay As New Relay("3")
+            Dim f = OpenMounting("op1", DialogResult.No)
+            Reel("LA0000R001", "PN-B")
+            For Each code In {"*01-02*", "@OP1", "LA0000R001"}
+                Scan(f, code)
+            Next
+            f = OpenMounting("op1", DialogResult.Yes)
+            Reel("LA0000R002", "PN-B")
+            For Each code In {"*01-02*", "@OP1", "LA0000R002"}
+                Scan(f, code)
+            Next
+            Check(f.reload AndAlso f.match AndAlso f.Enabled, "reload refused: " & String.Join("|", Dialogs.Seen))
+            Same("SMT", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = 'LA0000R002'"), "reloaded reel status")
+            Same(1, Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = 'LA0000R002' AND Status = 'Mounted'"), "PartsLog Mounted rows")
+            Same("", relay.Received, "relay on a pass")
+        End Using
+    End Sub
+
     ''' <summary>
     ''' A reel of the wrong part in reload mode is refused: relay "B", the mismatch notice,
     ''' failverification, the screen disabled and the reel not logged as mounted. An operator can't
@@ -75,6 +95,36 @@ Public Class MountingTests
             ' Its click (sequential closed, relay "B") is left out: under Mono a closed MDI child
             ' that was on screen gets mouse messages without end.
             c.Close()
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' QA check (from resume mode): only reels already on the line (SMT) count; once every feeder
+    ''' passes, a listed QA username is asked for and the screen goes back to reload mode.
+    ''' Kept last: the screen keeps isQA once set.
+    ''' </summary>
+    Public Shared Sub QACheckTakesSMTReelsAndAsksQAUser()
+        Using relay As New Relay("3")
+            Dim f = OpenMounting("op1", DialogResult.Yes)
+            f.btnQA.PerformClick()
+            Reel("LA0000Q003", "PN-A")
+            For Each code In {"*01-01*", "@OP1", "LA0000Q003"}
+                Scan(f, code)
+            Next
+            Same("", f.dg.Rows(0).Cells(2).Value, "grid status after a PDN reel")
+            Dialogs.Inputs.Enqueue("qa1")
+            Dialogs.Inputs.Enqueue("900001QAUSERA")
+            For Each d In {"LA0000Q001", "LA0000Q002"}
+                Reel(d, If(d.EndsWith("1"), "PN-A", "PN-B"))
+                Exec("UPDATE PartsRecords SET Status = 'SMT' WHERE SerialNum = @p0", d)
+                For Each code In {If(d.EndsWith("1"), "*01-01*", "*01-02*"), "@OP1", d}
+                    Scan(f, code)
+                Next
+            Next
+            Same(2, Scalar("SELECT COUNT(*) FROM KMOUNTING WHERE KMTLABEL LIKE 'LA0000Q00%' AND KMT3PL = 'qa-pass'"), "KMOUNTING qa-pass rows")
+            Same(2, Dialogs.Seen.FindAll(Function(t) t.StartsWith("QA Verification")).Count, "QA username prompts")
+            Check(Dialogs.SeenText("Complete!"), "no Complete!: " & String.Join("|", Dialogs.Seen))
+            Check(f.reload AndAlso Not f.qacheck, "not back in reload mode")
         End Using
     End Sub
 
