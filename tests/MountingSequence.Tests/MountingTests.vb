@@ -75,12 +75,14 @@ Public Class MountingTests
 
     ''' <summary>
     ''' Sequential mode over the two feeders: both reels scanned in order are PASS in KSEQ_HISTORY,
-    ''' and the next Enter completes it with completeform.
+    ''' the next Enter completes it with completeform, whose click closes sequential, writes "B"
+    ''' to the relay and enables mountingForm again.
     ''' </summary>
     Public Shared Sub SequentialRunCompletes()
         Using relay As New Relay("3")
             Dim f = OpenMounting("op1", DialogResult.No)
             f.Button1.PerformClick()
+            f.Enabled = False ' as Timer3's half-hourly opening of sequential leaves it
             Dim s = MyProject.Forms.sequential
             s.cmbLine.SelectedItem = "3"
             Same(2, s.dgPN.Rows.Count - 1, "sequence rows")
@@ -92,9 +94,18 @@ Public Class MountingTests
             Same(2, Scalar("SELECT COUNT(*) FROM KSEQ_HISTORY WHERE LineNum = '3' AND ModelRev = 'R1' AND Result = 'PASS' AND ScannedBy = 'op1' AND MaterialID LIKE 'LA0000C00%'"), "PASS history rows")
             Dim c = MyProject.Forms.completeform
             Check(c.Visible, "completeform not shown")
-            ' Its click (sequential closed, relay "B") is left out: under Mono a closed MDI child
-            ' that was on screen gets mouse messages without end.
-            c.Close()
+            ' Xvfb leaves the X pointer on the screen's centre, inside sequential; once that MDI
+            ' child is closed, Mono still hands it a mouse move, and the disposed form's exception
+            ' makes Mono end the application (Windows sends a destroyed window nothing).
+            Cursor.Position = New Drawing.Point(0, 0)
+            Pump(50)
+            Invoke(c, "Panel1_Click", c.Panel1, EventArgs.Empty)
+            Pump()
+            Same("B", relay.Received, "relay after completeform")
+            Check(f.Enabled AndAlso Application.OpenForms("sequential") Is Nothing, "mountingForm not enabled or sequential still open")
+            ' completeform restarts Timer1 of a new, never shown sequential (the hourly check with
+            ' no line and no port); it is let go so it doesn't tick through the other tests.
+            MyProject.Forms.sequential.Dispose()
         End Using
     End Sub
 
