@@ -51,6 +51,7 @@ Partial Class issuanceFormMobile
         Me.cmbRev = New System.Windows.Forms.ComboBox
         Me.lblMFGDate = New System.Windows.Forms.Label
         Me.cmbLine = New System.Windows.Forms.ComboBox
+        Me.cbopetname = New System.Windows.Forms.ComboBox
         Me.lblOperator = New System.Windows.Forms.Label
         Me.Label8 = New System.Windows.Forms.Label
         Me.Label7 = New System.Windows.Forms.Label
@@ -174,6 +175,7 @@ Partial Class issuanceFormMobile
         Me.GroupBox1.Controls.Add(Me.cmbRev)
         Me.GroupBox1.Controls.Add(Me.lblMFGDate)
         Me.GroupBox1.Controls.Add(Me.cmbLine)
+        Me.GroupBox1.Controls.Add(Me.cbopetname)
         Me.GroupBox1.Controls.Add(Me.lblOperator)
         Me.GroupBox1.Controls.Add(Me.Label8)
         Me.GroupBox1.Controls.Add(Me.Label7)
@@ -434,6 +436,15 @@ Partial Class issuanceFormMobile
         Me.cmbLine.Name = "cmbLine"
         Me.cmbLine.Size = New System.Drawing.Size(56, 27)
         Me.cmbLine.TabIndex = 21
+        '
+        'cbopetname
+        '
+        Me.cbopetname.FormattingEnabled = True
+        Me.cbopetname.Location = New System.Drawing.Point(148, 375)
+        Me.cbopetname.Name = "cbopetname"
+        Me.cbopetname.Size = New System.Drawing.Size(222, 27)
+        Me.cbopetname.TabIndex = 34
+        Me.cbopetname.Visible = False
         '
         'lblOperator
         '
@@ -836,6 +847,7 @@ Partial Class issuanceFormMobile
     Friend WithEvents lblLine As System.Windows.Forms.Label
     Friend WithEvents cmbRev As System.Windows.Forms.ComboBox
     Friend WithEvents cmbLine As System.Windows.Forms.ComboBox
+    Friend WithEvents cbopetname As System.Windows.Forms.ComboBox
     Friend WithEvents txtOperator As System.Windows.Forms.TextBox
     Friend WithEvents lblupdatedby As System.Windows.Forms.Label
     Friend WithEvents lblupdateddate As System.Windows.Forms.Label

@@ -13,7 +13,6 @@ Public Class issuanceFormMobile
     Dim conn2 As SqlClient.SqlConnection
     Dim cmd2 As SqlClient.SqlCommand
     Dim reader2 As SqlClient.SqlDataReader
-    Private Property cbopetname As Object
 
     Private Sub txtSerial_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSerial.KeyPress
 
@@ -45,6 +44,7 @@ Public Class issuanceFormMobile
 
                 txtFamily.Text = obj.Family
                 txtMC.Text = obj.MakerCode
+                cbopetname.Text = obj.modelCode
 
                 ' For the solder paste part, the earliest "Issued" log row for this material sets
                 ' the expiry, three days after that row's last update. For example, an issue
@@ -573,6 +573,7 @@ Public Class issuanceFormMobile
         If cmbLine.Text <> Nothing Then
             dgPN.Rows.Clear()
             cmbRev.Text = New Mounting().getSettings(cmbLine.SelectedItem.ToString)
+            cbopetname.Text = New Mounting().getSettings2(cmbLine.SelectedItem.ToString)
             getSeq.Text = New Mounting().getKseq(cmbLine.SelectedItem.ToString)
 
             Dim str() As String = New Mounting().getSequencePN(cmbLine.SelectedItem.ToString)

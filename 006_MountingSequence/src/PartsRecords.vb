@@ -327,8 +327,8 @@ Public Class PartsRecords
         Dim cmd As SqlCommand
         Dim reader As SqlDataReader
         ' The window runs from midnight today to midnight tomorrow, both in local time. Only
-        ' PartsLog rows with status 'Issuance' are counted.
-        sql = "SELECT COUNT(*) as numexist from [Solvimex_kanban].[dbo].[PartsLog] WHERE part_no = @pn AND lastupdate BETWEEN '" & Date.Now.ToString("yyyy-MM-dd 00:00") & "' AND '" & Date.Now.AddDays(1).ToString("yyyy-MM-dd 00:00") & "' and status = 'Issuance'"
+        ' partsPrepLog rows with status 'Issuance' are counted.
+        sql = "SELECT COUNT(*) as numexist from [Solvimex_kanban].[dbo].[partsPrepLog] WHERE part_no = @pn AND lastupdate BETWEEN '" & Date.Now.ToString("yyyy-MM-dd 00:00") & "' AND '" & Date.Now.AddDays(1).ToString("yyyy-MM-dd 00:00") & "' and status = 'Issuance'"
         cmd = New SqlCommand(sql, cn)
         AddText(cmd, "@pn", pn)
         Try
