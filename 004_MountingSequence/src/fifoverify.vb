@@ -12,7 +12,7 @@ Public Class fifoverify
     ''' The issuance screen that asked: issuanceForm while its verifymc is open, otherwise the
     ''' mobile screen when it is open.
     ''' </summary>
-    Private Function screen() As Object
+    Private Function screen() As Form
         If Not Application.OpenForms.OfType(Of verifymc)().Any(Function(f) f.Visible) Then
             Dim mobile = Application.OpenForms.OfType(Of issuanceFormMobile)().FirstOrDefault()
             If mobile IsNot Nothing Then
@@ -22,20 +22,27 @@ Public Class fifoverify
         Return issuanceForm
     End Function
 
+    ''' <summary>
+    ''' The text of the asking screen's control of that name. Its controls are Friend, so they are
+    ''' found by name rather than reached late-bound.
+    ''' </summary>
+    Private Function field(ByVal name As String) As String
+        Return screen().Controls.Find(name, True)(0).Text
+    End Function
+
     Private Sub fifoverify_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim f = screen()
-        txtSerial.Text = f.txtSerial.Text
+        txtSerial.Text = field("txtSerial")
         dgOlder.Rows.Clear()
 
         ' Same reels as checkFifo counts: WHS, same part and family, registered before this
         ' reel's registration day.
-        Dim part As New PartsRecords(f.txtSerial.Text)
+        Dim part As New PartsRecords(field("txtSerial"))
         Dim cn As New SqlConnection(mainForm.cnstr)
         Dim sql As String = "SELECT SerialNum, LotNo, PrintedDate FROM [Solvimex_kanban].[dbo].[PartsRecords] WHERE JalvivexPN = @pn AND PrintedDate < @printed AND Status = 'WHS' AND Family = @family ORDER BY PrintedDate"
         Dim cmd As New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@pn", f.txtPN.Text)
+        cmd.Parameters.AddWithValue("@pn", field("txtPN"))
         cmd.Parameters.AddWithValue("@printed", part.PrintedDate.Date)
-        cmd.Parameters.AddWithValue("@family", f.txtFamily.Text)
+        cmd.Parameters.AddWithValue("@family", field("txtFamily"))
         Try
             cn.Open()
             Dim reader As SqlDataReader = cmd.ExecuteReader
@@ -55,16 +62,16 @@ Public Class fifoverify
     ''' screen and closes the verification windows.
     ''' </summary>
     Private Sub btnContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContinue.Click
-        Dim f = screen()
-        Dim part As New PartsRecords(f.txtSerial.Text)
-        part.Remarks = f.cmbLine.Text & "-" & f.cmbRev.Text & "-" & f.txtOperator.Text
-        part.issue2(f.txtSerial.Text, f.txtPN.Text, Date.Parse(f.lblPDate.Text), loginForm.username, f.cmbLine.Text, f.cmbRev.Text, "", f.txtOperator.Text)
+        Dim f As Object = screen()
+        Dim part As New PartsRecords(field("txtSerial"))
+        part.Remarks = field("cmbLine") & "-" & field("cmbRev") & "-" & field("txtOperator")
+        part.issue2(field("txtSerial"), field("txtPN"), Date.Parse(field("lblPDate")), loginForm.username, field("cmbLine"), field("cmbRev"), "", field("txtOperator"))
         MessageBox.Show("Parts Successfully Issued.", "Success")
         For Each v In Application.OpenForms.OfType(Of verifymc)().ToList()
             v.Close()
         Next
         f.reset()
-        f.txtSerial.Focus()
+        f.Controls.Find("txtSerial", True)(0).Focus()
         Me.Close()
     End Sub
 

@@ -488,7 +488,7 @@ Public Class issuanceFormMobile
                         ' Otherwise the part is issued through issue2 and the form is reset.
                         If Not obj.issue(txtSerial.Text, txtPN.Text, Date.Parse(lblPDate.Text), loginForm.username, cmbLine.SelectedItem.ToString, cmbRev.Text.ToString(), txtOperator.Text) Then
                             Dim ifo As String
-                            ifo = obj.checkFifo(txtSerial.Text, txtPN.Text)
+                            ifo = obj.checkFifo(txtSerial.Text, txtPN.Text, txtFamily.Text)
                             If ifo > 0 Then
                                 proceed = True
                                 If MessageBox.Show("There are older " + ifo + " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes Then
@@ -501,12 +501,16 @@ Public Class issuanceFormMobile
                                 txtSerial.Focus()
                             End If
                         Else
-                            MessageBox.Show("This part number is exceeding the allowed threshold per day or not exist on threshold maintenance. Please try again.")
+                            MessageBox.Show("Parts Successfully Issued.", "Success")
                             reset()
                             txtSerial.Focus()
                         End If
                     End If
                     pass = False
+                Else
+                    MessageBox.Show("This part number is exceeding the allowed threshold per day or not exist on threshold maintenance. Please try again.")
+                    reset()
+                    txtSerial.Focus()
                 End If
 
             Else

@@ -395,9 +395,10 @@ Public Class PartsRecords
     ''' <summary>
     ''' Counts WHS reels of the same part and family printed before this reel. The count is returned
     ''' as a string through Result, and "0" means no older stock is waiting. It is also "0" when the
-    ''' serial is not found or a query fails.
+    ''' serial is not found or a query fails. family is the asking screen's family; without it
+    ''' issuanceForm's is used.
     ''' </summary>
-    Public Function checkFifo(serial As String, pn As String)
+    Public Function checkFifo(serial As String, pn As String, Optional family As String = Nothing)
 
         Dim cn As New SqlConnection(cnstr)
         Dim sql As String
@@ -427,9 +428,9 @@ Public Class PartsRecords
                 ' midnight of its print day, so reels printed earlier that same day are not
                 ' counted as older.
                 AddText(cmd, "@printed", printDate.ToString(dateFormat))
-                ' The family is read from issuanceForm, not from this reel's row, so that field
-                ' must be filled in before this is called.
-                AddText(cmd, "@family", issuanceForm.txtFamily.Text)
+                ' The family is the one the asking screen shows (issuanceForm unless given), not
+                ' this reel's row, so that field must be filled in before this is called.
+                AddText(cmd, "@family", If(family, issuanceForm.txtFamily.Text))
                 reader = cmd.ExecuteReader
 
                 If reader.HasRows Then

@@ -114,6 +114,58 @@ Public Class IssuanceTests
         Same(1, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0 AND Status = 'Issued' AND line = 'REWORK'", "ISS0000005")), "PartsLog")
     End Sub
 
+    ''' <summary>Issuance (Mobile): a Mobile-family WHS reel issued to line 3 becomes PDN with its partsPrepLog and PartsLog rows.</summary>
+    Public Shared Sub MobileIssueMakesReelPDN()
+        Dim f = OpenMobile()
+        AddReel("MOB0000001", "GRM1885MOB", "AB1234567894", "WHS", "Mobile")
+        ScanAndPickLine3(f, "MOB0000001")
+        Dialogs.Inputs.Enqueue("AB1234567894")
+        f.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
+        Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000001"), "status")
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM partsPrepLog WHERE lot_no = @p0 AND status = 'Issuance' AND line = '3'", "MOB0000001")), "partsPrepLog rows")
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0 AND Status = 'Issued' AND line = '3'", "MOB0000001")), "PartsLog rows")
+    End Sub
+
+    ''' <summary>Issuance (Mobile): once today's issues of the part reach line 3's threshold, the reel is refused and stays WHS.</summary>
+    Public Shared Sub MobileThresholdReachedRefuses()
+        Dim f = OpenMobile()
+        AddReel("MOB0000002", "GRM1885MTH", "AB1234567895", "WHS", "Mobile")
+        Exec("INSERT INTO partsPrepLog (lot_no, status, part_no, lastupdate) VALUES ('MOB0000099', 'Issuance', 'GRM1885MTH', GETDATE())")
+        ScanAndPickLine3(f, "MOB0000002")
+        Dialogs.Inputs.Enqueue("AB1234567895")
+        f.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("exceeding the allowed threshold"), "no refusal: " & String.Join(" | ", Dialogs.Seen))
+        Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000002"), "status")
+        Same(0, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0", "MOB0000002")), "PartsLog rows")
+    End Sub
+
+    ''' <summary>Older WHS stock of the part: Yes to "There are older 1 items..." opens fifoverify, whose Continue issues the reel.</summary>
+    Public Shared Sub OlderStockVerifiedThenIssued()
+        Dim f = OpenMobile()
+        AddReel("MOB0000003", "GRM1885FIF", "AB1234567896", "WHS", "Mobile")
+        AddReel("MOB0000004", "GRM1885FIF", "AB1234567896", "WHS", "Mobile")
+        Exec("UPDATE PartsRecords SET PrintedDate = @p0 WHERE SerialNum = @p1", DateTime.Now.Date.AddDays(-3), "MOB0000004")
+        ScanAndPickLine3(f, "MOB0000003")
+        Dialogs.Inputs.Enqueue("AB1234567896")
+        Dialogs.Answers.Enqueue(DialogResult.OK) ' the part-number input box
+        Dialogs.Answers.Enqueue(DialogResult.Yes)
+        f.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("There are older 1 items"), "no FIFO question: " & String.Join(" | ", Dialogs.Seen))
+        Dim v = MyProject.Forms.fifoverify
+        Check(v.Visible, "fifoverify not open")
+        Same(1, v.dgOlder.Rows.Cast(Of DataGridViewRow).Count(Function(r) Not r.IsNewRow), "older reels listed")
+        Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000003"), "status before Continue")
+        v.btnContinue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
+        Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000003"), "status")
+        Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000004"), "older reel")
+    End Sub
+
     ' ---- steps ----
 
     Private Shared Function OpenMain() As mainForm
@@ -129,9 +181,33 @@ Public Class IssuanceTests
         Return MyProject.Forms.issuanceForm
     End Function
 
-    ''' <summary>Line 7 with its sequence and model, and the folders the CSV files go to.</summary>
+    Private Shared Function OpenMobile() As issuanceFormMobile
+        Dialogs.Inputs.Clear()
+        OpenMain().IssuanceMobileToolStripMenuItem.PerformClick()
+        Pump()
+        Return MyProject.Forms.issuanceFormMobile
+    End Function
+
+    Private Shared Sub ScanAndPickLine3(f As issuanceFormMobile, serial As String)
+        f.reset()
+        Scan(f, serial)
+        f.cmbLine.SelectedIndex = -1
+        f.cmbLine.SelectedItem = "3"
+        Pump()
+    End Sub
+
+    ''' <summary>
+    ''' Line 7 with its sequence and model, line 3 (a threshold line) with the mobile parts, and the
+    ''' folders the CSV files go to.
+    ''' </summary>
     Private Shared Sub Seed()
         seeded = True
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSETTINGS] (line, ksequence) VALUES (3, 'SEQ-MOB')")
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQLINE, KSEQUENCENO) VALUES ('Solvimex', 'A1', 'TOP', 'PETISS', 1, 3, 'SEQ-MOB')")
+        For Each pn In {"GRM1885MOB", "GRM1885MTH", "GRM1885FIF"}
+            Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSQMODULE, KSQFEEDERNO, KSQPARTNO, KSEQUENCENO) VALUES ('M1', @p0, @p0, 'SEQ-MOB')", pn)
+            Exec("INSERT INTO PartsThreshold (part_number, line3) VALUES (@p0, @p1)", pn, If(pn = "GRM1885MTH", 1, 5))
+        Next
         Exec("INSERT INTO kanban_line (line) VALUES ('7')")
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSETTINGS] (line, ksequence) VALUES (7, 'SEQ-ISS')")
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQLINE, KSEQUENCENO) VALUES ('Solvimex', 'A1', 'TOP', 'PETISS', 1, 7, 'SEQ-ISS')")
