@@ -117,6 +117,7 @@ Public Class IssuanceTests
     ''' <summary>Issuance (Mobile): a Mobile-family WHS reel issued to line 3 becomes PDN with its partsPrepLog and PartsLog rows.</summary>
     Public Shared Sub MobileIssueMakesReelPDN()
         Dim f = OpenMobile()
+        Threshold("GRM1885MOB", 5)
         AddReel("MOB0000001", "GRM1885MOB", "AB1234567894", "WHS", "Mobile")
         ScanAndPickLine3(f, "MOB0000001")
         Dialogs.Inputs.Enqueue("AB1234567894")
@@ -126,11 +127,13 @@ Public Class IssuanceTests
         Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000001"), "status")
         Same(1, CInt(Scalar("SELECT COUNT(*) FROM partsPrepLog WHERE lot_no = @p0 AND status = 'Issuance' AND line = '3'", "MOB0000001")), "partsPrepLog rows")
         Same(1, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0 AND Status = 'Issued' AND line = '3'", "MOB0000001")), "PartsLog rows")
+        Threshold("GRM1885MOB", Nothing)
     End Sub
 
     ''' <summary>Issuance (Mobile): once today's issues of the part reach line 3's threshold, the reel is refused and stays WHS.</summary>
     Public Shared Sub MobileThresholdReachedRefuses()
         Dim f = OpenMobile()
+        Threshold("GRM1885MTH", 1)
         AddReel("MOB0000002", "GRM1885MTH", "AB1234567895", "WHS", "Mobile")
         Exec("INSERT INTO partsPrepLog (lot_no, status, part_no, lastupdate) VALUES ('MOB0000099', 'Issuance', 'GRM1885MTH', GETDATE())")
         ScanAndPickLine3(f, "MOB0000002")
@@ -140,11 +143,13 @@ Public Class IssuanceTests
         Check(Dialogs.SeenText("exceeding the allowed threshold"), "no refusal: " & String.Join(" | ", Dialogs.Seen))
         Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000002"), "status")
         Same(0, CInt(Scalar("SELECT COUNT(*) FROM PartsLog WHERE MaterialID = @p0", "MOB0000002")), "PartsLog rows")
+        Threshold("GRM1885MTH", Nothing)
     End Sub
 
     ''' <summary>Older WHS stock of the part: Yes to "There are older 1 items..." opens fifoverify, whose Continue issues the reel.</summary>
     Public Shared Sub OlderStockVerifiedThenIssued()
         Dim f = OpenMobile()
+        Threshold("GRM1885FIF", 5)
         AddReel("MOB0000003", "GRM1885FIF", "AB1234567896", "WHS", "Mobile")
         AddReel("MOB0000004", "GRM1885FIF", "AB1234567896", "WHS", "Mobile")
         Exec("UPDATE PartsRecords SET PrintedDate = @p0 WHERE SerialNum = @p1", DateTime.Now.Date.AddDays(-3), "MOB0000004")
@@ -164,6 +169,7 @@ Public Class IssuanceTests
         Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
         Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000003"), "status")
         Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000004"), "older reel")
+        Threshold("GRM1885FIF", Nothing)
     End Sub
 
     ' ---- steps ----
@@ -188,6 +194,12 @@ Public Class IssuanceTests
         Return MyProject.Forms.issuanceFormMobile
     End Function
 
+    ''' <summary>Gives the part a daily threshold on line 3; Nothing removes its row again so Threshold Maintenance sees only its own rows.</summary>
+    Private Shared Sub Threshold(pn As String, line3 As Object)
+        Exec("DELETE FROM PartsThreshold WHERE part_number = @p0", pn)
+        If line3 IsNot Nothing Then Exec("INSERT INTO PartsThreshold (part_number, line3) VALUES (@p0, @p1)", pn, line3)
+    End Sub
+
     Private Shared Sub ScanAndPickLine3(f As issuanceFormMobile, serial As String)
         f.reset()
         Scan(f, serial)
@@ -206,7 +218,6 @@ Public Class IssuanceTests
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQLINE, KSEQUENCENO) VALUES ('Solvimex', 'A1', 'TOP', 'PETISS', 1, 3, 'SEQ-MOB')")
         For Each pn In {"GRM1885MOB", "GRM1885MTH", "GRM1885FIF"}
             Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSQMODULE, KSQFEEDERNO, KSQPARTNO, KSEQUENCENO) VALUES ('M1', @p0, @p0, 'SEQ-MOB')", pn)
-            Exec("INSERT INTO PartsThreshold (part_number, line3) VALUES (@p0, @p1)", pn, If(pn = "GRM1885MTH", 1, 5))
         Next
         Exec("INSERT INTO kanban_line (line) VALUES ('7')")
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSETTINGS] (line, ksequence) VALUES (7, 'SEQ-ISS')")
