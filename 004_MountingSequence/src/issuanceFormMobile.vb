@@ -13,7 +13,6 @@ Public Class issuanceFormMobile
     Dim conn2 As SqlClient.SqlConnection
     Dim cmd2 As SqlClient.SqlCommand
     Dim reader2 As SqlClient.SqlDataReader
-    Private Property cbopetname As Object
 
     Private Sub txtSerial_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSerial.KeyPress
 
@@ -45,6 +44,7 @@ Public Class issuanceFormMobile
 
                 txtFamily.Text = obj.Family
                 txtMC.Text = obj.MakerCode
+                cbopetname.Text = obj.modelCode
 
                 ' For the solder paste part, the earliest "Issued" log row for this material sets
                 ' the expiry, three days after that row's last update. For example, an issue
@@ -488,7 +488,7 @@ Public Class issuanceFormMobile
                         ' Otherwise the part is issued through issue2 and the form is reset.
                         If Not obj.issue(txtSerial.Text, txtPN.Text, Date.Parse(lblPDate.Text), loginForm.username, cmbLine.SelectedItem.ToString, cmbRev.Text.ToString(), txtOperator.Text) Then
                             Dim ifo As String
-                            ifo = obj.checkFifo(txtSerial.Text, txtPN.Text)
+                            ifo = obj.checkFifo(txtSerial.Text, txtPN.Text, txtFamily.Text)
                             If ifo > 0 Then
                                 proceed = True
                                 If MessageBox.Show("There are older " + ifo + " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes Then
@@ -501,12 +501,16 @@ Public Class issuanceFormMobile
                                 txtSerial.Focus()
                             End If
                         Else
-                            MessageBox.Show("This part number is exceeding the allowed threshold per day or not exist on threshold maintenance. Please try again.")
+                            MessageBox.Show("Parts Successfully Issued.", "Success")
                             reset()
                             txtSerial.Focus()
                         End If
                     End If
                     pass = False
+                Else
+                    MessageBox.Show("This part number is exceeding the allowed threshold per day or not exist on threshold maintenance. Please try again.")
+                    reset()
+                    txtSerial.Focus()
                 End If
 
             Else
@@ -573,6 +577,7 @@ Public Class issuanceFormMobile
         If cmbLine.Text <> Nothing Then
             dgPN.Rows.Clear()
             cmbRev.Text = New Mounting().getSettings(cmbLine.SelectedItem.ToString)
+            cbopetname.Text = New Mounting().getSettings2(cmbLine.SelectedItem.ToString)
             getSeq.Text = New Mounting().getKseq(cmbLine.SelectedItem.ToString)
 
             Dim str() As String = New Mounting().getSequencePN(cmbLine.SelectedItem.ToString)
