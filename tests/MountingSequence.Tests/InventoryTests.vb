@@ -23,7 +23,7 @@ Public Class InventoryTests
 
     ''' <summary>Raises a control's event the way a user's click or key does (its protected On... method).</summary>
     Private Shared Sub Raise(target As Control, method As String, e As EventArgs)
-        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {e.GetType()}, Nothing).Invoke(target, {e})
+        Invoke(target, method, e)
         Pump()
     End Sub
 

@@ -245,7 +245,7 @@ Public Class IssuanceTests
     Private Shared Sub Scan(f As Form, text As String)
         Dim box = CType(f.Controls.Find("txtSerial", True)(0), TextBox)
         box.Text = text
-        f.GetType().GetMethod("txtSerial_KeyPress", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f, {box, New KeyPressEventArgs(ChrW(13))})
+        Invoke(f, "txtSerial_KeyPress", box, New KeyPressEventArgs(ChrW(13)))
         Pump()
     End Sub
 

@@ -27,7 +27,7 @@ Public Class KittingTests
 
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "kitting-" & Guid.NewGuid().ToString("N") & ".xlsx")
         f.SaveFileDialog.FileName = file
-        GetType(FileDialog).GetMethod("OnFileOk", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.SaveFileDialog, {New ComponentModel.CancelEventArgs()})
+        Invoke(f.SaveFileDialog, "OnFileOk", New ComponentModel.CancelEventArgs())
         Dim sheet As New Xml.XmlDocument
         Using zip As New IO.Compression.ZipArchive(IO.File.OpenRead(file))
             sheet.Load(zip.GetEntry("xl/worksheets/sheet1.xml").Open())

@@ -189,10 +189,6 @@ Public Class MountingTests
         v.btnVerify.PerformClick()
         Pump(50)
     End Sub
-
-    Private Shared Sub Invoke(target As Object, handler As String, ParamArray args As Object())
-        target.GetType().GetMethod(handler, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(target, args)
-    End Sub
 End Class
 
 ''' <summary>

@@ -3,7 +3,7 @@ Public Class PartsPrepTests
     ''' <summary>Scans (or types) a value into a text box and presses Enter there, as a scanner does.</summary>
     Private Shared Sub Scan(box As TextBox, value As String)
         box.Text = value
-        GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(box, {New KeyEventArgs(Keys.Enter)})
+        Invoke(box, "OnKeyUp", New KeyEventArgs(Keys.Enter))
     End Sub
 
     Private Shared Function Balance(part As String) As Double

@@ -9,6 +9,16 @@ Public Module Program
         End Get
     End Property
 
+    ''' <summary>
+    ''' Calls a non-public method of a form or control the way its event would: an event handler
+    ''' such as txtSerial_KeyPress, or a control's protected On... method. The method is chosen by the
+    ''' arguments' types.
+    ''' </summary>
+    Public Sub Invoke(target As Object, method As String, ParamArray args As Object())
+        target.GetType().GetMethod(method, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing,
+                                   args.Select(Function(a) a.GetType()).ToArray(), Nothing).Invoke(target, args)
+    End Sub
+
     Public Function Scalar(sql As String, ParamArray values As Object()) As Object
         Using cn As New SqlConnection(Cnstr), cmd As New SqlCommand(sql, cn)
             For i = 0 To values.Length - 1
