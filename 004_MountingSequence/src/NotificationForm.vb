@@ -4,10 +4,6 @@
 ''' </summary>
 Public Class NotificationForm
 
-    Private Sub NotificationForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        lblMessage.Text = Me.Text
-    End Sub
-
     Private Sub NotificationForm_TextChanged(sender As Object, e As EventArgs) Handles Me.TextChanged
         lblMessage.Text = Me.Text
     End Sub
