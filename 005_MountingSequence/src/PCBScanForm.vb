@@ -29,6 +29,12 @@ Public Class PCBScanForm
         Timer1.Enabled = True
         txtStart.Focus()
     End Sub
+    ''' <summary>
+    ''' Keeps dtNow current, since its value is the time saved with each scan.
+    ''' </summary>
+    Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
+        dtNow.Value = Date.Now
+    End Sub
     Private Sub ts_close_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.Close()
     End Sub

@@ -53,7 +53,7 @@ Public Class PartsPrepTests
         Check(Dialogs.Seen.Count = 0, "messages shown: " & String.Join(" | ", Dialogs.Seen))
     End Sub
 
-    ''' <summary>A scanned PCB serial is stored in KPCB with the user and the time.</summary>
+    ''' <summary>A scanned PCB serial is stored in KPCB with the user and the time of its scan.</summary>
     Public Shared Sub ScannedPcbIsStored()
         Login("admin", "admin")
         Dim main = MyProject.Forms.mainForm
@@ -65,6 +65,9 @@ Public Class PartsPrepTests
         Same("admin", Scalar("SELECT lastupdatedby FROM KPCB WHERE serialno = @p0", "PCB-000123"), "user stored")
         Check(CDate(Scalar("SELECT lastupdate FROM KPCB WHERE serialno = @p0", "PCB-000123")) > before, "time stored")
         Same("", f.txtStart.Text, "scan box not cleared")
+        Pump(1100)
+        Scan(f.txtStart, "PCB-000124")
+        Check(CDate(Scalar("SELECT lastupdate FROM KPCB WHERE serialno = @p0", "PCB-000124")) > CDate(Scalar("SELECT lastupdate FROM KPCB WHERE serialno = @p0", "PCB-000123")), "second scan stamped with the first's time")
     End Sub
 
     ''' <summary>Check Requests opens requestForm as a child of the main window.</summary>
