@@ -39,6 +39,7 @@ Partial Class kittingForm
         Me.Label1 = New System.Windows.Forms.Label()
         Me.dgKitting = New System.Windows.Forms.DataGridView()
         Me.btnPrint = New System.Windows.Forms.Button()
+        Me.btnExport = New System.Windows.Forms.Button()
         Me.ToolStrip1 = New System.Windows.Forms.ToolStrip()
         Me.ts_delete = New System.Windows.Forms.ToolStripButton()
         Me.ToolStripSeparator3 = New System.Windows.Forms.ToolStripSeparator()
@@ -217,6 +218,19 @@ Partial Class kittingForm
         Me.btnPrint.Text = "Print"
         Me.btnPrint.UseVisualStyleBackColor = False
         '
+        'btnExport
+        '
+        Me.btnExport.BackColor = System.Drawing.Color.ForestGreen
+        Me.btnExport.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnExport.Font = New System.Drawing.Font("Verdana", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnExport.ForeColor = System.Drawing.SystemColors.ControlLightLight
+        Me.btnExport.Location = New System.Drawing.Point(399, 381)
+        Me.btnExport.Name = "btnExport"
+        Me.btnExport.Size = New System.Drawing.Size(156, 54)
+        Me.btnExport.TabIndex = 8
+        Me.btnExport.Text = "Export"
+        Me.btnExport.UseVisualStyleBackColor = False
+        '
         'ToolStrip1
         '
         Me.ToolStrip1.Font = New System.Drawing.Font("Calibri", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -283,6 +297,7 @@ Partial Class kittingForm
         Me.Controls.Add(Me.btnClear)
         Me.Controls.Add(Me.ToolStrip1)
         Me.Controls.Add(Me.btnPrint)
+        Me.Controls.Add(Me.btnExport)
         Me.Controls.Add(Me.dgKitting)
         Me.Controls.Add(Me.GroupBox1)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
@@ -301,6 +316,7 @@ Partial Class kittingForm
     Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents dgKitting As System.Windows.Forms.DataGridView
     Friend WithEvents btnPrint As System.Windows.Forms.Button
+    Friend WithEvents btnExport As System.Windows.Forms.Button
     Friend WithEvents ToolStrip1 As System.Windows.Forms.ToolStrip
     Friend WithEvents ts_delete As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripSeparator3 As System.Windows.Forms.ToolStripSeparator

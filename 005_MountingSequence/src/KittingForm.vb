@@ -399,6 +399,13 @@ Public Class kittingForm
 
     End Sub
 
+    ''' <summary>
+    ''' Export asks for the file; SaveFileDialog_FileOk writes the listed grid to it.
+    ''' </summary>
+    Private Sub btnExport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnExport.Click
+        SaveFileDialog.ShowDialog()
+    End Sub
+
     Private Sub SaveFileDialog_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog.FileOk
         ' Start Excel and get Application object.
         xlApp = New Microsoft.Office.Interop.Excel.ApplicationClass

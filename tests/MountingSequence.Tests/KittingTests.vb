@@ -1,9 +1,9 @@
 ''' <summary>Parts Preparation > Kitting List: the list of a sequence's parts, its export and its report.</summary>
 Public Class KittingTests
     ''' <summary>
-    ''' A sequence's parts are listed with loading quantity times usage, the export writes those
-    ''' cells to the file named, and Print saves the list to KITTING, where kittedReportForm's
-    ''' adapter reads it back.
+    ''' A sequence's parts are listed with loading quantity times usage, Export writes those cells
+    ''' to the file named, and Print saves the list to KITTING, where kittedReportForm's adapter
+    ''' reads it back.
     ''' </summary>
     Public Shared Sub KittingListIsExportedSavedAndReported()
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSEQUENCENO, KSACCOUNT, KSQLINE, KSQMODEL, KSQPCBSIDE, KSQREVISION, KSQSTATUS) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1)",
@@ -27,7 +27,7 @@ Public Class KittingTests
 
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "kitting-" & Guid.NewGuid().ToString("N") & ".xlsx")
         f.SaveFileDialog.FileName = file
-        Invoke(f.SaveFileDialog, "OnFileOk", New ComponentModel.CancelEventArgs())
+        f.btnExport.PerformClick()
         Dim sheet As New Xml.XmlDocument
         Using zip As New IO.Compression.ZipArchive(IO.File.OpenRead(file))
             sheet.Load(zip.GetEntry("xl/worksheets/sheet1.xml").Open())
@@ -45,7 +45,7 @@ Public Class KittingTests
         Pump()
         Dim report = MyProject.Forms.kittedReportForm
         Check(report.Visible, "the report is not shown")
-        Check(Dialogs.Seen.Count = 0, "messages shown: " & String.Join(" | ", Dialogs.Seen))
+        Same("Save As", String.Join(" | ", Dialogs.Seen), "dialogs shown")
         Dim rows = report.DorvoNix.KITTING.Select("PARTNO = 'KT-P1'")
         Same(1, rows.Length, "KITTING rows read back")
         Same("KT-ACC", rows(0)("ACCOUNT"), "account")

@@ -44,7 +44,7 @@ End Module
 ''' <summary>
 ''' Answers every modal dialog the program opens (MessageBox and ShowDialog forms) so no run
 ''' hangs: it records the dialog's caption and text, then closes it with the next queued answer
-''' (OK when none is queued); an input box first gets the next queued text.
+''' (OK when none is queued, a file dialog's Save/Open); an input box first gets the next queued text.
 ''' </summary>
 Public Module Dialogs
     Public ReadOnly Seen As New List(Of String)
@@ -73,6 +73,8 @@ Public Module Dialogs
             Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If field IsNot Nothing Then text &= ": " & Convert.ToString(field.GetValue(f))
             Seen.Add(text)
+            ' Mono draws a file dialog as a form, which raises FileOk only from its Save/Open button.
+            If f.GetType().DeclaringType Is GetType(CommonDialog) AndAlso Answers.Count = 0 Then f.AcceptButton.PerformClick() : Continue For
             Dim box = f.Controls.OfType(Of TextBox)().FirstOrDefault()
             If box IsNot Nothing AndAlso Inputs.Count > 0 Then box.Text = Inputs.Dequeue()
             f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
