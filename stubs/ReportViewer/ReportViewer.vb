@@ -1,8 +1,9 @@
 ' Stand-in for Microsoft.Reporting.WinForms' ReportViewer (assembly Microsoft.ReportViewer.WinForms)
 ' for this program's runs and tests; not the vendor's library. Written from kittedReportForm's calls
 ' only. It renders plainly: a line naming the report and its parameters over a grid of the rows of
-' the data source that the report's data set names. The report definition (.rdlc) is read from the
-' embedded resource of that name in a loaded assembly, for its parameter and data set names.
+' the data source that the report's data set names, less those its equality filters leave out. The
+' report definition (.rdlc) is read from the embedded resource of that name in a loaded assembly, for
+' its parameter and data set names and its filters.
 
 Public Class ReportViewer
     Inherits UserControl
@@ -20,11 +21,30 @@ Public Class ReportViewer
     Public Sub RefreshReport()
         caption.Text = LocalReport.ReportEmbeddedResource & "    " &
             String.Join("  ", LocalReport.Parameters.Select(Function(p) p.Name & ": " & p.Value))
-        Dim dataSet = LocalReport.Definition().Descendants().First(Function(e) e.Name.LocalName = "DataSet").@Name
+        Dim definition = LocalReport.Definition()
+        Dim dataSet = definition.Descendants().First(Function(e) e.Name.LocalName = "DataSet").@Name
         Dim source = LocalReport.DataSources.FirstOrDefault(Function(s) s.Name = dataSet)
         If source Is Nothing Then Throw New InvalidOperationException("No data source was given for the report's data set " & dataSet & ".")
-        grid.DataSource = source.Value
+        grid.DataSource = Filtered(definition, source.Value)
     End Sub
+
+    ''' <summary>
+    ''' The source's rows, as text, that pass every filter of the report. Filters are read only in
+    ''' the form =Fields!X.Value Equal =Parameters!Y.Value: field X's data field equals parameter Y.
+    ''' </summary>
+    Private Function Filtered(ByVal definition As XDocument, ByVal source As Object) As DataTable
+        Dim part = Function(e As XElement, name As String) e.Descendants().First(Function(d) d.Name.LocalName = name).Value
+        Dim filters = definition.Descendants().Where(Function(e) e.Name.LocalName = "Filter" AndAlso part(e, "Operator") = "Equal").Select(Function(e) New With {
+            .Field = part(definition.Descendants().First(Function(d) d.Name.LocalName = "Field" AndAlso "=Fields!" & d.@Name & ".Value" = part(e, "FilterExpression")), "DataField"),
+            .Value = LocalReport.Parameters.First(Function(p) "=Parameters!" & p.Name & ".Value" = part(e, "FilterValue")).Value}).ToList()
+        Dim columns = ListBindingHelper.GetListItemProperties(source).Cast(Of ComponentModel.PropertyDescriptor)().ToList()
+        Dim rows As New DataTable
+        columns.ForEach(Sub(c) rows.Columns.Add(c.Name))
+        For Each item In CType(ListBindingHelper.GetList(source), IEnumerable)
+            If filters.All(Function(f) Convert.ToString(columns.First(Function(c) c.Name = f.Field).GetValue(item)) = f.Value) Then rows.Rows.Add(columns.Select(Function(c) c.GetValue(item)).ToArray())
+        Next
+        Return rows
+    End Function
 End Class
 
 Public Class LocalReport

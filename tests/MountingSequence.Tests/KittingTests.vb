@@ -3,7 +3,7 @@ Public Class KittingTests
     ''' <summary>
     ''' A sequence's parts are listed with loading quantity times usage, Export writes those cells
     ''' to the file named, and Print saves the list to KITTING, where kittedReportForm's adapter
-    ''' reads it back.
+    ''' reads it back and the report shows only that kit's rows.
     ''' </summary>
     Public Shared Sub KittingListIsExportedSavedAndReported()
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSEQUENCENO, KSACCOUNT, KSQLINE, KSQMODEL, KSQPCBSIDE, KSQREVISION, KSQSTATUS) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1)",
@@ -11,6 +11,8 @@ Public Class KittingTests
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSEQUENCENO, KSQPARTNO, KSQMODULE, KSQFEEDERNO, KSQDESC1, KSQFSBSQTY) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
              "KT-SEQ", "KT-P1", "MC1", "F01", "Capacitor 1uF", 2)
         Exec("INSERT INTO [I-Report].[SYS21].[dbo].[Item_Costing] ([Item_Code]) VALUES (@p0)", "KT-P1")
+        Exec("INSERT INTO KITTING VALUES(@p0,@p1,@p2,@p3,@p4,@p5,GETDATE(),@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13)",
+             "R1", "KT-P0", "Older kit", 1.0, 0.0, "admin", 1.0, "F01", "KT-OLD", "MC1", "M1", "TOP", "1", "0")
         Login("admin", "admin")
         Dim main = MyProject.Forms.mainForm
         main.KittingListToolStripMenuItem.PerformClick()
@@ -46,6 +48,10 @@ Public Class KittingTests
         Dim report = MyProject.Forms.kittedReportForm
         Check(report.Visible, "the report is not shown")
         Same("Save As", String.Join(" | ", Dialogs.Seen), "dialogs shown")
+        Dim shown = report.ReportViewer.Controls.OfType(Of DataGridView)().First()
+        Exec("DELETE FROM KITTING WHERE ACCOUNT = @p0", "KT-OLD")
+        Same(1, shown.RowCount, "rows in the report")
+        Same("KT-P1", shown.Rows(0).Cells("PARTNO").Value, "part in the report")
         Dim rows = report.DorvoNix.KITTING.Select("PARTNO = 'KT-P1'")
         Same(1, rows.Length, "KITTING rows read back")
         Same("KT-ACC", rows(0)("ACCOUNT"), "account")
