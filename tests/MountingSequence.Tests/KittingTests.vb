@@ -1,9 +1,9 @@
 ''' <summary>Parts Preparation > Kitting List: the list of a sequence's parts, its export and its report.</summary>
 Public Class KittingTests
     ''' <summary>
-    ''' A sequence's parts are listed with loading quantity times usage, the export writes those
-    ''' cells to the file named, and Print saves the list to KITTING, where kittedReportForm's
-    ''' adapter reads it back.
+    ''' A sequence's parts are listed with loading quantity times usage, Export writes those cells
+    ''' to the file named, and Print saves the list to KITTING, where kittedReportForm's adapter
+    ''' reads it back and the report shows only that kit's rows.
     ''' </summary>
     Public Shared Sub KittingListIsExportedSavedAndReported()
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSEQUENCENO, KSACCOUNT, KSQLINE, KSQMODEL, KSQPCBSIDE, KSQREVISION, KSQSTATUS) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1)",
@@ -11,6 +11,8 @@ Public Class KittingTests
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSEQUENCENO, KSQPARTNO, KSQMODULE, KSQFEEDERNO, KSQDESC1, KSQFSBSQTY) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
              "KT-SEQ", "KT-P1", "MC1", "F01", "Capacitor 1uF", 2)
         Exec("INSERT INTO [I-Report].[SYS21].[dbo].[Item_Costing] ([Item_Code]) VALUES (@p0)", "KT-P1")
+        Exec("INSERT INTO KITTING VALUES(@p0,@p1,@p2,@p3,@p4,@p5,GETDATE(),@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13)",
+             "R1", "KT-P0", "Older kit", 1.0, 0.0, "admin", 1.0, "F01", "KT-OLD", "MC1", "M1", "TOP", "1", "0")
         Login("admin", "admin")
         Dim main = MyProject.Forms.mainForm
         main.KittingListToolStripMenuItem.PerformClick()
@@ -27,7 +29,7 @@ Public Class KittingTests
 
         Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "kitting-" & Guid.NewGuid().ToString("N") & ".xlsx")
         f.SaveFileDialog.FileName = file
-        Invoke(f.SaveFileDialog, "OnFileOk", New ComponentModel.CancelEventArgs())
+        f.btnExport.PerformClick()
         Dim sheet As New Xml.XmlDocument
         Using zip As New IO.Compression.ZipArchive(IO.File.OpenRead(file))
             sheet.Load(zip.GetEntry("xl/worksheets/sheet1.xml").Open())
@@ -45,7 +47,11 @@ Public Class KittingTests
         Pump()
         Dim report = MyProject.Forms.kittedReportForm
         Check(report.Visible, "the report is not shown")
-        Check(Dialogs.Seen.Count = 0, "messages shown: " & String.Join(" | ", Dialogs.Seen))
+        Same("Save As", String.Join(" | ", Dialogs.Seen), "dialogs shown")
+        Dim shown = report.ReportViewer.Controls.OfType(Of DataGridView)().First()
+        Exec("DELETE FROM KITTING WHERE ACCOUNT = @p0", "KT-OLD")
+        Same(1, shown.RowCount, "rows in the report")
+        Same("KT-P1", shown.Rows(0).Cells("PARTNO").Value, "part in the report")
         Dim rows = report.DorvoNix.KITTING.Select("PARTNO = 'KT-P1'")
         Same(1, rows.Length, "KITTING rows read back")
         Same("KT-ACC", rows(0)("ACCOUNT"), "account")
