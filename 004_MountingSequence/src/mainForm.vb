@@ -106,6 +106,12 @@ Public Class mainForm
                     DIDInquiry.Close()
                 Case "NewKitting"
                     NewKitting.Close()
+                Case "partsForm"
+                    partsForm.Close()
+                Case "PlantMaintenanceForm"
+                    PlantMaintenanceForm.Close()
+                Case "SPThawing"
+                    SPThawing.Close()
             End Select
         Catch ex As Exception
         End Try
@@ -125,8 +131,8 @@ Public Class mainForm
     End Sub
 
     ''' <summary>
-    ''' Record navigation applies only to machineForm and userForm; with any other child active the
-    ''' button does nothing.
+    ''' Record navigation applies only to machineForm, userForm and partsForm; with any other child
+    ''' active the button does nothing.
     ''' </summary>
     Private Sub tsFirst_Click(sender As Object, e As EventArgs) Handles tsFirst.Click
         Dim tsje As String
@@ -137,6 +143,8 @@ Public Class mainForm
                     machineForm.moveFirst()
                 Case "userForm"
                     userForm.moveFirst()
+                Case "partsForm"
+                    partsForm.moveFirst()
             End Select
         Catch ex As Exception
 
@@ -144,8 +152,8 @@ Public Class mainForm
     End Sub
 
     ''' <summary>
-    ''' Same routing as First: only machineForm and userForm respond, and a missing child is
-    ''' swallowed by the Catch.
+    ''' Same routing as First: only machineForm, userForm and partsForm respond, and a missing
+    ''' child is swallowed by the Catch.
     ''' </summary>
     Private Sub tsPrevious_Click(sender As Object, e As EventArgs) Handles tsPrevious.Click
         Dim tsje As String
@@ -156,14 +164,16 @@ Public Class mainForm
                     machineForm.movePrevious()
                 Case "userForm"
                     userForm.movePrevious()
+                Case "partsForm"
+                    partsForm.movePrevious()
             End Select
         Catch ex As Exception
         End Try
     End Sub
 
     ''' <summary>
-    ''' Same routing as First: only machineForm and userForm respond, and a missing child is
-    ''' swallowed by the Catch.
+    ''' Same routing as First: only machineForm, userForm and partsForm respond, and a missing
+    ''' child is swallowed by the Catch.
     ''' </summary>
     Private Sub tsNext_Click(sender As Object, e As EventArgs) Handles tsNext.Click
         Dim tsje As String
@@ -174,14 +184,16 @@ Public Class mainForm
                     machineForm.moveNext()
                 Case "userForm"
                     userForm.moveNext()
+                Case "partsForm"
+                    partsForm.moveNext()
             End Select
         Catch ex As Exception
         End Try
     End Sub
 
     ''' <summary>
-    ''' Same routing as First: only machineForm and userForm respond, and a missing child is
-    ''' swallowed by the Catch.
+    ''' Same routing as First: only machineForm, userForm and partsForm respond, and a missing
+    ''' child is swallowed by the Catch.
     ''' </summary>
     Private Sub tsLast_Click(sender As Object, e As EventArgs) Handles tsLast.Click
         Dim tsje As String
@@ -192,6 +204,8 @@ Public Class mainForm
                     machineForm.moveLast()
                 Case "userForm"
                     userForm.moveLast()
+                Case "partsForm"
+                    partsForm.moveLast()
             End Select
         Catch ex As Exception
         End Try

@@ -137,6 +137,21 @@ Public Class MaintenanceTests
         f.Close()
     End Sub
 
+    ''' <summary>mainForm's Next moves Part Numbers to its second record; its Close closes the screen.</summary>
+    Public Shared Sub ToolbarNextMovesPartNumbers()
+        Exec("INSERT INTO kparts([KPTPARTNUM],[KPTDESCRIPTION]) VALUES ('A-NEXT-1', 'first'), ('A-NEXT-2', 'second')")
+        Dim mf = Main()
+        mf.PartNumbersToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.partsForm
+        Same("A-NEXT-1", f.txtPartno.Text, "first record")
+        mf.tsNext.PerformClick()
+        Same("A-NEXT-2", f.txtPartno.Text, "after Next")
+        mf.tsClose.PerformClick()
+        Check(f.IsDisposed, "Close left Part Numbers open")
+        Exec("DELETE FROM kparts WHERE KPTPARTNUM LIKE 'A-NEXT-%'")
+    End Sub
+
     ' ---- Administration > Plant ----
 
     ''' <summary>A plant added through PlantMaintenanceForm (Administration > Plant) is listed in its grid.</summary>
