@@ -193,7 +193,7 @@ Public Class partsForm
 
     'Save button
     Public Sub save()
-        Dim part As Parts = New Parts(txtPartno.Text)
+        Dim part As Parts = New Parts(If(editMode, oldPartNum, txtPartno.Text))
 
         ' Integer flags; any nonzero value counts as True.
         If (addMode Or editMode) Then
@@ -300,7 +300,7 @@ Public Class partsForm
         retrieve(oldPartNum)
     End Sub
 
-    Private Sub txtUsername_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs)
+    Private Sub txtUsername_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPartno.KeyUp
         If e.KeyCode = Keys.Return Then
             oldPartNum = txtPartno.Text
             retrieve(oldPartNum)

@@ -152,6 +152,26 @@ Public Class MaintenanceTests
         Exec("DELETE FROM kparts WHERE KPTPARTNUM LIKE 'A-NEXT-%'")
     End Sub
 
+    ''' <summary>A part found with Enter in the Find box and renamed with Update / Save is stored under its new number.</summary>
+    Public Shared Sub RenamedPartNumberIsStored()
+        Exec("INSERT INTO kparts([KPTPARTNUM],[KPTDESCRIPTION]) VALUES ('PN-100', 'CAP 1U')")
+        Main().PartNumbersToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.partsForm
+        f.ts_find.PerformClick()
+        f.txtPartno.Text = "PN-100"
+        Invoke(f.txtPartno, "OnKeyUp", New KeyEventArgs(Keys.Return))
+        Same("CAP 1U", f.txtDesc.Text, "found with Enter")
+        f.ts_edit.PerformClick()
+        f.txtPartno.Text = "PN-101"
+        f.ts_save.PerformClick()
+        Pump()
+        f.Close()
+        Same(0, CInt(Scalar("SELECT COUNT(*) FROM kparts WHERE KPTPARTNUM = @p0", "PN-100")), "rows under the old number")
+        Same("CAP 1U", Scalar("SELECT KPTDESCRIPTION FROM kparts WHERE KPTPARTNUM = @p0", "PN-101"), "row under the new number")
+        Exec("DELETE FROM kparts WHERE KPTPARTNUM = @p0", "PN-101")
+    End Sub
+
     ' ---- Administration > Plant ----
 
     ''' <summary>A plant added through PlantMaintenanceForm (Administration > Plant) is listed in its grid.</summary>
