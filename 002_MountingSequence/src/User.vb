@@ -235,7 +235,7 @@ Public Class User
         editQuery = "UPDATE Users SET username = @username,password = @password,plant = @plant,account = @account,userType = @type,active = @active WHERE username = @oldUsername"
         editCommand = New SqlCommand(editQuery, editConnection)
         editCommand.Parameters.AddWithValue("@username", If(username, String.Empty))
-        editCommand.Parameters.AddWithValue("@password", EncryptString(password))
+        editCommand.Parameters.AddWithValue("@password", If(password = Me.password, password, EncryptString(password)))
         editCommand.Parameters.AddWithValue("@plant", If(plant, String.Empty))
         editCommand.Parameters.AddWithValue("@account", If(account, String.Empty))
         editCommand.Parameters.AddWithValue("@type", If(type, String.Empty))

@@ -58,6 +58,18 @@ Public Class UsersTests
         Same("wendy", MyProject.Forms.loginForm.username, "signed-in user")
     End Sub
 
+    ''' <summary>A user edited without retyping the password (the boxes show the stored hash) still signs in with it.</summary>
+    Public Shared Sub EditedUserKeepsPassword()
+        Dim f = AddUser("ned", "pw1", "pw1", "Operator")
+        f.ts_edit.PerformClick()
+        f.cmb_userType.SelectedItem = "Engineer"
+        f.ts_save.PerformClick()
+        f.Close()
+        Login("ned", "pw1")
+        Same("ned", MyProject.Forms.loginForm.username, "signed-in user")
+        Same("Engineer", MyProject.Forms.loginForm.userType, "userType")
+    End Sub
+
     ''' <summary>A user deleted through userForm (after its confirmation) can no longer sign in.</summary>
     Public Shared Sub DeletedUserCannotLogIn()
         Dim f = AddUser("xia", "pw", "pw", "Operator")
