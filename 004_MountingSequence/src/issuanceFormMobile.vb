@@ -427,10 +427,10 @@ Public Class issuanceFormMobile
 
                     If hitmc = True Then
                         getMC = InputBox("Enter maker code : ", "Message")
-                        getpn = makerCode.getmakercode(txtPN.Text, txtMC.Text).ToString
+                        getpn = makerCode.getmakercode(txtPN.Text, getMC).ToString
                         ' On a maker-code mismatch the whole form is reset, so the part must be
                         ' scanned again.
-                        If makerCode.getmakercode(txtPN.Text, txtMC.Text).ToString = Trim(obj.MakerCode) Then
+                        If makerCode.getmakercode(txtPN.Text, getMC).ToString = Trim(obj.MakerCode) Then
                             hitpn = True
                         Else
                             NotificationForm.text = "Maker Code Mismatch"

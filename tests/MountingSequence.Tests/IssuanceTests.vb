@@ -172,6 +172,23 @@ Public Class IssuanceTests
         Threshold("GRM1885FIF", Nothing)
     End Sub
 
+    ''' <summary>Issuance (Mobile): a part listed in makerCode asks for the maker code; a wrong one is refused and the reel stays WHS.</summary>
+    Public Shared Sub MobileWrongMakerCodeRefuses()
+        Dim f = OpenMobile()
+        Threshold("GRM1885MMC", 5)
+        Exec("INSERT INTO makerCode (Jalvivex_PN, makerCode, Description) VALUES (@p0, 'MK1', 'CHIP')", "GRM1885MMC")
+        AddReel("MOB0000005", "GRM1885MMC", "AB1234567897", "WHS", "Mobile")
+        ScanAndPickLine3(f, "MOB0000005")
+        Dialogs.Inputs.Enqueue("AB1234567897")
+        Dialogs.Inputs.Enqueue("ZZZ")
+        f.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Maker Code Mismatch"), "no mismatch shown: " & String.Join(" | ", Dialogs.Seen))
+        Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000005"), "status")
+        Exec("DELETE FROM makerCode WHERE Jalvivex_PN = @p0", "GRM1885MMC")
+        Threshold("GRM1885MMC", Nothing)
+    End Sub
+
     ' ---- steps ----
 
     Private Shared Function OpenMain() As mainForm
@@ -216,7 +233,7 @@ Public Class IssuanceTests
         seeded = True
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSETTINGS] (line, ksequence) VALUES (3, 'SEQ-MOB')")
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQLINE, KSEQUENCENO) VALUES ('Solvimex', 'A1', 'TOP', 'PETISS', 1, 3, 'SEQ-MOB')")
-        For Each pn In {"GRM1885MOB", "GRM1885MTH", "GRM1885FIF"}
+        For Each pn In {"GRM1885MOB", "GRM1885MTH", "GRM1885FIF", "GRM1885MMC"}
             Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSQMODULE, KSQFEEDERNO, KSQPARTNO, KSEQUENCENO) VALUES ('M1', @p0, @p0, 'SEQ-MOB')", pn)
         Next
         Exec("INSERT INTO kanban_line (line) VALUES ('7')")
