@@ -159,7 +159,7 @@ Public Class mountingForm
                         Dim part() As String = Split(Me.txtFeeder.Text, "-")
                         'check if serial starts with LA
                         If code_Test.StartsWith("LA") = False Then
-                            txtSerial.Text = code_Test.Substring(0, 10)
+                            txtSerial.Text = code_Test.Substring(0, Math.Min(10, code_Test.Length))
                         Else
                             txtSerial.Text = code_Test
                         End If
@@ -296,7 +296,7 @@ Public Class mountingForm
 
                         'check if serial starts with LA
                         If code_Test.StartsWith("LA") = False Then
-                            txtSerial.Text = code_Test.Substring(0, 10)
+                            txtSerial.Text = code_Test.Substring(0, Math.Min(10, code_Test.Length))
                         Else
                             txtSerial.Text = code_Test
                         End If
@@ -602,7 +602,7 @@ Public Class mountingForm
         If sText.StartsWith("LA") Then
             serial = sText
         Else
-            serial = sText.Substring(0, 10)
+            serial = sText.Substring(0, Math.Min(10, sText.Length))
         End If
         sql = "SELECT * FROM PartsRecords WHERE SerialNum = @serial AND (Status = 'PDN' OR Status = 'SMT') "
         Dim cmd As SqlCommand

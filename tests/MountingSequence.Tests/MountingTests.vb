@@ -43,6 +43,18 @@ Public Class MountingTests
         End Using
     End Sub
 
+    ''' <summary>A scan shorter than a serial's ten characters is a reel not issued: the notice, and no reel is mounted.</summary>
+    Public Shared Sub ShortScanIsNotIssued()
+        Using relay As New Relay("3")
+            Dim f = OpenMounting("op1", DialogResult.No)
+            Dim smt = Scalar("SELECT COUNT(*) FROM PartsRecords WHERE Status = 'SMT'")
+            Scan(f, "ABC")
+            Check(Dialogs.SeenText("Parts not issued!"), "no not-issued notice: " & String.Join("|", Dialogs.Seen))
+            Same(smt, Scalar("SELECT COUNT(*) FROM PartsRecords WHERE Status = 'SMT'"), "SMT reels")
+            MyProject.Forms.failverification.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' A reel of the wrong part in reload mode is refused: relay "B", the mismatch notice,
     ''' failverification, the screen disabled and the reel not logged as mounted. An operator can't
