@@ -7,7 +7,6 @@ Imports System.Data.SqlClient
 ''' everything as it is.
 ''' </summary>
 Public Class fifoverify
-    Private asking As Form
 
     ''' <summary>
     ''' The issuance screen that asked: issuanceForm while its verifymc is open, otherwise the
@@ -28,17 +27,16 @@ Public Class fifoverify
     ''' found by name rather than reached late-bound.
     ''' </summary>
     Private Function field(ByVal name As String) As String
-        Return asking.Controls.Find(name, True)(0).Text
+        Return screen().Controls.Find(name, True)(0).Text
     End Function
 
     Private Sub fifoverify_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        asking = screen()
         txtSerial.Text = field("txtSerial")
         dgOlder.Rows.Clear()
 
         ' Same reels as checkFifo counts: WHS, same part and family, registered before this
         ' reel's registration day.
-        Dim part As New PartsRecords(txtSerial.Text)
+        Dim part As New PartsRecords(field("txtSerial"))
         Dim cn As New SqlConnection(mainForm.cnstr)
         Dim sql As String = "SELECT SerialNum, LotNo, PrintedDate FROM [Solvimex_kanban].[dbo].[PartsRecords] WHERE JalvivexPN = @pn AND PrintedDate < @printed AND Status = 'WHS' AND Family = @family ORDER BY PrintedDate"
         Dim cmd As New SqlCommand(sql, cn)
@@ -64,7 +62,7 @@ Public Class fifoverify
     ''' screen and closes the verification windows.
     ''' </summary>
     Private Sub btnContinue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnContinue.Click
-        Dim f As Object = asking
+        Dim f As Object = screen()
         Dim part As New PartsRecords(field("txtSerial"))
         part.Remarks = field("cmbLine") & "-" & field("cmbRev") & "-" & field("txtOperator")
         part.issue2(field("txtSerial"), field("txtPN"), Date.Parse(field("lblPDate")), loginForm.username, field("cmbLine"), field("cmbRev"), "", field("txtOperator"))

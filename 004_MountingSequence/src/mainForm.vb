@@ -116,10 +116,12 @@ Public Class mainForm
     End Sub
 
     Private Sub MountingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MountingToolStripMenuItem.Click
+        mountingForm.MdiParent = Me
         mountingForm.Show()
     End Sub
 
     Private Sub UsersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles UsersToolStripMenuItem.Click
+        userForm.MdiParent = Me
         userForm.Show()
 
     End Sub
@@ -198,22 +200,27 @@ Public Class mainForm
     End Sub
 
     Private Sub MachineToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles MachineToolStripMenuItem.Click
+        machineForm.MdiParent = Me
         machineForm.Show()
     End Sub
 
     Private Sub FileUploadToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles FileUploadToolStripMenuItem.Click
+        mcSeqForm.MdiParent = Me
         mcSeqForm.Show()
     End Sub
 
     Private Sub CheckRequestsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles CheckRequestsToolStripMenuItem.Click
+        requestForm.MdiParent = Me
         requestForm.Show()
     End Sub
 
     Private Sub ReceiveToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReceiveToolStripMenuItem.Click
+        PPReceiveForm.MdiParent = Me
         PPReceiveForm.Show()
     End Sub
 
     Private Sub ReturnToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReturnToolStripMenuItem.Click
+        PPReturnForm.MdiParent = Me
         PPReturnForm.Show()
     End Sub
 
@@ -222,22 +229,27 @@ Public Class mainForm
     End Sub
 
     Private Sub PCBScanningToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PCBScanningToolStripMenuItem.Click
+        PCBScanForm.MdiParent = Me
         PCBScanForm.Show()
     End Sub
 
     Private Sub PartNumbersToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PartNumbersToolStripMenuItem.Click
+        partsForm.MdiParent = Me
         partsForm.Show()
     End Sub
 
     Private Sub PlantToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlantToolStripMenuItem.Click
+        PlantMaintenanceForm.MdiParent = Me
         PlantMaintenanceForm.Show()
     End Sub
 
     Private Sub IssuanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IssuanceToolStripMenuItem.Click
+        issuanceForm.MdiParent = Me
         issuanceForm.Show()
     End Sub
 
     Private Sub IssuanceMobileToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles IssuanceMobileToolStripMenuItem.Click
+        issuanceFormMobile.MdiParent = Me
         issuanceFormMobile.Show()
     End Sub
 
@@ -261,49 +273,60 @@ Public Class mainForm
         ' serialOnly is set before Show so it is in place when the form is displayed; the Part
         ' Number item leaves the flag as it is.
         PPInventoryForm.serialOnly = True
+        PPInventoryForm.MdiParent = Me
         PPInventoryForm.Show()
     End Sub
 
     Private Sub PartNumberToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PartNumberToolStripMenuItem.Click
+        PPInventoryForm.MdiParent = Me
         PPInventoryForm.Show()
     End Sub
 
     Private Sub InventoryLogsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles InventoryLogsToolStripMenuItem.Click
+        Logs.MdiParent = Me
         Logs.Show()
     End Sub
 
     Private Sub ThresholdMaintenanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ThresholdMaintenanceToolStripMenuItem.Click
+        ThresholdMaintenance.MdiParent = Me
         ThresholdMaintenance.Show()
     End Sub
 
     Private Sub SerialOnlyToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles SerialOnlyToolStripMenuItem1.Click
         ' Same order as the mobile Serial Only item, applied to PPInventoryForm2.
         PPInventoryForm2.serialOnly = True
+        PPInventoryForm2.MdiParent = Me
         PPInventoryForm2.Show()
     End Sub
 
     Private Sub PartnumberToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles PartnumberToolStripMenuItem1.Click
+        PPInventoryForm2.MdiParent = Me
         PPInventoryForm2.Show()
     End Sub
 
     Private Sub InventoryLogsToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles InventoryLogsToolStripMenuItem1.Click
+        LogsEnterprise.MdiParent = Me
         LogsEnterprise.Show()
     End Sub
 
     Private Sub DIDHistoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DIDHistoryToolStripMenuItem.Click
+        DIDhistory.MdiParent = Me
         DIDhistory.Show()
     End Sub
 
     Private Sub AllRegisteredToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles AllRegisteredToolStripMenuItem.Click
+        DIDInquiry.MdiParent = Me
         DIDInquiry.Show()
     End Sub
 
     Private Sub ReworkIssuanceToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ReworkIssuanceToolStripMenuItem.Click
+        ReworkissuanceForm.MdiParent = Me
         ReworkissuanceForm.Show()
     End Sub
 
 
     Private Sub SPThawingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SPThawingToolStripMenuItem.Click
+        SPThawing.MdiParent = Me
         SPThawing.Show()
     End Sub
 
@@ -312,10 +335,12 @@ Public Class mainForm
     End Sub
 
     Private Sub KittingToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KittingToolStripMenuItem.Click
+        NewKitting.MdiParent = Me
         NewKitting.Show()
     End Sub
 
     Private Sub KittingListToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles KittingListToolStripMenuItem.Click
+        kittingForm.MdiParent = Me
         kittingForm.Show()
     End Sub
 

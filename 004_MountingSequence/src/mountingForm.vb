@@ -1368,6 +1368,7 @@ Public Class mountingForm
     End Sub
 
     Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        sequential.MdiParent = mainForm
         sequential.Show()
     End Sub
 
@@ -1442,61 +1443,73 @@ Public Class mountingForm
         ' Nothing here restarts Timer3.
         If hours1 = 2 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 4 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 6 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 8 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 10 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 12 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 14 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 16 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 18 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 20 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 22 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 
         ElseIf hours1 = 0 And minutes1 = 30 Then
             Me.Enabled = False
+            sequential.MdiParent = mainForm
             sequential.Show()
             Timer3.Stop()
 

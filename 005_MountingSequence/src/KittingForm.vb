@@ -36,8 +36,6 @@ Public Class kittingForm
     ''' </summary>
     Private Sub initializeDG()
         Dim part, description, usage, machine, feeder, spq, qty, eoh As New DataGridViewTextBoxColumn
-        ' Under Mono, setting MdiParent in Load runs Load a second time; starting empty keeps eight columns.
-        dgKitting.Columns.Clear()
         part.HeaderText = "Part Number"
         machine.HeaderText = "Machine"
         feeder.HeaderText = "Feeder"
@@ -310,6 +308,7 @@ Public Class kittingForm
                     kittedReportForm.model = cmbModel.SelectedItem
                     kittedReportForm.type = cmbType.SelectedItem
                     kittedReportForm.revision = cmbRev.SelectedItem
+                    kittedReportForm.MdiParent = mainForm
                     kittedReportForm.Show()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -351,6 +350,7 @@ Public Class kittingForm
                     kittedReportForm.model = cmbModel.SelectedItem
                     kittedReportForm.type = cmbType.SelectedItem
                     kittedReportForm.revision = cmbRev.SelectedItem
+                    kittedReportForm.MdiParent = mainForm
                     kittedReportForm.Show()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Error insert", MessageBoxButtons.OK, MessageBoxIcon.Error)

@@ -64,8 +64,6 @@ Public Class PPReceiveForm
         Dim invoiceColumn As New DataGridViewTextBoxColumn
         Dim dateColumn As New DataGridViewTextBoxColumn
         Dim userColumn As New DataGridViewTextBoxColumn
-        ' Under Mono, setting MdiParent in Load runs Load a second time; starting empty keeps one set of columns.
-        dg_inventory.Columns.Clear()
 
         partNumberColumn.HeaderText = "Part Number"
         quantityColumn.HeaderText = "Quantity"

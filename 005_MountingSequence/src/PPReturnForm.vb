@@ -56,8 +56,6 @@ Public Class PPReturnForm
         Dim lot_no As New DataGridViewTextBoxColumn
         Dim input_date As New DataGridViewTextBoxColumn
         Dim user As New DataGridViewTextBoxColumn
-        ' Under Mono, setting MdiParent in Load runs Load a second time; starting empty keeps one set of columns.
-        dg_inventory.Columns.Clear()
 
         part_no.HeaderText = "Part Number"
         quantity.HeaderText = "Quantity"

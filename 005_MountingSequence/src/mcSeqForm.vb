@@ -345,6 +345,7 @@ Public Class mcSeqForm
     End Sub
 
     Private Sub ts_new_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_new.Click
+        uploadMcSeq.MdiParent = mainForm
         uploadMcSeq.Show()
     End Sub
 

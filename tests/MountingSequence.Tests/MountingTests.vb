@@ -94,11 +94,6 @@ Public Class MountingTests
             Same(2, Scalar("SELECT COUNT(*) FROM KSEQ_HISTORY WHERE LineNum = '3' AND ModelRev = 'R1' AND Result = 'PASS' AND ScannedBy = 'op1' AND MaterialID LIKE 'LA0000C00%'"), "PASS history rows")
             Dim c = MyProject.Forms.completeform
             Check(c.Visible, "completeform not shown")
-            ' Xvfb leaves the X pointer on the screen's centre, inside sequential; once that MDI
-            ' child is closed, Mono still hands it a mouse move, and the disposed form's exception
-            ' makes Mono end the application (Windows sends a destroyed window nothing).
-            Cursor.Position = New Drawing.Point(0, 0)
-            Pump(50)
             Invoke(c, "Panel1_Click", c.Panel1, EventArgs.Empty)
             Pump()
             Same("B", relay.Received, "relay after completeform")
@@ -142,12 +137,12 @@ Public Class MountingTests
     ''' <summary>Signs in as the user, opens Transactions > Mounting and sets line 3's sequence; answer picks resume (Yes, reload) or check (No).</summary>
     Private Shared Function OpenMounting(user As String, answer As DialogResult) As mountingForm
         Seed()
+        For Each name In {"completeform", "sequential", "failverification", "mountingForm"}
+            If Application.OpenForms(name) IsNot Nothing Then Application.OpenForms(name).Close()
+        Next
         Login(user, "pw")
-        ' The screen stays open between tests (Mono trips over a closed MDI child's late mouse
-        ' message); Change Sequence frees the combos as the program does.
-        Dim f = MyProject.Forms.mountingForm
-        If f.Visible AndAlso f.mountStart Then f.btn_setSequence.PerformClick()
         MyProject.Forms.mainForm.MountingToolStripMenuItem.PerformClick()
+        Dim f = MyProject.Forms.mountingForm
         f.cmbSeq.SelectedItem = "ACC9"
         f.cmbLine.SelectedItem = "3"
         f.cmbModel.SelectedItem = "MODEL9"

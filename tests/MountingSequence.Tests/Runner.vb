@@ -5,18 +5,23 @@
 Public Module Runner
     Private passed As Integer
     Private failed As Integer
+    ''' <summary>Exceptions that reached the message loop (Application.ThreadException) while the test ran; any fails it.</summary>
+    Public ReadOnly Thrown As New List(Of Exception)
 
     <STAThread()>
     Public Function Main(args As String()) As Integer
         Dim filter As String = If(args.Length > 0, args(0), "")
         Dialogs.Start()
+        AddHandler Application.ThreadException, AddressOf Count
         For Each t In GetType(Runner).Assembly.GetTypes().Where(Function(x) x.Name.EndsWith("Tests")).OrderBy(Function(x) x.Name)
             For Each m In t.GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.DeclaredOnly)
                 Dim name As String = t.Name & "." & m.Name
                 If m.GetParameters().Length > 0 OrElse Not name.Contains(filter) Then Continue For
                 Dialogs.Reset()
+                Thrown.Clear()
                 Try
                     m.Invoke(Nothing, Nothing)
+                    If Thrown.Count > 0 Then Throw New Exception("reached the message loop: " & Thrown(0).ToString())
                     passed += 1
                     Console.WriteLine("PASS " & name)
                 Catch ex As Exception
@@ -31,6 +36,16 @@ Public Module Runner
         Console.WriteLine(passed & " passed, " & failed & " failed")
         Return If(failed = 0, 0, 1)
     End Function
+
+    ''' <summary>
+    ''' Mono's message loop (and Form's Load) hands an escaping exception here. It is kept for the
+    ''' check after the test and thrown on, so a loop that meets it again and again (a disposed
+    ''' form's paint) ends instead of hanging; a Catch in the program may swallow that throw.
+    ''' </summary>
+    Public Sub Count(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        Thrown.Add(e.Exception)
+        Throw New Exception("reached the message loop: " & e.Exception.ToString())
+    End Sub
 
     Public Sub Check(condition As Boolean, message As String)
         If Not condition Then Throw New Exception(message)

@@ -72,4 +72,21 @@ Public Class UsersTests
         Login("xia", "pw")
         Check(Dialogs.SeenText("Invalid username or password"), "deleted user signed in")
     End Sub
+
+    ''' <summary>Users closed with the toolbar's Close opens again from the menu; the program goes on.</summary>
+    Public Shared Sub ClosedUsersOpensAgain()
+        Login("admin", "admin")
+        Dim main = MyProject.Forms.mainForm
+        main.UsersToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.userForm
+        main.tsClose.PerformClick()
+        Pump()
+        Check(f.IsDisposed, "Close left Users open")
+        main.UsersToolStripMenuItem.PerformClick()
+        Pump()
+        Same(MyProject.Forms.userForm, main.ActiveMdiChild, "mainForm's active child")
+        main.tsClose.PerformClick()
+        Pump()
+    End Sub
 End Class
