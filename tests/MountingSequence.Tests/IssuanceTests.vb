@@ -172,7 +172,50 @@ Public Class IssuanceTests
         Threshold("GRM1885FIF", Nothing)
     End Sub
 
+    ''' <summary>
+    ''' Update on an INV reel with no line chosen throws in its Click handler; the handler the
+    ''' program's start sets shows the unhandled-exception dialog, Ignore goes on, the reel stays.
+    ''' </summary>
+    Public Shared Sub UpdateWithNoLineShowsErrorDialogAndGoesOn()
+        Dim f = OpenMobile()
+        AddReel("MOB0000005", "GRM1885UPD", "AB1234567897", "INV", "Mobile")
+        f.reset()
+        Scan(f, "MOB0000005")
+        f.cmbLine.SelectedIndex = -1
+        ' For the click the program's handler stands alone, as in the program; Mono keeps the
+        ' event's handlers in one field, and the runner's come back afterwards.
+        Dim handlers = GetType(Application).GetField("ThreadException", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
+        Dim runners = handlers.GetValue(Nothing)
+        handlers.SetValue(Nothing, Nothing)
+        Try
+            Invoke(MyProject.Application, "OnStartup", New ApplicationServices.StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)({})))
+            Dialogs.Answers.Enqueue(DialogResult.Ignore)
+            PressThroughLoop(f.btnUpdate)
+        Finally
+            handlers.SetValue(Nothing, runners)
+        End Try
+        Check(Dialogs.Seen.Count = 1 AndAlso Dialogs.SeenText("NullReferenceException") AndAlso Dialogs.SeenText("btnUpdate_Click"), "dialogs: " & String.Join(" | ", Dialogs.Seen))
+        Check(f.Visible AndAlso MyProject.Forms.mainForm.Visible, "the program did not go on")
+        Same("INV", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000005"), "status")
+        Same("", Scalar("SELECT Remarks FROM PartsRecords WHERE SerialNum = @p0", "MOB0000005"), "remarks")
+        Exec("DELETE FROM PartsRecords WHERE SerialNum = @p0", "MOB0000005")
+    End Sub
+
     ' ---- steps ----
+
+    ''' <summary>
+    ''' Presses the button with the space key through the message loop (posted to Mono's queue), so
+    ''' an exception from its Click handler reaches Application.ThreadException as a user's press does.
+    ''' </summary>
+    Private Shared Sub PressThroughLoop(b As Button)
+        Dim ui = GetType(Control).Assembly
+        Dim msg = ui.GetType("System.Windows.Forms.Msg")
+        Dim post = ui.GetType("System.Windows.Forms.XplatUI").GetMethod("PostMessage", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static, Nothing, {GetType(IntPtr), msg, GetType(IntPtr), GetType(IntPtr)}, Nothing)
+        For Each m In {&H100, &H101} ' WM_KEYDOWN, WM_KEYUP
+            post.Invoke(Nothing, {b.Handle, [Enum].ToObject(msg, m), New IntPtr(Keys.Space), IntPtr.Zero})
+        Next
+        Pump()
+    End Sub
 
     Private Shared Function OpenMain() As mainForm
         If Not MyProject.Forms.mainForm.Visible Then Login("admin", "admin")

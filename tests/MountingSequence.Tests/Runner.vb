@@ -58,8 +58,9 @@ End Module
 
 ''' <summary>
 ''' Answers every modal dialog the program opens (MessageBox and ShowDialog forms) so no run
-''' hangs: it records the dialog's caption and text, then closes it with the next queued answer
-''' (OK when none is queued); an input box first gets the next queued text.
+''' hangs: it records the dialog's caption and text (a ThreadExceptionDialog's exception), then
+''' closes it with the next queued answer (OK when none is queued); an input box first gets the
+''' next queued text.
 ''' </summary>
 Public Module Dialogs
     Public ReadOnly Seen As New List(Of String)
@@ -85,7 +86,7 @@ Public Module Dialogs
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
             Dim text As String = f.Text
-            Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim field = f.GetType().GetField(If(TypeOf f Is ThreadExceptionDialog, "e", "msgbox_text"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If field IsNot Nothing Then text &= ": " & Convert.ToString(field.GetValue(f))
             Seen.Add(text)
             Dim box = f.Controls.OfType(Of TextBox)().FirstOrDefault()
