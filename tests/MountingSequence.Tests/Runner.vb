@@ -5,18 +5,23 @@
 Public Module Runner
     Private passed As Integer
     Private failed As Integer
+    ''' <summary>Exceptions that reached the message loop (Application.ThreadException) while the test ran; any fails it.</summary>
+    Public ReadOnly Thrown As New List(Of Exception)
 
     <STAThread()>
     Public Function Main(args As String()) As Integer
         Dim filter As String = If(args.Length > 0, args(0), "")
         Dialogs.Start()
+        AddHandler Application.ThreadException, AddressOf Count
         For Each t In GetType(Runner).Assembly.GetTypes().Where(Function(x) x.Name.EndsWith("Tests")).OrderBy(Function(x) x.Name)
             For Each m In t.GetMethods(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static Or Reflection.BindingFlags.DeclaredOnly)
                 Dim name As String = t.Name & "." & m.Name
                 If m.GetParameters().Length > 0 OrElse Not name.Contains(filter) Then Continue For
                 Dialogs.Reset()
+                Thrown.Clear()
                 Try
                     m.Invoke(Nothing, Nothing)
+                    If Thrown.Count > 0 Then Throw New Exception("reached the message loop: " & Thrown(0).ToString())
                     passed += 1
                     Console.WriteLine("PASS " & name)
                 Catch ex As Exception
@@ -32,6 +37,16 @@ Public Module Runner
         Return If(failed = 0, 0, 1)
     End Function
 
+    ''' <summary>
+    ''' Mono's message loop (and Form's Load) hands an escaping exception here. It is kept for the
+    ''' check after the test and thrown on, so a loop that meets it again and again (a disposed
+    ''' form's paint) ends instead of hanging; a Catch in the program may swallow that throw.
+    ''' </summary>
+    Public Sub Count(sender As Object, e As Threading.ThreadExceptionEventArgs)
+        Thrown.Add(e.Exception)
+        Throw New Exception("reached the message loop: " & e.Exception.ToString())
+    End Sub
+
     Public Sub Check(condition As Boolean, message As String)
         If Not condition Then Throw New Exception(message)
     End Sub
@@ -43,8 +58,9 @@ End Module
 
 ''' <summary>
 ''' Answers every modal dialog the program opens (MessageBox and ShowDialog forms) so no run
-''' hangs: it records the dialog's caption and text, then closes it with the next queued answer
-''' (OK when none is queued, a file dialog's Save/Open); an input box first gets the next queued text.
+''' hangs: it records the dialog's caption and text (a ThreadExceptionDialog's exception), then
+''' closes it with the next queued answer (OK when none is queued, a file dialog's Save/Open); an
+''' input box first gets the next queued text.
 ''' </summary>
 Public Module Dialogs
     Public ReadOnly Seen As New List(Of String)
@@ -70,7 +86,7 @@ Public Module Dialogs
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             If Not f.Modal OrElse Not f.Visible Then Continue For
             Dim text As String = f.Text
-            Dim field = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            Dim field = f.GetType().GetField(If(TypeOf f Is ThreadExceptionDialog, "e", "msgbox_text"), Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
             If field IsNot Nothing Then text &= ": " & Convert.ToString(field.GetValue(f))
             Seen.Add(text)
             ' Mono draws a file dialog as a form, which raises FileOk only from its Save/Open button.
