@@ -27,14 +27,16 @@ Public Class KittingTests
         Same(1, f.dgKitting.RowCount, "rows listed")
         Same(100.0, f.dgKitting(6, 0).Value, "initial quantity")
 
-        Dim file = IO.Path.Combine(IO.Path.GetTempPath(), "kitting-" & Guid.NewGuid().ToString("N") & ".xlsx")
+        ' An empty folder of its own: Mono's file dialog can deadlock making thumbnails of images it lists.
+        Dim folder = IO.Directory.CreateDirectory(IO.Path.Combine(IO.Path.GetTempPath(), "kitting-" & Guid.NewGuid().ToString("N"))).FullName
+        Dim file = IO.Path.Combine(folder, "kitting.xlsx")
         f.SaveFileDialog.FileName = file
         f.btnExport.PerformClick()
         Dim sheet As New Xml.XmlDocument
         Using zip As New IO.Compression.ZipArchive(IO.File.OpenRead(file))
             sheet.Load(zip.GetEntry("xl/worksheets/sheet1.xml").Open())
         End Using
-        IO.File.Delete(file)
+        IO.Directory.Delete(folder, True)
         Dim ns As New Xml.XmlNamespaceManager(sheet.NameTable)
         ns.AddNamespace("x", "http://schemas.openxmlformats.org/spreadsheetml/2006/main")
         Dim cell = Function(r As String) sheet.SelectSingleNode("//x:c[@r='" & r & "']/x:is/x:t", ns).InnerText
