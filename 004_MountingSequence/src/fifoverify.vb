@@ -36,7 +36,7 @@ Public Class fifoverify
 
         ' Same reels as checkFifo counts: WHS, same part and family, registered before this
         ' reel's registration day.
-        Dim part As New PartsRecords(field("txtSerial"))
+        Dim part As New PartsRecords(txtSerial.Text)
         Dim cn As New SqlConnection(mainForm.cnstr)
         Dim sql As String = "SELECT SerialNum, LotNo, PrintedDate FROM [Solvimex_kanban].[dbo].[PartsRecords] WHERE JalvivexPN = @pn AND PrintedDate < @printed AND Status = 'WHS' AND Family = @family ORDER BY PrintedDate"
         Dim cmd As New SqlCommand(sql, cn)
