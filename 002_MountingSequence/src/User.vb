@@ -164,6 +164,18 @@ Public Class User
         Return BitConverter.ToString(EncryptedBytes)
     End Function
 
+    Private Function userExists(ByVal name As String) As Boolean
+        Dim existsConnection As SqlConnection = New SqlConnection(cnstr)
+        Dim existsCommand As SqlCommand = New SqlCommand("SELECT * FROM Users WHERE username = @username AND active = 1", existsConnection)
+        existsCommand.Parameters.AddWithValue("@username", If(name, String.Empty))
+        Try
+            existsConnection.Open()
+            Return existsCommand.ExecuteReader.HasRows
+        Finally
+            existsConnection.Close()
+            existsConnection.Dispose()
+        End Try
+    End Function
     Function check_user() As Boolean
         Dim userCheckerConnection As SqlConnection = New SqlConnection(cnstr)
         Dim userCheckerCommand As SqlCommand
@@ -207,7 +219,7 @@ Public Class User
         addCommand.Parameters.AddWithValue("@active", intActiveStatus)
         Try
             addConnection.Open()
-            If check_user() = False Then
+            If userExists(username) = False Then
                 addCommand.ExecuteNonQuery()
                 MessageBox.Show("Successfully Saved.", "System User", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
@@ -260,7 +272,7 @@ Public Class User
         deleteCommand.Parameters.AddWithValue("@username", If(username, String.Empty))
         Try
             deleteConnection.Open()
-            If check_user() = True Then
+            If userExists(username) = True Then
                 deleteCommand.ExecuteNonQuery()
                 MessageBox.Show("Successfully Deleted.", "System User", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
