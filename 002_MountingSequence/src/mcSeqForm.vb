@@ -16,6 +16,7 @@ Public Class mcSeqForm
     Dim i, limit As Integer
     Dim oldMchName As String = String.Empty
     Dim addMode, editMode As Integer
+    Dim saved As Boolean
 
     Private Sub mcSeqForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = mainForm
@@ -62,11 +63,11 @@ Public Class mcSeqForm
         ' Nothing is treated as not supplied and the command fails.
         myCommand.Parameters.AddWithValue("@seq", If(seqNumber, String.Empty))
         myCommand.Parameters.AddWithValue("@rev", If(rev, String.Empty))
+        ' Clearing first stops rows of the previous revision from piling up in the same table.
+        ds.Clear()
         Try
             conn.Open()
             adapter.SelectCommand = myCommand
-            ' Clearing first stops rows of the previous revision from piling up in the same table.
-            ds.Clear()
             adapter.Fill(ds)
             i = 0
             ' For example, 12 rows give a limit of 11, and an empty result gives -1.
@@ -170,6 +171,8 @@ Public Class mcSeqForm
     ''' </summary>
     Private Sub cmbSeq_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSeq.SelectedIndexChanged
         dg_mtSeq.Rows.Clear()
+        clear()
+        toNormalMode()
         getRevisions()
 
     End Sub
@@ -212,6 +215,9 @@ Public Class mcSeqForm
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            dg_mtSeq.Rows.Clear()
+            clear()
             toNormalMode()
         End Try
 
@@ -390,6 +396,7 @@ Public Class mcSeqForm
         ' Approval is withdrawn before any detail is touched. The details are replaced only when
         ' disApprove returns True.
         Dim message As Boolean = obj.disApprove()
+        saved = message
 
         If message = True Then
             obj.deleteDetail()
@@ -417,11 +424,16 @@ Public Class mcSeqForm
 
         If message = True Then
             save()
-            MessageBox.Show("Successfully Saved.", "Save Sequence Number", MessageBoxButtons.OK, MessageBoxIcon.Information)
-            toNormalMode()
-            ' Reloading picks up the stored rows and the withdrawn approval, so QC users see the
-            ' approve button again.
-            find()
+            If saved Then
+                MessageBox.Show("Successfully Saved.", "Save Sequence Number", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                toNormalMode()
+                enableControls()
+                ' Reloading picks up the stored rows and the withdrawn approval, so QC users see the
+                ' approve button again.
+                find()
+            Else
+                MessageBox.Show("The updates could not be saved.", "Save Sequence Number", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            End If
         End If
 
 
