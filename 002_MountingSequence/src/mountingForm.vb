@@ -115,7 +115,7 @@ Public Class mountingForm
 
             ' Fields keep their values between scans, so the five values can be scanned in any
             ' order. The check and the record happen once the last empty field is filled.
-            If validateInput() Then
+            If mountStart AndAlso validateInput() Then
 
                 ' The feeder text must contain a "-" so that there are two pieces. For example,
                 ' "F1-03" gives "F1" and "03", which verify takes as its second and third
@@ -132,7 +132,7 @@ Public Class mountingForm
                 obj.mOperator = Me.txtOperator.Text
                 obj.threePL = 0
 
-                If Me.mountSequence.verify(
+                If feederParts.Length > 1 AndAlso Me.mountSequence.verify(
                     Me.txtPartNo.Text,
                     feederParts(0),
                     feederParts(1)
@@ -308,7 +308,7 @@ Public Class mountingForm
         ' for a change.
         If mountStart = False Then
 
-            If Me.cmbSeq.SelectedItem <> "" Then
+            If Me.cmbSeq.SelectedItem <> "" And Me.cmbRev.SelectedItem <> "" Then
                 mountSequence.sequence = Me.cmbSeq.SelectedItem()
                 mountSequence.revision = Me.cmbRev.SelectedItem()
                 Me.cmbSeq.Enabled = False

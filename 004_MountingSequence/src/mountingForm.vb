@@ -140,10 +140,10 @@ Public Class mountingForm
             code = Mid(code_Test, 1, 1)
             If reload Then
                 If code_Test.Contains("*") Then
-                    ' Every "*" is removed, and the rest must be "module-feeder" so the Split
-                    ' below yields two parts. For example, "*01-23*" becomes "01-23", giving
-                    ' machine "01" and feeder "23". A code without a hyphen leaves part(1) out of
-                    ' range.
+                    ' Every "*" is removed, and the rest should be "module-feeder". For example,
+                    ' "*01-23*" becomes "01-23", giving machine "01" and feeder "23". The Split
+                    ' below appends a hyphen, so a code without one gives an empty feeder that no
+                    ' sequence row matches.
                     txtFeeder.Text = code_Test.Replace("*", "")
                     txtStart.Text = String.Empty
                     txtStart.Focus()
@@ -156,7 +156,7 @@ Public Class mountingForm
                 ElseIf IsSerialNumber(code_Test, isVerification, cmbLine.SelectedItem.ToString) And (txtFeeder.Text.Length > 0) Then
 
                         Dim X As Mounting = New Mounting
-                        Dim part() As String = Split(Me.txtFeeder.Text, "-")
+                        Dim part() As String = Split(Me.txtFeeder.Text & "-", "-")
                         'check if serial starts with LA
                         If code_Test.StartsWith("LA") = False Then
                             txtSerial.Text = code_Test.Substring(0, Math.Min(10, code_Test.Length))
@@ -401,11 +401,11 @@ Public Class mountingForm
 
             'end check expiration
             If proceed = False Then
-                ' This block only runs when the paste check did not block the scan. validateInput
-                ' also has to pass, so a feeder or operator scan alone reaches the else branch,
-                ' which reports any pending flags.
-                If validateInput() Then
-                    Dim part() As String = Split(Me.txtFeeder.Text, "-")
+                ' This block only runs once a sequence is set and the paste check did not block
+                ' the scan. validateInput also has to pass, so a feeder or operator scan alone
+                ' reaches the else branch, which reports any pending flags.
+                If mountStart AndAlso validateInput() Then
+                    Dim part() As String = Split(Me.txtFeeder.Text & "-", "-")
                     Dim dis As Mounting = New Mounting
                     dis.mDate = DateTime.Now
                     dis.machine = part(0)
