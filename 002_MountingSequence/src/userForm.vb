@@ -117,6 +117,8 @@ Public Class userForm
             limit = ds.Tables(0).Rows.Count - 1
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If ds.Tables.Count = 0 Then ds.Tables.Add(SqlDataAdapter.DefaultSourceTableName)
+            limit = -1
         Finally
             localConn.Close()
             localConn.Dispose()
@@ -147,7 +149,7 @@ Public Class userForm
     End Sub
 
     Public Sub moveFirst()
-        If ds.Tables(0).Rows.Count <> 0 And limit > -1 Then
+        If limit > -1 AndAlso ds.Tables(0).Rows.Count <> 0 Then
             i = 0
             txtUsername.Text = ds.Tables(0).Rows(i)("username")
             oldUserName = ds.Tables(0).Rows(i)("username")
@@ -366,7 +368,7 @@ Public Class userForm
     End Sub
 
     Private Sub txtUsername_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtUsername.KeyUp
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso btn_find.Visible Then
             oldUserName = txtUsername.Text
             retrieve(oldUserName)
         End If
