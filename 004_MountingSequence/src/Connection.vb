@@ -71,7 +71,7 @@ Public Class Connection
                 Case "DBF"
                     ' For DBF the server and database are joined with a backslash, so server
                     ' "C:\data" with database "mach" gives Data Source=C:\data\mach.
-                    constr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & server & "\" & database & ";Extended Properties=dBASE IV;text;HDR=Yes;FMT=Delimited(,);CharacterSet=65001" & "User ID=" & username & ";Password=" & password & ";"
+                    constr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & server & "\" & database & ";Extended Properties=""dBASE IV;text;HDR=Yes;FMT=Delimited(,);CharacterSet=65001"";" & "User ID=" & username & ";Password=" & password & ";"
                 Case "SQL Server"
                     ' With a trusted connection, Windows authentication is used and username and
                     ' password are left out.
