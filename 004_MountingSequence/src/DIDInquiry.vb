@@ -25,17 +25,17 @@ Public Class DIDInquiry
             Dim datefromtext As DateTime = datefrom.Text
             Dim datetotext As DateTime = dateto.Text
             ' Lists parts not yet Mounted, sorted by DID, then oldest update first.
-            cmd = New SqlCommand("SELECT a.SerialNum , a.JalvivexPN , b.Description, b.Supplier , a.MakerCode ,b.LotNo , b.qty , b.status , b.family , b.line , b.rev , b.lastupdated , b.lastupdatedby from PartsRecords as a inner join PartsLog as b on a.SerialNum = b.MaterialID where b.lastupdated between @datefrom AND @dateto and b.status <> 'Mounted' order by a.SerialNum , b.lastupdated asc", conn)
+            cmd = New SqlCommand("SELECT a.SerialNum , a.JalvivexPN , b.Description, b.Supplier , a.MakerCode ,b.LotNo , b.qty , b.status , b.family , b.line , b.rev , b.lastupdated , b.lastupdatedby from PartsRecords as a inner join PartsLog as b on a.SerialNum = b.MaterialID where b.lastupdated >= @datefrom AND b.lastupdated < @dateto and b.status <> 'Mounted' order by a.SerialNum , b.lastupdated asc", conn)
             cmd.Parameters.Add("@datefrom", SqlDbType.Date).Value = datefromtext.Date
-            cmd.Parameters.Add("@dateto", SqlDbType.Date).Value = datetotext.Date
+            cmd.Parameters.Add("@dateto", SqlDbType.Date).Value = datetotext.Date.AddDays(1)
             reader = cmd.ExecuteReader()
 
-            Do While reader.HasRows = True
-                reader.Read()
+            Do While reader.Read()
                 ' Values must follow the designer's column order, DID through Lastupdated by.
                 dg.Rows.Add(CStr(reader("SerialNum").ToString), CStr(reader("JalvivexPN").ToString), CStr(reader("Description").ToString), CStr(reader("Supplier").ToString), CStr(reader("MakerCode").ToString), CStr(reader("LotNo").ToString), CStr(reader("qty").ToString), CStr(reader("Status").ToString), CStr(reader("family").ToString), CStr(reader("line").ToString), CStr(reader("rev").ToString), CStr(reader("lastupdated").ToString), CStr(reader("lastupdatedby").ToString))
             Loop
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         conn.Close()
     End Sub
