@@ -39,8 +39,7 @@ Public Class DIDhistory
             cmd = New SqlClient.SqlCommand("Select * from PartsLog where MaterialID = @MaterialID order by lastupdated asc", conn)
             cmd.Parameters.AddWithValue("@MaterialID", txtDid.Text)
             reader = cmd.ExecuteReader
-            Do While reader.HasRows
-                reader.Read()
+            Do While reader.Read()
                 ' Values are positional, so their order must match the grid columns as added in
                 ' the designer, from MaterialID through lastupdatedby.
                 dg.Rows.Add(reader.Item("MaterialID").ToString, reader.Item("JalvivexPN").ToString, reader.Item("Description").ToString, _
@@ -49,7 +48,7 @@ Public Class DIDhistory
 
             Loop
         Catch ex As Exception
-
+            MsgBox(ex.Message)
         End Try
         conn.Close()
     End Sub
@@ -69,8 +68,7 @@ Public Class DIDhistory
             cmd = New SqlClient.SqlCommand("Select * from PartsLog where MaterialID = @MaterialID order by lastupdated asc", conn)
             cmd.Parameters.AddWithValue("@MaterialID", txtDid.Text)
             reader = cmd.ExecuteReader
-            Do While reader.HasRows
-                reader.Read()
+            Do While reader.Read()
                 dg.Rows.Add(reader.Item("MaterialID").ToString, reader.Item("JalvivexPN").ToString, reader.Item("Description").ToString, _
                             reader.Item("Supplier").ToString, reader.Item("LotNo").ToString, reader.Item("qty").ToString, reader.Item("Status").ToString, _
                             reader.Item("family").ToString, reader.Item("line").ToString, reader.Item("rev").ToString, reader.Item("lastupdated").ToString, reader.Item("lastupdatedby").ToString)
