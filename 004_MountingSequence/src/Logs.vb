@@ -149,6 +149,7 @@ Public Class Logs
     Private Sub fillDataGridView_inventory()
         Dim i As Integer = 0
         dg_inventory.Rows.Clear()
+        If ds.Tables.Count = 0 Then Exit Sub
         ' Cells are filled by grid column index, so this order must match the headers added in
         ' initializeDG_inventory.
         For i = 0 To ds.Tables(0).Rows.Count - 1
