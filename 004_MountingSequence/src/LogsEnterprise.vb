@@ -158,6 +158,7 @@ Public Class LogsEnterprise
 
         Dim dgi As Integer = 0
         dg_inventory.Rows.Clear()
+        If ds.Tables.Count = 0 Then Exit Sub
         ' Rows.Clear above makes the index returned by Rows.Add equal to the table row index, so
         ' grid row n is filled from table row n.
         For dgi = 0 To ds.Tables(0).Rows.Count - 1
