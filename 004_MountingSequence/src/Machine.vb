@@ -86,10 +86,11 @@ Public Class Machine
         End If
 
         ' No column list is given, so values bind by position: code, name, model, plant, line,
-        ' time, active. The table's column order must match. The time is the client clock in the
-        ' current culture's format.
-        Dim sqlStr As String = "INSERT INTO KMACHINE VALUES(@code,@name,@model,@plant,@line,'" & DateTime.Now & "'," & isActive & ")"
+        ' time, active. The table's column order must match. The time is the client clock, sent as
+        ' a typed parameter.
+        Dim sqlStr As String = "INSERT INTO KMACHINE VALUES(@code,@name,@model,@plant,@line,@time," & isActive & ")"
         Dim cmd As New SqlCommand(sqlStr, cn)
+        cmd.Parameters.AddWithValue("@time", DateTime.Now)
         ' Nothing is sent as an empty string because a parameter whose value is Nothing counts as
         ' not supplied and the command fails.
         cmd.Parameters.AddWithValue("@code", If(_mCode, String.Empty))
@@ -122,8 +123,9 @@ Public Class Machine
 
         ' Code is the key and is never changed here; a machine with a new code needs delete then
         ' add.
-        Dim sqlStr As String = "UPDATE KMACHINE SET KMCHNAME = @name,KMCHMODEL = @model,KMCHPLANT = @plant,KMCHLINE = @line,KUPDTTIME = '" & DateTime.Now & "',KACTIVE = " & isActive & " WHERE KMCHCODE = @code"
+        Dim sqlStr As String = "UPDATE KMACHINE SET KMCHNAME = @name,KMCHMODEL = @model,KMCHPLANT = @plant,KMCHLINE = @line,KUPDTTIME = @time,KACTIVE = " & isActive & " WHERE KMCHCODE = @code"
         Dim cmd As New SqlCommand(sqlStr, cn)
+        cmd.Parameters.AddWithValue("@time", DateTime.Now)
         cmd.Parameters.AddWithValue("@name", If(_mName, String.Empty))
         cmd.Parameters.AddWithValue("@model", If(_mModel, String.Empty))
         cmd.Parameters.AddWithValue("@plant", If(_plant, String.Empty))

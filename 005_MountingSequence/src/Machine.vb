@@ -98,9 +98,8 @@ Public Class Machine
         myCommand.Parameters.AddWithValue("@model", If(_mModel, ""))
         myCommand.Parameters.AddWithValue("@plant", If(_plant, ""))
         myCommand.Parameters.AddWithValue("@line", If(_line, ""))
-        ' The timestamp is sent as text in the current culture's date format, so the stored form
-        ' depends on the PC's regional settings.
-        myCommand.Parameters.AddWithValue("@updtime", CStr(DateTime.Now))
+        ' The timestamp is sent as a typed date, so the PC's regional settings do not change it.
+        myCommand.Parameters.AddWithValue("@updtime", DateTime.Now)
         myCommand.Parameters.AddWithValue("@active", is_Active)
 
         Try
@@ -136,7 +135,7 @@ Public Class Machine
         myCommand.Parameters.AddWithValue("@model", If(_mModel, ""))
         myCommand.Parameters.AddWithValue("@plant", If(_plant, ""))
         myCommand.Parameters.AddWithValue("@line", If(_line, ""))
-        myCommand.Parameters.AddWithValue("@updtime", CStr(DateTime.Now))
+        myCommand.Parameters.AddWithValue("@updtime", DateTime.Now)
         myCommand.Parameters.AddWithValue("@active", is_Active)
         myCommand.Parameters.AddWithValue("@code", If(_mCode, ""))
 
