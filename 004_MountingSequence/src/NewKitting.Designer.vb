@@ -218,7 +218,7 @@ Partial Class NewKitting
         Me.btnKit.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btnKit.Font = New System.Drawing.Font("Calibri", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btnKit.ForeColor = System.Drawing.SystemColors.ControlLightLight
-        Me.btnKit.Location = New System.Drawing.Point(847, 15)
+        Me.btnKit.Location = New System.Drawing.Point(453, 11)
         Me.btnKit.Name = "btnKit"
         Me.btnKit.Size = New System.Drawing.Size(99, 40)
         Me.btnKit.TabIndex = 6
