@@ -138,6 +138,9 @@ Public Class NewKitting
             lblFam.Text = ""
             txtMC.Text = ""
             btnKit.Enabled = False
+            txtOperator.Text = ""
+            txtFeeder.Text = ""
+            PartLabel.Text = ""
             cmbLine.Enabled = True
             cmbModel.Enabled = False
             cmbType.Enabled = False
@@ -183,6 +186,8 @@ Public Class NewKitting
                         StatusPanel.BackColor = Color.Red
                         statuslabel.Text = "FEEDER NOT EXIST"
                         clear()
+                        txtFeeder.Text = ""
+                        PartLabel.Text = ""
                     End Try
                     txtSerial.Text = String.Empty
                     txtSerial.Focus()
