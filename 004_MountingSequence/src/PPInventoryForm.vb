@@ -296,14 +296,15 @@ Public Class PPInventoryForm
         Try
             conn.Open()
             adapter.SelectCommand() = myCommand
-            ' ds is cleared only after Open succeeds. A failed connection therefore leaves the
-            ' previous result in ds, and the grid fill that follows reads it. A failed Fill leaves
-            ' ds empty or partly filled.
+            ' ds is cleared only after Open succeeds. On any failure the Catch leaves ds with a
+            ' single empty table, so the grid fill that follows shows no rows.
             ds.Clear()
             adapter.Fill(ds)
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ds.Reset()
+            ds.Tables.Add("Table")
 
         Finally
             conn.Close()
@@ -337,6 +338,8 @@ Public Class PPInventoryForm
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ds.Reset()
+            ds.Tables.Add("Table")
 
         Finally
             conn.Close()
@@ -379,6 +382,8 @@ Public Class PPInventoryForm
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ds.Reset()
+            ds.Tables.Add("Table")
 
         Finally
             conn.Close()
@@ -418,6 +423,8 @@ Public Class PPInventoryForm
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ds.Reset()
+            ds.Tables.Add("Table")
 
         Finally
             conn.Close()
@@ -577,10 +584,10 @@ Public Class PPInventoryForm
                 fillDataGridView_inventory3()
             Else
                 If rawData Then
-                    ' The detail view reruns the stored part number and status, so text typed in
-                    ' the box does not filter it. statuses and currstat hold the same value while
+                    ' The detail view reruns the stored part number and status, filtered by the
+                    ' serial text typed in the box. statuses and currstat hold the same value while
                     ' rawData is True.
-                    fillDataSet_inventory(partnumber, statuses)
+                    fillDataSet_inventory(partnumber, txtSearch.Text, statuses)
                     dg_inventory.Columns.Clear()
                     initializeDG_inventory2(currstat)
                     fillDataGridView_inventory2(currstat)

@@ -306,12 +306,14 @@ Public Class PPInventoryForm2
 
             myConnection.Open()
             adapter.SelectCommand = myCommand
-            ' Clear runs only after Open succeeds. If Open throws, ds still holds the previous
-            ' result's rows.
+            ' Clear runs only after Open succeeds. On any failure the Catch leaves ds with one
+            ' empty table, so the grid fill that follows shows no rows.
             ds.Clear()
             adapter.Fill(ds)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ds.Reset()
+            ds.Tables.Add("Table")
         Finally
             myConnection.Close()
             myConnection.Dispose()
@@ -338,6 +340,8 @@ Public Class PPInventoryForm2
             adapter.Fill(ds)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ds.Reset()
+            ds.Tables.Add("Table")
         Finally
             myConnection.Close()
             myConnection.Dispose()
@@ -371,6 +375,8 @@ Public Class PPInventoryForm2
             adapter.Fill(ds)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ds.Reset()
+            ds.Tables.Add("Table")
         Finally
             myConnection.Close()
             myConnection.Dispose()
@@ -401,6 +407,8 @@ Public Class PPInventoryForm2
             adapter.Fill(ds)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ds.Reset()
+            ds.Tables.Add("Table")
         Finally
             myConnection.Close()
             myConnection.Dispose()
@@ -561,7 +569,7 @@ Public Class PPInventoryForm2
             ElseIf rawData Then
                 ' Reloads from the stored part number and status rather than from the grid,
                 ' because the grid no longer shows the totals row.
-                fillDataSet_inventory(partnumber, statuses)
+                fillDataSet_inventory(partnumber, txtSearch.Text, statuses)
                 dg_inventory.Columns.Clear()
                 initializeDG_inventory2(currstat)
                 fillDataGridView_inventory2(currstat)
