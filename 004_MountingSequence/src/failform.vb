@@ -14,6 +14,10 @@ Public Class failform
         x = (Me.Width / 2) - (Panel1.Width / 2)
         y = (Me.Height / 2) - (Panel1.Height / 2)
         Panel1.Location = New System.Drawing.Point(x, y)
+        ' Clicks on the panel's contents also close the warning.
+        For Each c As System.Windows.Forms.Control In Panel1.Controls
+            AddHandler c.Click, AddressOf Panel1_Click
+        Next
     End Sub
     Private Sub Panel1_Click(sender As System.Object, e As System.EventArgs) Handles Panel1.Click
         Me.Close()
