@@ -485,6 +485,8 @@ Public Class issuanceForm
 
                     Catch ex As Exception
                         MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    Finally
+                        cmod.Close()
                     End Try
 
                     'Issuing
@@ -516,7 +518,7 @@ Public Class issuanceForm
 
                             ' A scanned label may carry extra text. The 12 characters from the
                             ' GDM, G5B or G5D prefix onward are taken, otherwise the first 12.
-                            ' Input shorter than that throws.
+                            ' Fewer than 12 characters from a prefix onward throws.
                             If (str.Contains("GDM")) Then
                                 str = Trim(str).Substring(Trim(str).IndexOf("GDM"), 12)
 
@@ -583,7 +585,7 @@ Public Class issuanceForm
 
                                 End If
                             Else
-                                str = Trim(str).Substring(0, 12)
+                                str = Trim(str).Substring(0, Math.Min(12, Trim(str).Length))
 
                                 If Trim(str) = Trim(part.SolvimexPN) Then
 
@@ -654,7 +656,7 @@ Public Class issuanceForm
                                     Dim rcount As String = part.checkFifo(txtSerial.Text, txtPN.Text)
                                     If (rcount > 0) Then
                                         proceed = True
-                                        If MessageBox.Show("There are older " & rcount & " items that you need issuE21C103416e!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
+                                        If MessageBox.Show("There are older " & rcount & " items that you need issuE21C103416e!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = Windows.Forms.DialogResult.OK Then
                                             reset()
                                         End If
                                     Else
@@ -690,7 +692,7 @@ Public Class issuanceForm
                                     Dim rcount As String = part.checkFifo(txtSerial.Text, txtPN.Text)
                                     If (rcount > 0) Then
                                         proceed = True
-                                        If MessageBox.Show("There are older " & rcount & " items that you need issue!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
+                                        If MessageBox.Show("There are older " & rcount & " items that you need issue!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = Windows.Forms.DialogResult.OK Then
                                             reset()
                                         End If
                                     Else
@@ -707,7 +709,7 @@ Public Class issuanceForm
                                     Dim rcount As String = part.checkFifo(txtSerial.Text, txtPN.Text)
                                     If (rcount > 0) Then
                                         proceed = True
-                                        If MessageBox.Show("There are older " & rcount & " items that you need issue!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
+                                        If MessageBox.Show("There are older " & rcount & " items that you need issue!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = Windows.Forms.DialogResult.OK Then
                                             reset()
                                         End If
                                     Else
@@ -734,7 +736,7 @@ Public Class issuanceForm
         ' INV, INV-PDN and INV-SMT records go straight back to WHS with a line-rev-operator
         ' remark, without entering edit mode.
         If part.Status = "INV" Or part.Status = "INV-PDN" Or part.Status = "INV-SMT" Then
-            If part.updateStatus(txtSerial.Text, "WHS", cmbLine.SelectedItem.ToString & "-" & cmbRev.Text.ToString & "-" & txtOperator.Text) Then
+            If part.updateStatus(txtSerial.Text, "WHS", cmbLine.Text & "-" & cmbRev.Text.ToString & "-" & txtOperator.Text) Then
                 MessageBox.Show("Successfully Saved.", "Message", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             reset()
@@ -778,6 +780,8 @@ Public Class issuanceForm
             lblFam.Text = readermod.Item("modelFamily")
             cmod.Close()
         Catch ex As Exception
+        Finally
+            cmod.Close()
         End Try
         txtOperator.Focus()
     End Sub
@@ -819,6 +823,8 @@ Public Class issuanceForm
             readerpet.Close()
             cnpet.Close()
         Catch ex As Exception
+        Finally
+            cnpet.Close()
         End Try
 
         If txtPN.Text = "M705PCIS4000" Then

@@ -347,6 +347,8 @@ Public Class issuanceFormMobile
                 End If
             Catch ex As Exception
                 MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Finally
+                conn.Close()
             End Try
 
             Dim obj As New PartsRecords(txtSerial.Text)
@@ -370,7 +372,7 @@ Public Class issuanceFormMobile
                         ' Text containing GDM, G5B or G5D is cut to the 12 characters starting at
                         ' that marker. Other text keeps its first 12 characters. For example,
                         ' "12GDM123456789XYZ" becomes "GDM123456789". Fewer than 12 characters
-                        ' from the cut point makes Substring throw.
+                        ' from a marker onward makes Substring throw.
                         If toshPN.Contains("GDM") Then
                             toshPN = Trim(toshPN).Substring(Trim(toshPN).IndexOf("GDM"), 12)
                             If Trim(toshPN).Substring(Trim(toshPN).IndexOf("GDM"), 12) = Trim(obj.SolvimexPN) Then
@@ -410,7 +412,7 @@ Public Class issuanceFormMobile
                                 NotificationForm.ShowDialog()
                             End If
                         Else
-                            toshPN = Trim(toshPN).Substring(0, 12)
+                            toshPN = Trim(toshPN).Substring(0, Math.Min(12, Trim(toshPN).Length))
                             If Trim(toshPN) = Trim(obj.SolvimexPN) Then
                                 If checkMC(obj.SolvimexPN) = True Then
                                     hitmc = True
@@ -526,7 +528,7 @@ Public Class issuanceFormMobile
         ' Parts in any INV state go straight back to WHS with the current line, rev and operator,
         ' without entering edit mode.
         If obj.Status = "INV" Or obj.Status = "INV-PDN" Or obj.Status = "INV-SMT" Then
-            If obj.updateStatus(txtSerial.Text, "WHS", cmbLine.SelectedItem.ToString + "-" + cmbRev.Text.ToString + "-" + cbopetname.Text.ToString + "-" + txtOperator.Text) Then
+            If obj.updateStatus(txtSerial.Text, "WHS", cmbLine.Text + "-" + cmbRev.Text.ToString + "-" + cbopetname.Text.ToString + "-" + txtOperator.Text) Then
                 MessageBox.Show("Successfully Saved.", "Message", MessageBoxButtons.OK, MessageBoxIcon.Information)
             End If
             reset()
@@ -565,6 +567,8 @@ Public Class issuanceFormMobile
             conn.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            conn.Close()
         End Try
         txtOperator.Focus()
 
@@ -607,6 +611,8 @@ Public Class issuanceFormMobile
             conn.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            conn.Close()
         End Try
 
         ' For the solder paste part, the family is taken from the line's model. The family check

@@ -190,15 +190,16 @@ Public Class IssuanceTests
     End Sub
 
     ''' <summary>
-    ''' Update on an INV reel with no line chosen throws in its Click handler; the handler the
-    ''' program's start sets shows the unhandled-exception dialog, Ignore goes on, the reel stays.
+    ''' Save (the second Update) on a WHS reel with no line chosen throws in its Click handler; the
+    ''' handler the program's start sets shows the unhandled-exception dialog, Ignore goes on, the reel stays.
     ''' </summary>
     Public Shared Sub UpdateWithNoLineShowsErrorDialogAndGoesOn()
         Dim f = OpenMobile()
-        AddReel("MOB0000006", "GRM1885UPD", "AB1234567897", "INV", "Mobile")
+        AddReel("MOB0000006", "GRM1885UPD", "AB1234567897", "WHS", "Mobile")
         f.reset()
         Scan(f, "MOB0000006")
         f.cmbLine.SelectedIndex = -1
+        f.btnUpdate.PerformClick()
         ' For the click the program's handler stands alone, as in the program; Mono keeps the
         ' event's handlers in one field, and the runner's come back afterwards.
         Dim handlers = GetType(Application).GetField("ThreadException", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Static)
@@ -213,7 +214,7 @@ Public Class IssuanceTests
         End Try
         Check(Dialogs.Seen.Count = 1 AndAlso Dialogs.SeenText("NullReferenceException") AndAlso Dialogs.SeenText("btnUpdate_Click"), "dialogs: " & String.Join(" | ", Dialogs.Seen))
         Check(f.Visible AndAlso MyProject.Forms.mainForm.Visible, "the program did not go on")
-        Same("INV", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000006"), "status")
+        Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "MOB0000006"), "status")
         Same("", Scalar("SELECT Remarks FROM PartsRecords WHERE SerialNum = @p0", "MOB0000006"), "remarks")
         Exec("DELETE FROM PartsRecords WHERE SerialNum = @p0", "MOB0000006")
     End Sub
