@@ -15,10 +15,10 @@ Public Class makerCode
         conn = New SqlConnection(cnstr)
 
 
-        ' Refills MAKERCODELIST_KANBAN with the part's distinct maker codes, then emits one result
+        ' Fills a call-local #MAKERCODELIST_KANBAN with the part's distinct maker codes, then emits one result
         ' set per code found inside @partslot, e.g. "B12" within lot "AB12X". Only the first row
         ' is read, so when several codes match, the result follows the loop's unordered picks.
-        myQuery = "DECLARE @MAKERTEMPLATE as varchar(MAX)TRUNCATE TABLE [Solvimex2].[dbo].[MAKERCODELIST_KANBAN] INSERT INTO [Solvimex2].[dbo].[MAKERCODELIST_KANBAN] SELECT DISTINCT(makerCode) as makerCode FROM [Solvimex2].[dbo].[makerCode] WHERE Jalvivex_PN=@toshpn WHILE exists (SELECT * FROM [Solvimex2].[dbo].[MAKERCODELIST_KANBAN]) BEGIN SELECT @MAKERTEMPLATE = makerCode FROM [Solvimex2].[dbo].[MAKERCODELIST_KANBAN] IF (SELECT CHARINDEX(@MAKERTEMPLATE,@partslot)) <> 0 BEGIN (SELECT makerCode FROM [Solvimex2].[dbo].[makerCode] WHERE makerCode=@MAKERTEMPLATE) END DELETE FROM [Solvimex2].[dbo].[MAKERCODELIST_KANBAN] WHERE makerCode=@MAKERTEMPLATE END "
+        myQuery = "DECLARE @MAKERTEMPLATE as varchar(MAX) SELECT DISTINCT(makerCode) as makerCode INTO #MAKERCODELIST_KANBAN FROM [Solvimex2].[dbo].[makerCode] WHERE Jalvivex_PN=@toshpn WHILE exists (SELECT * FROM #MAKERCODELIST_KANBAN) BEGIN SELECT @MAKERTEMPLATE = makerCode FROM #MAKERCODELIST_KANBAN IF (SELECT CHARINDEX(@MAKERTEMPLATE,@partslot)) <> 0 BEGIN (SELECT makerCode FROM [Solvimex2].[dbo].[makerCode] WHERE makerCode=@MAKERTEMPLATE) END DELETE FROM #MAKERCODELIST_KANBAN WHERE makerCode=@MAKERTEMPLATE END "
 
         Dim cmd As New SqlCommand(myQuery, conn)
         cmd.Parameters.AddWithValue("@toshpn", If(toshpn, String.Empty))
@@ -31,8 +31,10 @@ Public Class makerCode
                 dr.Read()
                 makercode = dr("makerCode").ToString.ToUpper
             End If
+            dr.Close()
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
             conn.Close()
         End Try
 

@@ -180,11 +180,36 @@ Public Class Engine
         Dim t As List(Of Token) = Tokenize(sqlText)
         Dim i As Integer = 0
         Dim stmts As List(Of Stmt) = ParseList(t, i, False)
-        For Each s As Stmt In stmts
-            ExecStmt(s)
-            If flow = "RETURN" Then Exit For
-        Next
+        Dim temps As List(Of String) = If(params Is Nothing, Nothing, TempTables())
+        Try
+            For Each s As Stmt In stmts
+                ExecStmt(s)
+                If flow = "RETURN" Then Exit For
+            Next
+        Finally
+            ' A #table made inside sp_executesql ends with it.
+            If temps IsNot Nothing Then
+                For Each name As String In TempTables().Except(temps)
+                    Exec("DROP TABLE temp." & Bracket(name))
+                Next
+            End If
+        End Try
     End Sub
+
+    Private Function TempTables() As List(Of String)
+        Return RunSqlite("SELECT name FROM temp.sqlite_master WHERE type = 'table'").Rows.Select(Function(r) CStr(r(0))).ToList()
+    End Function
+
+    ' Where a SELECT puts its rows INTO a #table: the index of INTO, else -1.
+    Private Function TempInto(t As List(Of Token)) As Integer
+        Dim i As Integer = 1
+        While i < t.Count - 1
+            If t(i).IsOp("(") Then i = Match(t, i) + 1 : Continue While
+            If t(i).Kw("INTO") AndAlso t(i + 1).Text.StartsWith("#") Then Return i
+            i += 1
+        End While
+        Return -1
+    End Function
 
     Private Class Stmt
         Public Kind As String
@@ -381,8 +406,15 @@ Public Class Engine
                 End If
             Case "SELECT", "("
                 If first = "(" AndAlso Match(t, 0) = t.Count - 1 Then t = t.GetRange(1, t.Count - 2)
+                Dim into As Integer = TempInto(t)
                 If t.Count > 2 AndAlso t(1).Kind = TK.Var AndAlso t(2).IsOp("=") Then
                     SelectAssign(t)
+                ElseIf into > 0 Then
+                    Dim name As String = Bracket(t(into + 1).Text)
+                    Exec("CREATE TEMP TABLE " & name & " AS " & tr.Tr(t.Take(into).Concat(t.Skip(into + 2)).ToList()))
+                    Dim n As Long = CLng(RunSqlite("SELECT count(*) FROM temp." & name).Rows(0)(0))
+                    vars("__rowcount") = n
+                    Output.Add(New DoneInfo With {.Cmd = &HC1, .Count = n, .HasCount = Not noCount})
                 Else
                     Dim rs As ResultSet = ToResultSet(RunSqlite(tr.Tr(t)))
                     vars("__rowcount") = CLng(rs.Rows.Count)

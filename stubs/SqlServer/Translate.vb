@@ -236,7 +236,7 @@ Public Class Translator
             If tablePos Then Referenced.Add(schema)
             Return schema & "." & Bracket(p(2))
         End If
-        If p.Count = 1 Then Return If(bareSingle, p(0), Bracket(p(0)))
+        If p.Count = 1 Then Return If(bareSingle AndAlso Not p(0).StartsWith("#"), p(0), Bracket(p(0)))
         Return String.Join(".", p.Select(Function(x) If(x = "*", x, Bracket(x))))
     End Function
 
