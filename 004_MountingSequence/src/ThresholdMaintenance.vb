@@ -40,6 +40,7 @@ Public Class ThresholdMaintenance
             command = New SqlCommand("DELETE FROM PartsThreshold", conn)
             command.ExecuteNonQuery()
             For i = 0 To DataGridView1.RowCount - 1
+                If DataGridView1.Rows(i).IsNewRow Then Exit For
                 ' With no column list, the table must have exactly six columns, in the same order
                 ' as grid cells 0 to 5.
                 myQuery = "INSERT INTO PartsThreshold VALUES (@c0,@c1,@c2,@c3,@c4,@c5)"
@@ -55,7 +56,8 @@ Public Class ThresholdMaintenance
                 command.ExecuteNonQuery()
             Next
         Catch ex As Exception
-
+            MessageBox.Show(ex.Message)
+            Exit Sub
         Finally
             conn.Close()
             conn.Dispose()

@@ -27,6 +27,7 @@ Public Class partsstock
                 dg.Rows.Add(reader("SerialNum").ToString, reader("SolvimexPN").ToString, reader("SupplierPN").ToString, reader("MakerCode").ToString, reader("Description").ToString, reader("LotNO").ToString, reader("PrintedDate").ToString, reader("PrintedBy").ToString, reader("Status").ToString, reader("Qty").ToString, reader("InvoiceNum").ToString, reader("Family").ToString)
             End While
         Catch ex As Exception
+            MessageBox.Show(ex.Message)
         End Try
         conn.Close()
     End Sub
@@ -65,6 +66,7 @@ Public Class partsstock
                     dg.Rows.Add(reader("SerialNum").ToString, reader("SolvimexPN").ToString, reader("SupplierPN").ToString, reader("MakerCode").ToString, reader("Description").ToString, reader("LotNO").ToString, reader("PrintedDate").ToString, reader("PrintedBy").ToString, reader("Status").ToString, reader("Qty").ToString, reader("InvoiceNum").ToString, reader("Family").ToString)
                 End While
             Catch ex As Exception
+                MessageBox.Show(ex.Message)
             End Try
             conn.Close()
         End If
