@@ -26,14 +26,16 @@ Public Class sequential
     Private Sub cmbLine_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbLine.SelectedIndexChanged
         If cmbLine.Text <> vbNullString Then
             dgPN.Rows.Clear()
+            count1 = 0
+            complete = False
             lblrev.Text = New Mounting().getSettings(cmbLine.SelectedItem.ToString)
             getSeq.Text = New Mounting().getKseq(cmbLine.SelectedItem.ToString)
 
             Dim Model() As String = New Mounting().getSequencePN(cmbLine.SelectedItem.ToString)
             Try
                 ' Empty entries are skipped, but the array index is kept as the sequence number.
-                ' For example, {"A", "", "C"} gives rows with sequences 0 and 2. Only the row with
-                ' sequence 0 is exempt from the previous-row check.
+                ' For example, {"A", "", "C"} gives rows with sequences 0 and 2. Only the first
+                ' grid row is exempt from the previous-row check.
                 For i As Integer = 0 To Model.Length - 1
                     If Model(i) <> "" Then
                         dgPN.Rows.Add(Model(i), "", i)
@@ -102,8 +104,11 @@ Public Class sequential
             End If
             conn.Close()
         Catch ex As Exception
+            Timer1.Stop()
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             conn.Close()
+            Timer1.Start()
+            Exit Sub
         End Try
         Dim Tempdate As Date
         Tempdate = CDate(servertime)
@@ -254,7 +259,7 @@ Public Class sequential
                                 ' Rows after sequence 0 pass only when the grid row directly above
                                 ' already holds a material ID. Order is checked by grid position,
                                 ' not by the Sequence value, which can have gaps.
-                                If dgPN.Rows(i - 1).Cells(1).Value <> "" Then
+                                If i = 0 OrElse dgPN.Rows(i - 1).Cells(1).Value <> "" Then
                                     dgPN.Rows(i).Cells(1).Value = matid
                                     dgPN.Rows(i).Cells(0).Style.BackColor = Color.Green
                                     dgPN.Rows(i).Cells(1).Style.BackColor = Color.Green
