@@ -47,7 +47,7 @@ Public Class uploadMcSeq
         Dim StrContent As String = String.Empty
         Dim seq As New Sequence
         Dim columnArray() As String
-        Dim sr As StreamReader
+        Dim sr As StreamReader = Nothing
         Dim addHdr As Boolean = False
         Dim seqno As String = String.Empty
 
@@ -125,7 +125,11 @@ Public Class uploadMcSeq
             mcSeqForm.getSequence()
 
         Catch ex As Exception
-
+            MessageBox.Show("An error was encountered. " & ex.Message, "Upload Sequence", MessageBoxButtons.OK, MessageBoxIcon.Error)
+        Finally
+            If sr IsNot Nothing Then
+                sr.Close()
+            End If
         End Try
     End Sub
 End Class
