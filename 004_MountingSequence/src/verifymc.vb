@@ -19,6 +19,7 @@ Public Class verifymc
             If mc_code.ToUpper = txtmc.Text.ToUpper Then
                 success = True
             Else
+                success = False
                 NotificationForm.text = "Maker Code Mismatch"
                 NotificationForm.ShowDialog()
                 ' Clearing and refocusing the box lets the next scan replace the rejected code.
