@@ -2,18 +2,18 @@ Imports System.Data.SqlClient
 
 ''' <summary>
 ''' Opened when the operator answers Yes to "There are older N items are you sure you want to
-''' continue?" (verifymc, issuanceFormMobile). It lists the older WHS reels that checkFifo counted
+''' continue?" (verifypn, verifymc, issuanceFormMobile). It lists the older WHS reels that checkFifo counted
 ''' and lets the operator continue: Continue issues the scanned reel through issue2, Cancel leaves
 ''' everything as it is.
 ''' </summary>
 Public Class fifoverify
 
     ''' <summary>
-    ''' The issuance screen that asked: issuanceForm while its verifymc is open, otherwise the
-    ''' mobile screen when it is open.
+    ''' The issuance screen that asked: issuanceForm while its verifypn or verifymc is open,
+    ''' otherwise the mobile screen when it is open.
     ''' </summary>
     Private Function screen() As Form
-        If Not Application.OpenForms.OfType(Of verifymc)().Any(Function(f) f.Visible) Then
+        If Not Application.OpenForms.OfType(Of verifymc)().Any(Function(f) f.Visible) AndAlso Not Application.OpenForms.OfType(Of verifypn)().Any(Function(f) f.Visible) Then
             Dim mobile = Application.OpenForms.OfType(Of issuanceFormMobile)().FirstOrDefault()
             If mobile IsNot Nothing Then
                 Return mobile
@@ -68,6 +68,9 @@ Public Class fifoverify
         part.issue2(field("txtSerial"), field("txtPN"), Date.Parse(field("lblPDate")), loginForm.username, field("cmbLine"), field("cmbRev"), "", field("txtOperator"))
         MessageBox.Show("Parts Successfully Issued.", "Success")
         For Each v In Application.OpenForms.OfType(Of verifymc)().ToList()
+            v.Close()
+        Next
+        For Each v In Application.OpenForms.OfType(Of verifypn)().ToList()
             v.Close()
         Next
         f.reset()

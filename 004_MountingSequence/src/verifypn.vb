@@ -16,9 +16,8 @@ Public Class verifypn
     ''' </summary>
     Private Sub txtsecret_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtsecret.KeyDown
         If e.KeyCode = Keys.Enter Then
-            ' Taken from the raw scan before txtsecret is cut down to 12 characters. Later
-            ' chars(3) and chars(4) therefore index the full label, not the extracted part number.
-            ' Needs at least five characters.
+            ' Taken from the raw scan and refilled from the 12-character cut in each branch, so
+            ' chars(3) and chars(4) index the extracted part number.
             Dim chars() As Char = txtsecret.Text
             ' Built from the untrimmed, uncut scan text.
             Dim records As New PartsRecords(txtsecret.Text)
@@ -40,11 +39,12 @@ Public Class verifypn
                 ' becomes "GDM123456789". Fewer than 12 characters from the prefix onward throws
                 ' ArgumentOutOfRangeException.
                 txtsecret.Text = Trim(txtsecret.Text).Substring(Trim(txtsecret.Text).IndexOf("GDM"), 12)
+                chars = txtsecret.Text.ToCharArray()
                 ' The text was already cut to start with GDM, so IndexOf is 0 here and this
                 ' compares the 12 characters as they stand. txtpn is hidden and holds the expected
                 ' part number.
                 If (Trim(txtsecret.Text).Substring(Trim(txtsecret.Text).IndexOf("GDM"), 12)) = txtpn.Text.Trim Then
-                    ' For the Enterprise family, raw scan characters 3-4 of "46", "47" or "10"
+                    ' For the Enterprise family, part number characters 3-4 of "46", "47" or "10"
                     ' need maker-code verification. The form is hidden rather than closed, so its
                     ' instance and fields stay alive for that step.
                     If chars(3) = "4" And chars(4) = "6" And issuanceForm.txtFamily.Text = "Enterprise" Then
@@ -102,7 +102,7 @@ Public Class verifypn
                                 ans = True
                                 ' When older stock exists, nothing is recorded. This form stays
                                 ' open and issuanceForm is not reset.
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -150,7 +150,7 @@ Public Class verifypn
 
                             If myfifo > 0 Then
                                 proceed = True
-                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -175,7 +175,7 @@ Public Class verifypn
                             Dim fif As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If fif > 0 Then
                                 ans = True
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -200,9 +200,10 @@ Public Class verifypn
             ElseIf txtsecret.Text.Contains("G5B") Then
                 ' Same 12-character cut as the GDM branch, starting at G5B.
                 txtsecret.Text = Trim(txtsecret.Text).Substring(Trim(txtsecret.Text).IndexOf("G5B"), 12)
+                chars = txtsecret.Text.ToCharArray()
                 ' After the cut, G5B is at index 0, so this compares the cut text with txtpn.
                 If (Trim(txtsecret.Text).Substring(Trim(txtsecret.Text).IndexOf("G5B"), 12)) = txtpn.Text.Trim Then
-                    ' Same maker-code rule as the GDM branch, still reading the uncut scan.
+                    ' Same maker-code rule as the GDM branch, reading the cut part number.
                     If chars(3) = "4" And chars(4) = "6" And issuanceForm.txtFamily.Text = "Enterprise" Then
                         verifymc.Show()
                         Me.Hide()
@@ -244,7 +245,7 @@ Public Class verifypn
                             Dim fif As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If fif > 0 Then
                                 ans = True
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -282,7 +283,7 @@ Public Class verifypn
                             Dim myfifo As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If myfifo > 0 Then
                                 proceed = True
-                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -304,7 +305,7 @@ Public Class verifypn
                             Dim myfifo As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If myfifo > 0 Then
                                 fifo = True
-                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -327,8 +328,9 @@ Public Class verifypn
             ElseIf txtsecret.Text.Contains("G5D") Then
                 ' Same 12-character cut, starting at G5D.
                 txtsecret.Text = Trim(txtsecret.Text).Substring(Trim(txtsecret.Text).IndexOf("G5D"), 12)
+                chars = txtsecret.Text.ToCharArray()
                 If (Trim(txtsecret.Text).Substring(Trim(txtsecret.Text).IndexOf("G5D"), 12)) = txtpn.Text.Trim Then
-                    ' Same maker-code rule, reading the uncut scan.
+                    ' Same maker-code rule, reading the cut part number.
                     If chars(3) = "4" And chars(4) = "6" And issuanceForm.txtFamily.Text = "Enterprise" Then
                         verifymc.Show()
                         Me.Hide()
@@ -370,7 +372,7 @@ Public Class verifypn
                             Dim fif As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If fif > 0 Then
                                 ans = True
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -407,7 +409,7 @@ Public Class verifypn
                             Dim myfifo As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If myfifo > 0 Then
                                 proceed = True
-                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -431,7 +433,7 @@ Public Class verifypn
                             Dim myfifo As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If myfifo > 0 Then
                                 fifo = True
-                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -455,9 +457,10 @@ Public Class verifypn
                 ' With no known prefix, the part number is taken as the first 12 characters of the
                 ' trimmed scan. Shorter scans throw ArgumentOutOfRangeException.
                 txtsecret.Text = Trim(txtsecret.Text).Substring(0, 12)
+                chars = txtsecret.Text.ToCharArray()
                 ' Compares the trimmed 12 characters with the trimmed expected part number.
                 If Trim(txtsecret.Text) = txtpn.Text.Trim Then
-                    ' Same maker-code rule, reading the uncut scan.
+                    ' Same maker-code rule, reading the cut part number.
                     If chars(3) = "4" And chars(4) = "6" And issuanceForm.txtFamily.Text = "Enterprise" Then
                         verifymc.Show()
                         Me.Hide()
@@ -501,7 +504,7 @@ Public Class verifypn
                             Dim fif As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If fif > 0 Then
                                 ans = True
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -539,7 +542,7 @@ Public Class verifypn
                             Dim myfifo As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If myfifo > 0 Then
                                 proceed = True
-                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -561,7 +564,7 @@ Public Class verifypn
                             Dim myfifo As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If myfifo > 0 Then
                                 fifo = True
-                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
