@@ -185,7 +185,7 @@ Namespace DorvoNixTableAdapters
             Me._adapter.UpdateCommand.Connection = Me.Connection
             Me._adapter.UpdateCommand.CommandText = "UPDATE [dbo].[modelRoute] SET [modelno] = @modelno, [flowsequence] = @flowsequenc"& _ 
                 "e, [station] = @station, [skip] = @skip, [active] = @active, [lastStation] = @la"& _ 
-                "stStation, [lastupdate] = @lastupdate, [lastupdatedby] = @lastupdatedby WHERE (["& _ 
+                "stStation, [lastupdate] = @lastupdate, [lastupdatedby] = @lastupdatedby WHERE (("& _ 
                 "[modelno] = @Original_modelno) AND ((@IsNull_flowsequence = 1 AND [flowsequence] "& _ 
                 "IS NULL) OR ([flowsequence] = @Original_flowsequence)) AND ([station] = @Origina"& _ 
                 "l_station) AND ((@IsNull_skip = 1 AND [skip] IS NULL) OR ([skip] = @Original_ski"& _ 
