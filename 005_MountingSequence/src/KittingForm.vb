@@ -81,7 +81,14 @@ Public Class kittingForm
     End Sub
     Private Sub fillDataGridView()
         Dim i As Integer = 0
+        Dim loading As Double
         dgKitting.Rows.Clear()
+        If ds.Tables.Count = 0 Then Return
+        If Not Double.TryParse(txtLoading.Text, loading) Then
+            btnPrint.Enabled = False
+            MessageBox.Show("Loading quantity must be a number.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Return
+        End If
         For i = 0 To ds.Tables(0).Rows.Count - 1
             dgKitting.Rows.Add()
             dgKitting.Rows(i).Cells(0).Value = Trim(ds.Tables(0).Rows(i)("KSQPARTNO"))
@@ -91,8 +98,8 @@ Public Class kittingForm
             dgKitting.Rows(i).Cells(4).Value = Trim(ds.Tables(0).Rows(i)("KSQFSBSQTY"))
             dgKitting.Rows(i).Cells(5).Value = Trim(ds.Tables(0).Rows(i)("SPQ"))
             ' Initial quantity is loading quantity times usage, e.g. loading 50 and usage 2 give
-            ' 100. Double.Parse throws if either text is not a number.
-            dgKitting.Rows(i).Cells(6).Value = Double.Parse(txtLoading.Text) * Double.Parse(Trim(ds.Tables(0).Rows(i)("KSQFSBSQTY")))
+            ' 100. Double.Parse throws if the usage text is not a number.
+            dgKitting.Rows(i).Cells(6).Value = loading * Double.Parse(Trim(ds.Tables(0).Rows(i)("KSQFSBSQTY")))
             ' EOH starts at 0 for every part.
             dgKitting.Rows(i).Cells(7).Value = 0
         Next
@@ -132,6 +139,8 @@ Public Class kittingForm
                 btnPrint.Enabled = False
             End If
         Catch ex As Exception
+            ds.Clear()
+            btnPrint.Enabled = False
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
             ' Closing in Finally frees the connection even when Fill throws.
@@ -287,10 +296,9 @@ Public Class kittingForm
                     ' If a row fails, rows already written stay written and the report is not
                     ' opened.
                     For i = 0 To dgKitting.RowCount - 1
-                        ' The UPDATE matches on REV and PARTNO only, so every KITTING row with
-                        ' that revision and part is changed, whatever its account, line, model or
-                        ' type.
-                        myQuery = "UPDATE KITTING SET USAGE = @usage, SPQ = @spq,OPERATOR = @operator,KITTINGDATE = GETDATE(), QTY = @qty WHERE REV = @rev AND PARTNO = @partno "
+                        ' The UPDATE matches on revision, part, account, line, model and type, so
+                        ' only rows of this selection are changed.
+                        myQuery = "UPDATE KITTING SET USAGE = @usage, SPQ = @spq,OPERATOR = @operator,KITTINGDATE = GETDATE(), QTY = @qty WHERE REV = @rev AND PARTNO = @partno AND ACCOUNT = @account AND LINE = @line AND MODEL = @model AND TYPE = @type "
                         myCommand = New SqlCommand(myQuery, conn)
                         myCommand.Parameters.AddWithValue("@usage", dgKitting.Rows(i).Cells(4).Value.ToString)
                         myCommand.Parameters.AddWithValue("@spq", dgKitting.Rows(i).Cells(5).Value.ToString)
@@ -298,6 +306,10 @@ Public Class kittingForm
                         myCommand.Parameters.AddWithValue("@qty", dgKitting.Rows(i).Cells(6).Value.ToString)
                         myCommand.Parameters.AddWithValue("@rev", cmbRev.SelectedItem.ToString)
                         myCommand.Parameters.AddWithValue("@partno", dgKitting.Rows(i).Cells(0).Value.ToString)
+                        myCommand.Parameters.AddWithValue("@account", If(cmbSeq.SelectedItem, ""))
+                        myCommand.Parameters.AddWithValue("@line", If(cmbLine.SelectedItem, ""))
+                        myCommand.Parameters.AddWithValue("@model", If(cmbModel.SelectedItem, ""))
+                        myCommand.Parameters.AddWithValue("@type", If(cmbType.SelectedItem, ""))
                         myCommand.ExecuteNonQuery()
 
                     Next
@@ -310,6 +322,7 @@ Public Class kittingForm
                     kittedReportForm.revision = cmbRev.SelectedItem
                     kittedReportForm.MdiParent = mainForm
                     kittedReportForm.Show()
+                    reset()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
@@ -352,6 +365,7 @@ Public Class kittingForm
                     kittedReportForm.revision = cmbRev.SelectedItem
                     kittedReportForm.MdiParent = mainForm
                     kittedReportForm.Show()
+                    reset()
                 Catch ex As Exception
                     MessageBox.Show(ex.Message, "Error insert", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Finally
@@ -361,9 +375,8 @@ Public Class kittingForm
 
             End If
         End If
-        ' This reset runs every time, even if checkRows refused or the save failed, so all
-        ' selections and the grid are cleared.
-        reset()
+        ' The reset runs only after a successful save, so a refused or failed save keeps the
+        ' selections and the grid.
     End Sub
 
     Private Sub releaseObject(ByVal obj As Object)
@@ -409,6 +422,7 @@ Public Class kittingForm
     Private Sub SaveFileDialog_FileOk(ByVal sender As Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles SaveFileDialog.FileOk
         ' Start Excel and get Application object.
         xlApp = New Microsoft.Office.Interop.Excel.ApplicationClass
+        Try
 
         ' Get a new workbook.
         xlWorkBook = xlApp.Workbooks.Add(misValue)
@@ -417,10 +431,13 @@ Public Class kittingForm
         xlWorkSheet = xlWorkBook.Sheets("Sheet1")
 
         xlWorkSheet.Cells(1, 1) = "Part No"
-        xlWorkSheet.Cells(1, 2) = "Description"
-        xlWorkSheet.Cells(1, 3) = "Usage"
-        xlWorkSheet.Cells(1, 4) = "SPQ"
-        xlWorkSheet.Cells(1, 5) = "Quantity"
+        xlWorkSheet.Cells(1, 2) = "Machine"
+        xlWorkSheet.Cells(1, 3) = "Feeder"
+        xlWorkSheet.Cells(1, 4) = "Description"
+        xlWorkSheet.Cells(1, 5) = "Usage"
+        xlWorkSheet.Cells(1, 6) = "SPQ"
+        xlWorkSheet.Cells(1, 7) = "Quantity"
+        xlWorkSheet.Cells(1, 8) = "EOH"
 
         For i1 = 0 To dgKitting.RowCount - 1
             For j = 0 To dgKitting.ColumnCount - 1
@@ -433,11 +450,14 @@ Public Class kittingForm
         xlWorkSheet.SaveAs(SaveFileDialog.FileName)
 
         xlWorkBook.Close()
+        Finally
+        xlApp.DisplayAlerts = False
         xlApp.Quit()
 
         releaseObject(xlApp)
         releaseObject(xlWorkBook)
         releaseObject(xlWorkSheet)
+        End Try
     End Sub
 
     Private Sub cmbLine_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLine.SelectedIndexChanged
@@ -464,8 +484,10 @@ Public Class kittingForm
         ' loading quantity is entered and all five lists have a selection.
         If txtLoading.Text <> "" And cmbSeq.SelectedItem <> "" And cmbLine.SelectedItem <> "" And cmbModel.SelectedItem <> "" And cmbType.SelectedItem <> "" And cmbRev.SelectedItem <> "" Then
 
-            ' fillDataGridView reads ds.Tables(0), so ds must be filled first. When kitted is
-            ' True, whatever ds already holds is shown again without a new query.
+            ' fillDataGridView reads ds.Tables(0), so ds must be filled first. Saved rows are
+            ' looked up first; the sequence query runs only when none are found.
+            kitted = False
+            fillDataSetKitted()
             If Not kitted Then
                 fillDataSet()
 

@@ -7,6 +7,8 @@
 
 Public Class Application
     Public ReadOnly Property Workbooks As New Workbooks
+    ''' <summary>Kept only as a value: this stand-in never asks anything on Quit.</summary>
+    Public Property DisplayAlerts As Boolean = True
 
     Public Sub Quit()
         Workbooks.List.Clear()
