@@ -193,9 +193,9 @@ Public Class Sequence
         cmdIns.Parameters.AddWithValue("@checkby", If(_ksqcheckby, ""))
         cmdIns.Parameters.AddWithValue("@chkdate", If(_ksqchkdate, ""))
         cmdIns.Parameters.AddWithValue("@model", If(_ksqmodel, ""))
-        ' The update time is always the current local time, not the updtime property, converted
-        ' with CStr, so its text format follows the current culture.
-        cmdIns.Parameters.AddWithValue("@updtime", CStr(DateTime.Now))
+        ' The update time is always the current local time, not the updtime property, sent as a
+        ' typed date value.
+        cmdIns.Parameters.AddWithValue("@updtime", DateTime.Now)
         Try
             cn.Open()
             cmdIns.ExecuteNonQuery()

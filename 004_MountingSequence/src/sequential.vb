@@ -201,10 +201,9 @@ Public Class sequential
                                                 cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
                                                 cmb.Parameters.AddWithValue("@Result", "FAIL")
                                                 cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                                ' DateScan is the local clock formatted by the
-                                                ' current culture, while the hourly check reads the
-                                                ' server clock.
-                                                cmb.Parameters.AddWithValue("@DateScan", CStr(Date.Now))
+                                                ' DateScan is the local clock, while the hourly
+                                                ' check reads the server clock.
+                                                cmb.Parameters.AddWithValue("@DateScan", Date.Now)
                                                 cmb.ExecuteNonQuery()
                                                 conn.Close()
                                             Else
@@ -218,7 +217,7 @@ Public Class sequential
                                                 cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
                                                 cmb.Parameters.AddWithValue("@Result", "FAIL")
                                                 cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                                cmb.Parameters.AddWithValue("@DateScan", CStr(Date.Now))
+                                                cmb.Parameters.AddWithValue("@DateScan", Date.Now)
                                                 cmb.ExecuteNonQuery()
                                                 conn.Close()
                                             End If
@@ -246,7 +245,7 @@ Public Class sequential
                                     cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(i).Cells(2).Value)
                                     cmb.Parameters.AddWithValue("@Result", "PASS")
                                     cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                    cmb.Parameters.AddWithValue("@DateScan", CStr(Date.Now))
+                                    cmb.Parameters.AddWithValue("@DateScan", Date.Now)
                                     cmb.ExecuteNonQuery()
                                     conn.Close()
                                     ' The box is cleared only on a pass. After a fail the scanned
@@ -275,7 +274,7 @@ Public Class sequential
                                     cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(i).Cells(2).Value)
                                     cmb.Parameters.AddWithValue("@Result", "PASS")
                                     cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                    cmb.Parameters.AddWithValue("@DateScan", CStr(Date.Now))
+                                    cmb.Parameters.AddWithValue("@DateScan", Date.Now)
                                     cmb.ExecuteNonQuery()
                                     conn.Close()
                                     txtDID.Text = ""
@@ -302,7 +301,7 @@ Public Class sequential
                                                 cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
                                                 cmb.Parameters.AddWithValue("@Result", "FAIL")
                                                 cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                                cmb.Parameters.AddWithValue("@DateScan", CStr(Date.Now))
+                                                cmb.Parameters.AddWithValue("@DateScan", Date.Now)
                                                 cmb.ExecuteNonQuery()
                                                 conn.Close()
                                             Else
@@ -316,7 +315,7 @@ Public Class sequential
                                                 cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
                                                 cmb.Parameters.AddWithValue("@Result", "FAIL")
                                                 cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                                cmb.Parameters.AddWithValue("@DateScan", CStr(Date.Now))
+                                                cmb.Parameters.AddWithValue("@DateScan", Date.Now)
                                                 cmb.ExecuteNonQuery()
                                                 conn.Close()
                                             End If

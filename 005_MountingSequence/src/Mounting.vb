@@ -155,8 +155,8 @@ Public Class Mounting
         End If
 
         myCommand = New SqlCommand(strSQL, myConnection)
-        ' The date is sent as text in the current culture's format.
-        myCommand.Parameters.AddWithValue("@mdate", CStr(mDate))
+        ' The date is sent as a typed date value.
+        myCommand.Parameters.AddWithValue("@mdate", mDate)
         myCommand.Parameters.AddWithValue("@machine", If(machine, ""))
         myCommand.Parameters.AddWithValue("@revision", If(revision, ""))
         myCommand.Parameters.AddWithValue("@feeder", If(feeder, ""))
@@ -208,7 +208,7 @@ Public Class Mounting
             strSQL = "INSERT INTO kmounting_hist VALUES (@mdate,@machine,@revision,@feeder,@partno,@quantity,@lotnumber,@moperator,@verify,@threepl + @remarks)"
         End If
         myCommand = New SqlCommand(strSQL, myConnection)
-        myCommand.Parameters.AddWithValue("@mdate", CStr(mDate))
+        myCommand.Parameters.AddWithValue("@mdate", mDate)
         myCommand.Parameters.AddWithValue("@machine", If(machine, ""))
         myCommand.Parameters.AddWithValue("@revision", If(revision, ""))
         myCommand.Parameters.AddWithValue("@feeder", If(feeder, ""))

@@ -76,9 +76,8 @@ Public Class PartsPrep
         ' invoice, operator.
         strSQL = "INSERT INTO kparts_pp VALUES (@mdate,@partno,@quantity,@lotnumber,@invoice,@moperator)"
         myCommand = New SqlCommand(strSQL, myConnection)
-        ' The date is sent as text in the current culture's format, so the stored form follows the
-        ' PC's regional settings.
-        myCommand.Parameters.AddWithValue("@mdate", CStr(mDate))
+        ' The date is sent as a typed date value.
+        myCommand.Parameters.AddWithValue("@mdate", mDate)
         myCommand.Parameters.AddWithValue("@partno", If(partNo, ""))
         ' The quantity is passed as a Double without rounding, so fractional amounts reach the
         ' table as entered.

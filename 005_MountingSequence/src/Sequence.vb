@@ -47,9 +47,9 @@ Public Class Sequence
         cmd.Parameters.AddWithValue("@checkby", If(_ksqcheckby, String.Empty))
         cmd.Parameters.AddWithValue("@chkdate", If(_ksqchkdate, String.Empty))
         cmd.Parameters.AddWithValue("@model", If(_ksqmodel, String.Empty))
-        ' The update time is always the current clock, turned to text with the current culture.
+        ' The update time is always the current clock, sent as a typed date value.
         ' The updtime property is never used here.
-        cmd.Parameters.AddWithValue("@updtime", CStr(Date.Now))
+        cmd.Parameters.AddWithValue("@updtime", Date.Now)
         cmd.Parameters.AddWithValue("@line", If(_ksqline, String.Empty))
         cmd.Parameters.AddWithValue("@seqno", If(_kseqno, String.Empty))
         Try

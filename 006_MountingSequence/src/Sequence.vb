@@ -258,8 +258,8 @@ Public Class Sequence
         cmd.Parameters.AddWithValue("@checkby", If(_ksqcheckby, ""))
         cmd.Parameters.AddWithValue("@chkdate", If(_ksqchkdate, ""))
         cmd.Parameters.AddWithValue("@model", If(_ksqmodel, ""))
-        ' The time is stored as text in the current culture's date format, not as a SQL datetime.
-        cmd.Parameters.AddWithValue("@updtime", CStr(DateTime.Now))
+        ' The time is sent as a typed date value.
+        cmd.Parameters.AddWithValue("@updtime", DateTime.Now)
         cmd.Parameters.AddWithValue("@line", If(_ksqline, ""))
         cmd.Parameters.AddWithValue("@seqno", If(_kseqno, ""))
         Try

@@ -208,9 +208,8 @@ Public Class Mounting
         ' All fifteen parameters are added whatever statement was chosen; ones it does not
         ' reference are sent but unused.
         Dim cmd As New SqlCommand(query, cnx)
-        ' CStr formats the date with the current culture, so the server must be able to convert
-        ' that text for the date column.
-        cmd.Parameters.AddWithValue("@date", CStr(mDate))
+        ' The date is sent as a typed date value.
+        cmd.Parameters.AddWithValue("@date", mDate)
         ' NoNull is needed because a parameter whose value is Nothing counts as not supplied and
         ' the command fails.
         cmd.Parameters.AddWithValue("@machine", NoNull(machine))
@@ -287,7 +286,7 @@ Public Class Mounting
         End If
 
         Dim cmd As New SqlCommand(query, cnx)
-        cmd.Parameters.AddWithValue("@date", CStr(mDate))
+        cmd.Parameters.AddWithValue("@date", mDate)
         cmd.Parameters.AddWithValue("@machine", NoNull(machine))
         cmd.Parameters.AddWithValue("@revision", NoNull(revision))
         cmd.Parameters.AddWithValue("@feeder", NoNull(feeder))
