@@ -58,13 +58,14 @@ Public Class PCB
         cmdx.Parameters.AddWithValue("@lastupdate", lastupdate)
         cmdx.Parameters.AddWithValue("@lastupdatedby", If(lastupdatedby, String.Empty))
 
-        ' Failures only show a message. The caller gets no result to tell whether the row was
+        ' Failures show a message and are then rethrown, so the caller can tell the row was not
         ' written.
         Try
             con1.Open()
             cmdx.ExecuteNonQuery()
         Catch ex As exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Throw
         Finally
             con1.Close()
             con1.Dispose()

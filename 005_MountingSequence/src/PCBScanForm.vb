@@ -58,7 +58,11 @@ Public Class PCBScanForm
                 p.serialno = txtSerialno.Text
                 p.lastupdate = dtNow.Value
                 p.lastupdatedby = txtOperator.Text
-                p.add()
+                Try
+                    p.add()
+                Catch ex As Exception
+                    Exit Sub
+                End Try
                 ' If add throws, clear is skipped and the scanned serial stays in txtStart.
                 clear()
                 txtStart.Focus()
