@@ -92,6 +92,7 @@ Public Class PPInventoryForm
         Dim i As Integer = 0
 
         dg_inventory.Rows.Clear()
+        If ds.Tables.Count = 0 Then Exit Sub
         For i = 0 To ds.Tables(0).Rows.Count - 1
             row = dg_inventory.Rows.Add()
             ' The index from Rows.Add is reused for the dataset row; it matches i only because the
