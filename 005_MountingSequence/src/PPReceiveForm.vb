@@ -111,11 +111,11 @@ Public Class PPReceiveForm
         myCommand.Parameters.AddWithValue("@partNo", partNumber)
 
         Try
-            con.Open()
-            adapter.SelectCommand = myCommand
             ' Emptied before Fill so rows of the previously scanned part do not mix into this
             ' part's list.
             ds.Clear()
+            con.Open()
+            adapter.SelectCommand = myCommand
             adapter.Fill(ds)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -130,6 +130,7 @@ Public Class PPReceiveForm
         ' The grid is emptied first, so the index returned by Rows.Add equals the loop index and
         ' addresses the matching data row.
         dg_inventory.Rows.Clear()
+        If ds.Tables.Count = 0 Then Return
 
         For i = 0 To ds.Tables(0).Rows.Count - 1
             row = dg_inventory.Rows.Add()
