@@ -106,6 +106,7 @@ Public Class PPReturnForm
             adapter.Fill(ds)
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            ds.Clear()
         Finally
             conn.Close()
             conn.Dispose()
@@ -116,6 +117,7 @@ Public Class PPReturnForm
     Private Sub fillDataGridView_inventory()
         Dim ctr As Integer = 0
         dg_inventory.Rows.Clear()
+        If ds.Tables.Count = 0 Then Return
         For ctr = 0 To ds.Tables(0).Rows.Count - 1
             ' The grid was just cleared, so the index Rows.Add returns equals ctr and also indexes
             ' the dataset row.
@@ -177,7 +179,7 @@ Public Class PPReturnForm
             End If
 
             ' Saves as soon as the last missing field arrives, whatever order the scans come in.
-            If isComplete() = True Then
+            If isComplete() = True AndAlso IsNumeric(txtQuantity.Text) Then
                 ' code for adding to db
                 objParts = New PartsPrep
                 objParts.partNo = txtPartNo.Text
@@ -200,7 +202,7 @@ Public Class PPReturnForm
     Private Sub txtQuantity_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtQuantity.KeyUp
         If e.KeyCode = Keys.Enter Then
             ' Same save as the scan handler, for a quantity typed into txtQuantity directly.
-            If isComplete() = True Then
+            If isComplete() = True AndAlso IsNumeric(txtQuantity.Text) Then
                 ' code for adding to db
                 Dim objParts As New PartsPrep
                 objParts.partNo = txtPartNo.Text
