@@ -289,7 +289,7 @@ Public Class PartsRecords
         Dim myquery As String
         Dim cmd1 As SqlCommand
 
-        Dim res As Boolean = True
+        Dim res As Boolean = False
 
         Try
             con1.Open()
@@ -300,6 +300,7 @@ Public Class PartsRecords
 
             cmd1.ExecuteNonQuery()
 
+            res = True
 
         Catch ex As exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

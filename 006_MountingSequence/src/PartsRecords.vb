@@ -560,7 +560,7 @@ Public Class PartsRecords
         Dim cmd As SqlCommand
         Dim sql As String
         Dim reader As SqlDataReader
-        Dim result1 As Boolean = True
+        Dim result1 As Boolean = False
 
         Try
             cn.Open()
