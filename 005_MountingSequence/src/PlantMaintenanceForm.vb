@@ -143,6 +143,9 @@ Public Class PlantMaintenanceForm
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If ds.Tables.Count = 0 Then ds.Tables.Add("Table")
+            i = 0
+            limit = ds.Tables(0).Rows.Count - 1
         Finally
             con.Close()
             con.Dispose()
