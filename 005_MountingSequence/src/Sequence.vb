@@ -112,7 +112,7 @@ Public Class Sequence
         ' The highest number is found by string order. Five-digit zero padding makes string order
         ' match numeric order, for example "X-00099" before "X-00100".
         Dim query As String = "SELECT TOP 1 KSEQUENCENO FROM KSEQUENCE_HEADER WHERE KSEQUENCENO" & _
-                              " LIKE @code + '%' ORDER BY KSEQUENCENO DESC"
+                              " LIKE @code + '-%' ORDER BY KSEQUENCENO DESC"
 
         Dim cmd As New SqlCommand(query, cn)
         cmd.Parameters.AddWithValue("@code", If(code, String.Empty))
@@ -526,10 +526,9 @@ Public Class Sequence
         Try
             cn.Open()
             Dim dr As SqlDataReader = cmd.ExecuteReader()
-            dr.Read()
             ' Status 1 counts as verified, and any other value counts as not verified. If an
             ' exception occurs, the function returns its default, False.
-            If dr("KSQSTATUS") = 1 Then
+            If dr.Read() AndAlso dr("KSQSTATUS") = 1 Then
                 isVerified = True
             Else
                 isVerified = False
