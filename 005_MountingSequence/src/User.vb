@@ -195,6 +195,17 @@ Public Class User
         End Try
     End Function
 
+    Private Function user_exists(ByVal name As String) As Boolean
+        Using sqlConnection As New SqlConnection(cnstr)
+            Dim command As New SqlCommand("SELECT * FROM Users WHERE username = @username AND active = 1", sqlConnection)
+            command.Parameters.AddWithValue("@username", If(name, String.Empty))
+            sqlConnection.Open()
+            Using reader As SqlDataReader = command.ExecuteReader()
+                Return reader.HasRows
+            End Using
+        End Using
+    End Function
+
     Public Sub add(ByVal username As String, ByVal password As String, ByVal employeecode As String, ByVal type As String, ByVal isActive As Boolean)
         Dim sqlConnection As New SqlConnection(cnstr)
         Dim active As Integer = 0
@@ -205,7 +216,7 @@ Public Class User
             active = 0
         End If
 
-        Dim sql As String = "INSERT INTO Users VALUES(@username,@password,@employeecode,@type,@active)"
+        Dim sql As String = "INSERT INTO Users (username,password,employeecode,authentication,active) VALUES(@username,@password,@employeecode,@type,@active)"
         Dim command As New SqlCommand(sql, sqlConnection)
         command.Parameters.AddWithValue("@username", If(username, String.Empty))
         command.Parameters.AddWithValue("@password", If(password, String.Empty))
@@ -216,7 +227,7 @@ Public Class User
         Try
             sqlConnection.Open()
 
-            If check_user() = False Then
+            If user_exists(username) = False Then
                 command.ExecuteNonQuery()
                 MessageBox.Show("Successfully Saved.", "System User", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
@@ -271,7 +282,7 @@ Public Class User
         Try
             sqlConnection.Open()
 
-            If check_user() = True Then
+            If user_exists(username) = True Then
                 command.ExecuteNonQuery()
                 MessageBox.Show("Successfully Deleted.", "System User", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
