@@ -137,6 +137,10 @@ Public Class machineForm
             limit = ds.Tables(0).Rows.Count - 1
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            ds.Clear()
+            If ds.Tables.Count = 0 Then ds.Tables.Add(SqlDataAdapter.DefaultSourceTableName)
+            i = 0
+            limit = -1
         Finally
             conn.Close()
             conn.Dispose()
@@ -450,7 +454,7 @@ Public Class machineForm
     Private Sub txtUsername_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMchCode.KeyUp
 
         ' Enter in the code box runs the same lookup as the GO button.
-        If e.KeyCode = Windows.Forms.Keys.Enter Then
+        If e.KeyCode = Windows.Forms.Keys.Enter AndAlso btn_find.Visible Then
             oldMchCode = txtMchCode.Text
             retrieve(oldMchCode)
         End If
