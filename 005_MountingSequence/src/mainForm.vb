@@ -88,6 +88,8 @@ Public Class mainForm
                     issuanceForm.Close()
                 Case "kittedReportForm"
                     kittedReportForm.Close()
+                Case "partsForm"
+                    partsForm.Close()
             End Select
         Catch ex As Exception
 
