@@ -13,6 +13,7 @@ Public Class mcSeqForm
     Dim oldMchName As String = String.Empty
     Dim addMode, editMode As Integer
     Dim currseq As String
+    Dim saveOk As Boolean
 
 
     ''' <summary>
@@ -122,6 +123,9 @@ Public Class mcSeqForm
         myCommand.Parameters.AddWithValue("@rev", If(rev, String.Empty))
         Dim sqno As String
         Try
+            ' Fill appends to the existing table, so the rows of the last loaded sequence must be
+            ' cleared first, before the header lookup can fail.
+            ds.Clear()
             conn.Open()
             dr = myCommand.ExecuteReader()
             dr.Read()
@@ -136,9 +140,6 @@ Public Class mcSeqForm
             myCommand = New SqlCommand(myQuery, conn)
             myCommand.Parameters.AddWithValue("@seqno", If(sqno, String.Empty))
             adapter.SelectCommand = myCommand
-            ' Fill appends to the existing table, so the rows of the last loaded sequence must be
-            ' cleared first.
-            ds.Clear()
             adapter.Fill(ds)
             i = 0
             limit = ds.Tables.Item(0).Rows.Count - 1
@@ -299,6 +300,8 @@ Public Class mcSeqForm
     ''' </summary>
     Private Sub cmbSeq_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbSeq.SelectedIndexChanged
         dg_mtSeq.Rows.Clear()
+        clear()
+        toNormalMode()
         getLines()
     End Sub
 
@@ -340,6 +343,9 @@ Public Class mcSeqForm
             End If
 
         Catch ex As Exception
+            MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            dg_mtSeq.Rows.Clear()
+            clear()
             toNormalMode()
         End Try
     End Sub
@@ -394,7 +400,7 @@ Public Class mcSeqForm
     End Sub
 
     ''' <summary>
-    ''' Account and revision combos are locked while editing, so currseq keeps matching the rows
+    ''' The selection combos are locked while editing, so currseq keeps matching the rows
     ''' being edited until save or revert.
     ''' </summary>
     Public Sub toEditMode()
@@ -429,11 +435,17 @@ Public Class mcSeqForm
     Private Sub enableControls()
         cmbRev.Enabled = True
         cmbSeq.Enabled = True
+        cmbLine.Enabled = True
+        cmbModel.Enabled = True
+        cmbType.Enabled = True
     End Sub
 
     Private Sub disableControls()
         cmbRev.Enabled = False
         cmbSeq.Enabled = False
+        cmbLine.Enabled = False
+        cmbModel.Enabled = False
+        cmbType.Enabled = False
     End Sub
 
     Private Sub clear()
@@ -521,7 +533,8 @@ Public Class mcSeqForm
         ' Saving first clears checked-by and check date. Any saved edit therefore removes
         ' approval, and the sequence has to be approved again. Nothing is written when disApprove
         ' returns False.
-        If sequence.disApprove Then
+        saveOk = sequence.disApprove
+        If saveOk Then
             ' The detail rows are replaced, not updated: all are deleted, then every grid row is
             ' added back.
             sequence.deleteDetail()
@@ -549,8 +562,13 @@ Public Class mcSeqForm
         If MessageBox.Show("Are you sure you want to save the updates to this Sequence Number: " & cmbSeq.SelectedItem & " with Revision Number: " & cmbRev.SelectedItem & "?", "Save Sequence Number", _
                    MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
             save()
+            If Not saveOk Then
+                MessageBox.Show("The updates could not be saved.", "Save Sequence Number", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                Return
+            End If
             MessageBox.Show("Successfully Saved.", "Save Sequence Number", MessageBoxButtons.OK, MessageBoxIcon.Information)
             toNormalMode()
+            enableControls()
             ' Reloads the grid and verification fields. Since save cleared the approval, Quality
             ' Control and Administrator users get the approve button back.
             find()
@@ -584,16 +602,22 @@ Public Class mcSeqForm
 
     Private Sub cmbLine_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbLine.SelectedIndexChanged
         dg_mtSeq.Rows.Clear()
+        clear()
+        toNormalMode()
         getModels()
     End Sub
 
     Private Sub cmbModel_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbModel.SelectedIndexChanged
         dg_mtSeq.Rows.Clear()
+        clear()
+        toNormalMode()
         getTypes()
     End Sub
 
     Private Sub cmbType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmbType.SelectedIndexChanged
         dg_mtSeq.Rows.Clear()
+        clear()
+        toNormalMode()
         getRevisions()
     End Sub
 End Class
