@@ -21,11 +21,12 @@ Public Class myMessageBox
     End Sub
 
     Public Shared Sub Show(ByVal Message As String)
-        Dim M As New myMessageBox
-        M.Message = Message
-        M.CenterToScreen()
-        ' Blocks the caller until the window is dismissed.
-        M.ShowDialog()
+        Using M As New myMessageBox
+            M.Message = Message
+            M.CenterToScreen()
+            ' Blocks the caller until the window is dismissed.
+            M.ShowDialog()
+        End Using
     End Sub
 
     Private Sub myMessageBox_Paint(ByVal sender As Object, ByVal e As System.Windows.Forms.PaintEventArgs) Handles MyBase.Paint
@@ -34,9 +35,10 @@ Public Class myMessageBox
         e.Graphics.DrawIcon(SystemIcons.Information, 10, 30 - SystemIcons.Exclamation.Height \ 2)
         Dim R As Rectangle = New Rectangle(SystemIcons.Information.Width + 20, 0, Me.Width - 20 - SystemIcons.Information.Width, 300)
 
-        Dim FMT As New StringFormat
-        FMT.LineAlignment = StringAlignment.Near
-        e.Graphics.DrawString(Message, New Font("Segoe UI", 16), Brushes.Blue, R, FMT)
+        Using FMT As New StringFormat, F As New Font("Segoe UI", 16)
+            FMT.LineAlignment = StringAlignment.Near
+            e.Graphics.DrawString(Message, F, Brushes.Blue, R, FMT)
+        End Using
     End Sub
 
     Private Sub Btn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn.Click
