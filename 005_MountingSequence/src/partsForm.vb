@@ -110,6 +110,8 @@ Public Class partsForm
             limit = ds.Tables(0).Rows.Count - 1
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            If ds.Tables.Count = 0 Then ds.Tables.Add(SqlDataAdapter.DefaultSourceTableName)
+            limit = ds.Tables(0).Rows.Count - 1
         Finally
             conn.Close()
             conn.Dispose()
@@ -301,7 +303,7 @@ Public Class partsForm
     End Sub
 
     Private Sub txtUsername_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPartno.KeyUp
-        If e.KeyCode = Keys.Return Then
+        If e.KeyCode = Keys.Return AndAlso btn_find.Visible Then
             oldPartNum = txtPartno.Text
             retrieve(oldPartNum)
         End If
