@@ -439,11 +439,9 @@ Public Class Sequence
             cn.Open()
             Dim dtrVerified As SqlDataReader
             dtrVerified = cmdSrc.ExecuteReader
-            ' If no header matches, Read returns False and reading the item throws; the catch
-            ' shows the message and the method returns False.
-            dtrVerified.Read()
+            ' If no header matches, Read returns False and the method returns False.
             ' Only the first matching row is checked, and only status 1 counts as verified.
-            If dtrVerified.Item("KSQSTATUS") = 1 Then
+            If dtrVerified.Read() AndAlso dtrVerified.Item("KSQSTATUS") = 1 Then
                 verified = True
             Else
                 verified = False

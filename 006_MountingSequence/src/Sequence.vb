@@ -325,8 +325,8 @@ Public Class Sequence
         Dim sql As String
 
         ' LIKE treats % and _ inside code as wildcards. Any existing number that starts with the
-        ' code text is a candidate, and the highest in text order is taken.
-        sql = "SELECT TOP 1 KSEQUENCENO FROM [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSEQUENCENO LIKE @code + '%' ORDER BY KSEQUENCENO DESC"
+        ' code text followed by a hyphen is a candidate, and the highest in text order is taken.
+        sql = "SELECT TOP 1 KSEQUENCENO FROM [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSEQUENCENO LIKE @code + '-%' ORDER BY KSEQUENCENO DESC"
         cmd = New SqlCommand(sql, cn)
         cmd.Parameters.AddWithValue("@code", If(code, ""))
         Try
@@ -894,10 +894,8 @@ Public Class Sequence
             cn.Open()
             Dim dr As SqlDataReader
             dr = cmd.ExecuteReader()
-            dr.Read()
-            ' If no header matches, this throws. The message is then shown and the result stays
-            ' False.
-            If dr("KSQSTATUS") = 1 Then
+            ' If no header matches, the result is False.
+            If dr.Read() AndAlso dr("KSQSTATUS") = 1 Then
                 verified = True
             Else
                 verified = False
