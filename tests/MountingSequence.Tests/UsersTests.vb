@@ -85,6 +85,26 @@ Public Class UsersTests
         Check(Dialogs.SeenText("Invalid username or password"), "deleted user signed in")
     End Sub
 
+    ''' <summary>Enter in the name box while adding a user leaves the entry in add mode; Save stores it.</summary>
+    Public Shared Sub EnterWhileAddingKeepsEntry()
+        Login("admin", "admin")
+        MyProject.Forms.mainForm.UsersToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.userForm
+        f.ts_new.PerformClick()
+        f.txtUsername.Text = "una"
+        Invoke(f.txtUsername, "OnKeyUp", New KeyEventArgs(Keys.Enter))
+        Check(f.ts_save.Enabled AndAlso f.txtUsername.Enabled, "Enter left add mode")
+        f.txtPassword.Text = "pw"
+        f.txtPassword2.Text = "pw"
+        f.cmb_userType.SelectedItem = "Operator"
+        f.cbActive.Checked = True
+        f.ts_save.PerformClick()
+        Pump()
+        f.Close()
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM Users WHERE username = @p0", "una")), "una rows")
+    End Sub
+
     ''' <summary>Users closed with the toolbar's Close opens again from the menu; the program goes on.</summary>
     Public Shared Sub ClosedUsersOpensAgain()
         Login("admin", "admin")
