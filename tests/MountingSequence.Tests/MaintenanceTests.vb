@@ -34,6 +34,31 @@ Public Class MaintenanceTests
         f.Close()
     End Sub
 
+    ''' <summary>A machine saved on a PC whose dates read day first (en-GB) is stored with today's date.</summary>
+    Public Shared Sub MachineSavedWithDayFirstDatesHasToday()
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Main().MachineToolStripMenuItem.PerformClick()
+            Pump()
+            Dim f = MyProject.Forms.machineForm
+            f.ts_new.PerformClick()
+            f.txtMchCode.Text = "MC-GB"
+            f.txtMchName.Text = "Mounter GB"
+            f.txtMchModel.Text = "NXT"
+            f.cmbPlant.SelectedIndex = f.cmbPlant.Items.Count - 1
+            f.txtLine.Text = "4"
+            f.cbActive.Checked = True
+            f.ts_save.PerformClick()
+            f.Close()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Check(Not Dialogs.SeenText("Error"), "save: " & String.Join(" | ", Dialogs.Seen))
+        Same(Date.Today, CDate(Scalar("SELECT KUPDTTIME FROM KMACHINE WHERE KMCHCODE = @p0", "MC-GB")).Date, "date saved")
+        Exec("DELETE FROM KMACHINE WHERE KMCHCODE = @p0", "MC-GB")
+    End Sub
+
     ' ---- Maintenance > Mounting Sequence ----
 
     ''' <summary>Uploads the test file (MountingSequence.txt) under the given account through
