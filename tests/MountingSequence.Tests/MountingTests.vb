@@ -116,6 +116,40 @@ Public Class MountingTests
         End Using
     End Sub
 
+    ''' <summary>A feeder scanned without its hyphen is a FAIL on that scan, logged, and the reel is not mounted.</summary>
+    Public Shared Sub FeederWithoutHyphenFails()
+        Using relay As New Relay("3")
+            Dim f = OpenMounting("op1", DialogResult.No)
+            Reel("LA0000D001", "PN-A")
+            For Each code In {"*0101*", "@OP1", "LA0000D001"}
+                Scan(f, code)
+            Next
+            Check(f.lbl_fail.Visible, "no FAIL shown")
+            Same(1, Scalar("SELECT COUNT(*) FROM KMOUNTING WHERE KMTLABEL = 'LA0000D001' AND KMT3PL = 'op-fail'"), "KMOUNTING op-fail rows")
+            Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = 'LA0000D001'"), "reel status")
+            MyProject.Forms.failverification.Close()
+        End Using
+    End Sub
+
+    ''' <summary>Scans made before Set Sequence fill the fields but verify and record nothing.</summary>
+    Public Shared Sub ScansBeforeSetSequenceAreNotRecorded()
+        Using relay As New Relay("3")
+            OpenMounting("op1", DialogResult.No).Close()
+            MyProject.Forms.mainForm.MountingToolStripMenuItem.PerformClick()
+            Dim f = MyProject.Forms.mountingForm
+            f.cmbSeq.SelectedItem = "ACC9"
+            f.cmbLine.SelectedItem = "3"
+            Reel("LA0000S001", "PN-A")
+            For Each code In {"*01-01*", "@OP1", "LA0000S001"}
+                Scan(f, code)
+            Next
+            Same(0, Scalar("SELECT COUNT(*) FROM KMOUNTING WHERE KMTLABEL = 'LA0000S001'"), "KMOUNTING rows")
+            Same("PN-A", f.txtPartNo.Text, "part of the scanned reel")
+            Check(Application.OpenForms("failverification") Is Nothing, "failverification shown")
+            f.Close()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' QA check (from resume mode): only reels already on the line (SMT) count; once every feeder
     ''' passes, a listed QA username is asked for and the screen goes back to reload mode.
