@@ -150,6 +150,28 @@ Public Class MountingTests
         End Using
     End Sub
 
+    ''' <summary>Switching sequential to another line and back starts the count again: both reels scanned after it are PASS.</summary>
+    Public Shared Sub SequentialCountsAgainAfterLineChange()
+        Using relay As New Relay("3")
+            Dim f = OpenMounting("op1", DialogResult.No)
+            f.Button1.PerformClick()
+            Dim s = MyProject.Forms.sequential
+            s.cmbLine.SelectedItem = "3"
+            For Each d In {"LA0000L001", "", "LA0000L002", "LA0000L003"}
+                If d = "" Then
+                    s.cmbLine.SelectedItem = "4"
+                    s.cmbLine.SelectedItem = "3"
+                    Continue For
+                End If
+                Exec("INSERT INTO PartsLog VALUES (@p0, @p1, '', '', 'L', 1, 'Issued', '', '3', 'R1', GETDATE(), 'pp')", d, If(d.EndsWith("3"), "PN-B", "PN-A"))
+                s.txtDID.Text = d
+                Invoke(s, "txtDID_KeyPress", s.txtDID, New KeyPressEventArgs(ChrW(13)))
+            Next
+            Same(2, Scalar("SELECT COUNT(*) FROM KSEQ_HISTORY WHERE LineNum = '3' AND Result = 'PASS' AND MaterialID IN ('LA0000L002', 'LA0000L003')"), "PASS rows after the line change")
+            s.Dispose()
+        End Using
+    End Sub
+
     ''' <summary>
     ''' QA check (from resume mode): only reels already on the line (SMT) count; once every feeder
     ''' passes, a listed QA username is asked for and the screen goes back to reload mode.
