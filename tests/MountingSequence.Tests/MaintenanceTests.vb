@@ -124,6 +124,18 @@ Public Class MaintenanceTests
         f.Close()
     End Sub
 
+    ''' <summary>While an edit is open the five selections are locked; saving it opens them again.</summary>
+    Public Shared Sub SequenceEditLocksSelectionsUntilSaved()
+        Dim f = UploadAndFind("GAMMA")
+        f.ts_edit.PerformClick()
+        Check(Not (f.cmbLine.Enabled Or f.cmbModel.Enabled Or f.cmbType.Enabled), "line, model or type open while editing")
+        Dialogs.Answers.Enqueue(DialogResult.Yes)
+        f.ts_save.PerformClick()
+        Pump()
+        Check(f.cmbSeq.Enabled And f.cmbLine.Enabled And f.cmbModel.Enabled And f.cmbType.Enabled And f.cmbRev.Enabled, "selections locked after saving")
+        f.Close()
+    End Sub
+
     ' ---- Maintenance > Threshold Maintenance ----
 
     ''' <summary>A threshold changed in the grid and saved reads back once, with the new value, also on a second save.</summary>
