@@ -58,6 +58,20 @@ Public Class InventoryTests
         Main.tsClose.PerformClick() : Pump()
     End Sub
 
+    ''' <summary>In a Mobile part's reel list, Enter lists only the reels whose serial holds the typed text.</summary>
+    Public Shared Sub DrillDownSearchFiltersBySerial()
+        Login("admin", "admin")
+        Reel("INVF-1", "INV-PN-F", "WHS", 10, "Mobile")
+        Reel("INVF-2", "INV-PN-F", "WHS", 20, "Mobile")
+        Main.PartNumberToolStripMenuItem.PerformClick() : Pump()
+        Dim f = MyProject.Forms.PPInventoryForm
+        Raise(f.dg_inventory, "OnCellContentClick", New DataGridViewCellEventArgs(1, FindRow(f.dg_inventory, "INV-PN-F").Index))
+        f.txtSearch.Text = "F-2"
+        Raise(f.txtSearch, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Same("INVF-2", Column(f.dg_inventory, 0), "reels found by serial")
+        Main.tsClose.PerformClick() : Pump()
+    End Sub
+
     ''' <summary>Serial Only lists a Mobile reel found by its serial.</summary>
     Public Shared Sub SerialOnlyFindsAReel()
         Login("admin", "admin")
