@@ -42,6 +42,20 @@ Public Class PartsPrepTests
         Same("", ret.txtPartNo.Text, "fields not cleared after the return")
     End Sub
 
+    ''' <summary>A return quantity typed with a letter is not saved; the corrected quantity is.</summary>
+    Public Shared Sub TypedReturnQuantityMustBeANumber()
+        Exec("INSERT INTO kparts([KPTPARTNUM],[KPTDESCRIPTION]) VALUES (@p0, @p1)", "PP-RET-2", "Capacitor 1u")
+        Login("admin", "admin")
+        MyProject.Forms.mainForm.ReturnToolStripMenuItem.PerformClick()
+        Dim ret = MyProject.Forms.PPReturnForm
+        Scan(ret.txtStart, "PP-RET-2")
+        Scan(ret.txtStart, "LOT-B")
+        Scan(ret.txtQuantity, "4O")
+        Same(0.0, Balance("PP-RET-2"), "balance after a quantity with a letter")
+        Scan(ret.txtQuantity, "4")
+        Same(-4.0, Balance("PP-RET-2"), "balance after the corrected quantity")
+    End Sub
+
     ''' <summary>A scan that is no KPARTS part number is taken as the lot, never as the part.</summary>
     Public Shared Sub UnknownPartIsTakenAsLot()
         Login("admin", "admin")
