@@ -61,4 +61,43 @@ Public Class KittingTests
         Same(100.0, CDbl(rows(0)("QTY")), "quantity")
         Same("admin", rows(0)("OPERATOR"), "operator")
     End Sub
+
+    ''' <summary>
+    ''' A kit printed again is listed from its saved rows and updates them: one KITTING row for the
+    ''' part with the new quantity, while the same part and revision under another account keeps its
+    ''' own. A loading quantity that is not a number is refused with a message.
+    ''' </summary>
+    Public Shared Sub KitPrintedAgainUpdatesOnlyItsRows()
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSEQUENCENO, KSACCOUNT, KSQLINE, KSQMODEL, KSQPCBSIDE, KSQREVISION, KSQSTATUS) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 1)",
+             "KR-SEQ", "KR-ACC", 2, "M2", "TOP", "R2")
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSEQUENCENO, KSQPARTNO, KSQMODULE, KSQFEEDERNO, KSQDESC1, KSQFSBSQTY) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)",
+             "KR-SEQ", "KR-P1", "MC1", "F01", "Resistor 10k", 2)
+        Exec("INSERT INTO [I-Report].[SYS21].[dbo].[Item_Costing] ([Item_Code]) VALUES (@p0)", "KR-P1")
+        Exec("INSERT INTO KITTING VALUES(@p0,@p1,@p2,@p3,@p4,@p5,GETDATE(),@p6,@p7,@p8,@p9,@p10,@p11,@p12,@p13)",
+             "R2", "KR-P1", "Resistor 10k", 2.0, 0.0, "admin", 8.0, "F01", "KR-OTHER", "MC1", "M2", "TOP", "2", "0")
+        Login("admin", "admin")
+        MyProject.Forms.mainForm.KittingListToolStripMenuItem.PerformClick()
+        Dim f = MyProject.Forms.kittingForm
+        f.btnClear.PerformClick()
+        For Each loading In {"50", "3O", "30"}
+            f.txtLoading.Text = loading
+            f.cmbSeq.SelectedItem = "KR-ACC"
+            f.cmbLine.SelectedItem = "2"
+            f.cmbModel.SelectedItem = "M2"
+            f.cmbType.SelectedItem = "TOP"
+            f.cmbRev.SelectedIndex = -1
+            f.cmbRev.SelectedItem = "R2"
+            If loading = "3O" Then
+                Check(Dialogs.SeenText("Loading quantity must be a number."), "no message: " & String.Join(" | ", Dialogs.Seen))
+                Same(0, f.dgKitting.RowCount, "rows listed for a loading that is not a number")
+                Continue For
+            End If
+            Same(1, f.dgKitting.RowCount, "rows listed")
+            f.btnPrint.PerformClick()
+            Pump()
+        Next
+        Same(1, CInt(Scalar("SELECT COUNT(*) FROM KITTING WHERE ACCOUNT = @p0", "KR-ACC")), "rows of the kit")
+        Same(60.0, CDbl(Scalar("SELECT QTY FROM KITTING WHERE ACCOUNT = @p0", "KR-ACC")), "quantity of the kit")
+        Same(8.0, CDbl(Scalar("SELECT QTY FROM KITTING WHERE ACCOUNT = @p0", "KR-OTHER")), "quantity under the other account")
+    End Sub
 End Class
