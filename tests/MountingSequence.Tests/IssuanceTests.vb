@@ -96,6 +96,32 @@ Public Class IssuanceTests
         Check(IO.File.Exists(Folder("KittingFolder2") & "ISS0000004.csv"), "kitting csv 2")
     End Sub
 
+    ''' <summary>
+    ''' Kitting takes no reel against a feeder that was not found, though a good feeder was scanned
+    ''' before it, nor against the feeder and operator scanned before Reset All.
+    ''' </summary>
+    Public Shared Sub KittingKeepsNoFeederThatFailedOrWasReset()
+        Dim main = OpenMain()
+        AddReel("ISS0000006", "GRM1885ISS", "AB1234567896", "WHS", "Mobile")
+        main.KittingToolStripMenuItem.PerformClick()
+        Dim k = MyProject.Forms.NewKitting
+        Dim chooseLine7 = Sub()
+                              k.btnReset.PerformClick()
+                              k.cmbLine.SelectedItem = k.cmbLine.Items.Cast(Of Object).First(Function(x) x.ToString = "7")
+                              k.cmbModel.SelectedItem = "PETISS"
+                              k.cmbType.SelectedItem = "TOP"
+                              k.cmbRev.SelectedItem = "A1"
+                          End Sub
+        ' "" stands for Reset All and line 7's sequence chosen again.
+        For Each labels In {({"", "*M1-F01", "*F01", "@OPK", "ISS0000006"}), ({"", "*M1-F01", "@OPK", "", "ISS0000006"})}
+            For Each label In labels
+                If label = "" Then chooseLine7() Else Scan(k, label)
+            Next
+            Check(Not Dialogs.SeenText("Parts Successfully Kit."), "kitted after " & String.Join(", ", labels))
+            Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000006"), "status")
+        Next
+    End Sub
+
     ''' <summary>Rework Issuance issues a WHS reel to REWORK: PDN, remark REWORK, both log rows with the operator.</summary>
     Public Shared Sub ReworkIssueGoesToRework()
         Dim main = OpenMain()
