@@ -245,6 +245,20 @@ Public Class IssuanceTests
         Exec("DELETE FROM PartsRecords WHERE SerialNum = @p0", "MOB0000006")
     End Sub
 
+    ''' <summary>A part number shorter than 12 characters at the prompt is a mismatch and asked again; the right one then issues.</summary>
+    Public Shared Sub ShortPartNumberIsAskedAgain()
+        Dim f = OpenIssuance()
+        AddReel("ISS0000011", "GRM1885ISS", "AB1234567898", "WHS", "Mobile")
+        ScanAndPickLine(f, "ISS0000011")
+        Dialogs.Inputs.Enqueue("AB12")
+        Dialogs.Inputs.Enqueue("AB1234567898")
+        f.btnIssue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Part Number Mismatch"), "no mismatch shown: " & String.Join(" | ", Dialogs.Seen))
+        Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
+        Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000011"), "status")
+    End Sub
+
     ' ---- steps ----
 
     ''' <summary>
