@@ -259,7 +259,41 @@ Public Class IssuanceTests
         Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000011"), "status")
     End Sub
 
+    ''' <summary>
+    ''' Issuance's part-number window (verifypn, left open by an empty prompt): older stock asks
+    ''' "are you sure you want to continue?", Yes opens fifoverify, whose Continue issues the reel.
+    ''' </summary>
+    Public Shared Sub OlderStockOnPartNumberWindowVerifiedThenIssued()
+        Dim f = OpenIssuance()
+        AddReel("ISS0000007", "GRM1885OLD", "AB1234567899", "WHS", "Mobile")
+        AddReel("ISS0000008", "GRM1885OLD", "AB1234567899", "WHS", "Mobile")
+        Exec("UPDATE PartsRecords SET PrintedDate = @p0 WHERE SerialNum = @p1", DateTime.Now.Date.AddDays(-3), "ISS0000008")
+        ScanAndPickLine(f, "ISS0000007")
+        f.btnIssue.PerformClick()
+        Pump()
+        Dim v = MyProject.Forms.verifypn
+        Check(v.Visible, "verifypn not open")
+        Dialogs.Answers.Enqueue(DialogResult.Yes)
+        ScanLabel(v, "AB1234567899")
+        Check(Dialogs.SeenText("There are older 1 items are you sure"), "no FIFO question: " & String.Join(" | ", Dialogs.Seen))
+        Dim o = MyProject.Forms.fifoverify
+        Check(o.Visible, "fifoverify not open")
+        o.btnContinue.PerformClick()
+        Pump()
+        Check(Dialogs.SeenText("Parts Successfully Issued."), "no success: " & String.Join(" | ", Dialogs.Seen))
+        Same("PDN", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000007"), "status")
+        Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000008"), "older reel")
+    End Sub
+
     ' ---- steps ----
+
+    ''' <summary>Types a label into a verification window's txtsecret and sends the scanner's Enter.</summary>
+    Private Shared Sub ScanLabel(f As Form, text As String)
+        Dim box = CType(f.Controls.Find("txtsecret", True)(0), TextBox)
+        box.Text = text
+        Invoke(f, "txtsecret_KeyDown", box, New KeyEventArgs(Keys.Enter))
+        Pump()
+    End Sub
 
     ''' <summary>
     ''' Presses the button with the space key through the message loop (posted to Mono's queue), so

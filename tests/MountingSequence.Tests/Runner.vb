@@ -94,6 +94,9 @@ Public Module Dialogs
             Dim box = f.Controls.OfType(Of TextBox)().FirstOrDefault()
             If box IsNot Nothing AndAlso Inputs.Count > 0 Then box.Text = Inputs.Dequeue()
             f.DialogResult = If(Answers.Count > 0, Answers.Dequeue(), DialogResult.OK)
+            ' A message box with only an OK button gives OK, whatever was queued.
+            Dim buttons = f.GetType().GetField("msgbox_buttons", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+            If buttons IsNot Nothing AndAlso CType(buttons.GetValue(f), MessageBoxButtons) = MessageBoxButtons.OK Then f.DialogResult = DialogResult.OK
             If f.Visible Then f.Close()
         Next
     End Sub
