@@ -285,6 +285,38 @@ Public Class IssuanceTests
         Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000008"), "older reel")
     End Sub
 
+    ''' <summary>
+    ''' An Enterprise part (characters 46 after the GDM prefix) scanned with text before the prefix
+    ''' goes on to the maker-code window; a right code meets older stock and No, then a wrong code
+    ''' is only refused: nothing asks about the older stock again and the reel stays WHS.
+    ''' </summary>
+    Public Shared Sub WrongMakerCodeAfterOlderStockWarningIsRefused()
+        Dim f = OpenIssuance()
+        Exec("INSERT INTO makerCode (Jalvivex_PN, makerCode, Description) VALUES ('GRM1885ENT', 'MK1', 'CHIP')")
+        AddReel("ISS0000009", "GRM1885ENT", "GDM460003147", "WHS", "Enterprise")
+        AddReel("ISS0000010", "GRM1885ENT", "GDM460003147", "WHS", "Enterprise")
+        Exec("UPDATE PartsRecords SET PrintedDate = @p0 WHERE SerialNum = @p1", DateTime.Now.Date.AddDays(-3), "ISS0000010")
+        f.reset()
+        Scan(f, "ISS0000009")
+        f.cmbLine.SelectedIndex = -1
+        f.cmbLine.SelectedItem = "9"
+        Pump()
+        f.btnIssue.PerformClick()
+        Pump()
+        ScanLabel(MyProject.Forms.verifypn, "1PGDM460003147")
+        Dim m = MyProject.Forms.verifymc
+        Check(m.Visible, "verifymc not open: " & String.Join(" | ", Dialogs.Seen))
+        Dialogs.Answers.Enqueue(DialogResult.No)
+        ScanLabel(m, "MK1")
+        Check(Dialogs.SeenText("There are older 1 items"), "no FIFO question: " & String.Join(" | ", Dialogs.Seen))
+        ScanLabel(m, "ZZZ")
+        Check(Dialogs.SeenText("Maker Code Mismatch"), "no mismatch shown: " & String.Join(" | ", Dialogs.Seen))
+        Same(1, Dialogs.Seen.Where(Function(s) s.Contains("There are older")).Count(), "FIFO questions")
+        Same("WHS", Scalar("SELECT Status FROM PartsRecords WHERE SerialNum = @p0", "ISS0000009"), "status")
+        m.Close()
+        MyProject.Forms.verifypn.Close()
+    End Sub
+
     ' ---- steps ----
 
     ''' <summary>Types a label into a verification window's txtsecret and sends the scanner's Enter.</summary>
@@ -344,8 +376,8 @@ Public Class IssuanceTests
     End Sub
 
     ''' <summary>
-    ''' Line 7 with its sequence and model, line 3 (a threshold line) with the mobile parts, and the
-    ''' folders the CSV files go to.
+    ''' Line 7 with its sequence and model, line 3 (a threshold line) with the mobile parts, line 9
+    ''' with an Enterprise model, and the folders the CSV files go to.
     ''' </summary>
     Private Shared Sub Seed()
         seeded = True
@@ -359,6 +391,11 @@ Public Class IssuanceTests
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQLINE, KSEQUENCENO) VALUES ('Solvimex', 'A1', 'TOP', 'PETISS', 1, 7, 'SEQ-ISS')")
         Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSQMODULE, KSQFEEDERNO, KSQPARTNO, KSEQUENCENO) VALUES ('M1', 'F01', 'GRM1885ISS', 'SEQ-ISS')")
         Exec("INSERT INTO [Solvimex_cats].[dbo].[model] (modelno, modelDesc1, modelFamily, minRev, latestRev, active) VALUES ('MISS', 'PETISS', 'Mobile', 'A1', 'A1', 1)")
+        Exec("INSERT INTO kanban_line (line) VALUES ('9')")
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSETTINGS] (line, ksequence) VALUES (9, 'SEQ-ENT')")
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQLINE, KSEQUENCENO) VALUES ('Solvimex', 'B1', 'TOP', 'PETENT', 1, 9, 'SEQ-ENT')")
+        Exec("INSERT INTO [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] (KSQMODULE, KSQFEEDERNO, KSQPARTNO, KSEQUENCENO) VALUES ('M1', 'F01', 'GRM1885ENT', 'SEQ-ENT')")
+        Exec("INSERT INTO [Solvimex_cats].[dbo].[model] (modelno, modelDesc1, modelFamily, minRev, latestRev, active) VALUES ('MENT', 'PETENT', 'Enterprise', 'B1', 'B1', 1)")
         For Each fldr In {Folder("MaterialIDFolder"), Folder("SharedMaterialIDFolder"), Folder("KittingFolder"), Folder("KittingFolder2")}
             IO.Directory.CreateDirectory(fldr)
         Next
