@@ -302,7 +302,7 @@ Public Class partsForm
         retrieve(oldPartNum)
     End Sub
 
-    Private Sub txtUsername_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPartno.KeyUp
+    Private Sub txtPartno_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtPartno.KeyUp
         If e.KeyCode = Keys.Return AndAlso btn_find.Visible Then
             oldPartNum = txtPartno.Text
             retrieve(oldPartNum)
