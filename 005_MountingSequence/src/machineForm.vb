@@ -451,7 +451,7 @@ Public Class machineForm
 
     End Sub
 
-    Private Sub txtUsername_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMchCode.KeyUp
+    Private Sub txtMchCode_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtMchCode.KeyUp
 
         ' Enter in the code box runs the same lookup as the GO button.
         If e.KeyCode = Windows.Forms.Keys.Enter AndAlso btn_find.Visible Then
