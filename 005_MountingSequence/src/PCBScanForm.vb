@@ -16,10 +16,10 @@ Public Class PCBScanForm
     Dim editMode As Integer
     Dim row As Integer
 
-    Private Sub PPReceiveForm_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
+    Private Sub PCBScanForm_Activated(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Activated
         txtStart.Focus()
     End Sub
-    Private Sub machineForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+    Private Sub PCBScanForm_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Me.MdiParent = mainForm
         Control.CheckForIllegalCrossThreadCalls = False
         Me.Top = 0
