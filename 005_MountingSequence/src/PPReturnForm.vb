@@ -20,13 +20,13 @@ Public Class PPReturnForm
     ' row
     Dim row As Integer
 
-    Private Sub PPReceiveForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
+    Private Sub PPReturnForm_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         ' All entries go through txtStart, so focus returns there whenever the form becomes
         ' active.
         txtStart.Focus()
     End Sub
 
-    Private Sub machineForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub PPReturnForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = mainForm
         CheckForIllegalCrossThreadCalls = False
         Me.Top = 0
