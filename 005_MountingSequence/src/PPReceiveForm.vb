@@ -29,7 +29,7 @@ Public Class PPReceiveForm
         txtStart.Focus()
     End Sub
 
-    Private Sub machineForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub PPReceiveForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         MdiParent = mainForm
         Form.CheckForIllegalCrossThreadCalls = False
 
