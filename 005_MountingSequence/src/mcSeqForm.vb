@@ -75,14 +75,14 @@ Public Class mcSeqForm
 
     Public Sub getTypes()
 
-        Dim models As New Sequence
-        Dim modelList As New List(Of String)
+        Dim types As New Sequence
+        Dim typeList As New List(Of String)
         Dim i As Integer
         i = 0
-        modelList = models.getTypes(cmbSeq.SelectedItem, cmbLine.SelectedItem, cmbModel.SelectedItem)
+        typeList = types.getTypes(cmbSeq.SelectedItem, cmbLine.SelectedItem, cmbModel.SelectedItem)
         cmbType.Items.Clear()
-        While i < modelList.Count
-            cmbType.Items.Add(modelList.Item(i))
+        While i < typeList.Count
+            cmbType.Items.Add(typeList.Item(i))
             i = i + 1
         End While
     End Sub
