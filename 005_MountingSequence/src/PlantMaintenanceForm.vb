@@ -238,12 +238,12 @@ Public Class PlantMaintenanceForm
     ''' Only the first matching code is used; with no match, i and the display are left as they
     ''' were.
     ''' </summary>
-    Public Sub findLocation(ByVal mmcode As String)
+    Public Sub findLocation(ByVal plantCode As String)
 
         Dim cntr As Integer
 
         For cntr = 0 To ds.Tables(0).Rows.Count - 1
-            If mmcode = ds.Tables(0).Rows(cntr)("plantCode") Then
+            If plantCode = ds.Tables(0).Rows(cntr)("plantCode") Then
                 i = cntr
                 moveActual()
                 Exit For
