@@ -7,7 +7,7 @@ Imports Mounting_Sequence.mainForm
 ''' </summary>
 Public Class Mounting
     Dim _date As DateTime
-    Dim _sequence As String
+    Dim _machine As String
     Dim _revision As String
     Dim _feeder As String
     Dim _partNo As String
@@ -30,10 +30,10 @@ Public Class Mounting
     End Property
     Public Property machine As String
         Get
-            Return _sequence
+            Return _machine
         End Get
         Set(ByVal value As String)
-            _sequence = value
+            _machine = value
         End Set
     End Property
     Public Property lblserial As String
