@@ -49,16 +49,16 @@ Public Class mountingForm
     Private Sub getRevisions()
 
         Dim obj As New Sequence
-        Dim seq As New List(Of String)
+        Dim revisions As New List(Of String)
         Dim i As Integer = 0
 
 
-        seq = obj.getRevisions(cmbSeq.SelectedItem)
+        revisions = obj.getRevisions(cmbSeq.SelectedItem)
 
         Me.cmbRev.Items.Clear()
 
-        While i < seq.Count
-            Me.cmbRev.Items.Add(seq(i))
+        While i < revisions.Count
+            Me.cmbRev.Items.Add(revisions(i))
             i += 1
         End While
 
