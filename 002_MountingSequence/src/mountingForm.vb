@@ -171,9 +171,8 @@ Public Class mountingForm
     ''' </summary>
     Public Shared Function IsNumeric(ByVal sText As String) As Boolean
 
-        Dim sValue As String = sText
         Dim dValue As Double = 32
-        Return Double.TryParse(sValue, dValue)
+        Return Double.TryParse(sText, dValue)
 
     End Function
 
