@@ -321,7 +321,7 @@ Public Class User
     End Function
 
     Public Function getAccounts() As List(Of String)
-        Dim plant As New List(Of String)
+        Dim accounts As New List(Of String)
         Dim sqlConnection As New SqlConnection(cnstr)
         Dim sql As String = "SELECT * FROM Accounts ORDER BY accountName"
         Dim command As New SqlCommand(sql, sqlConnection)
@@ -331,7 +331,7 @@ Public Class User
             sqlConnection.Open()
             reader = command.ExecuteReader()
             While reader.Read
-                plant.Add(reader("accountName"))
+                accounts.Add(reader("accountName"))
             End While
             sqlConnection.Close()
         Catch ex As Exception
@@ -339,7 +339,7 @@ Public Class User
             sqlConnection.Close()
         End Try
 
-        Return plant
+        Return accounts
     End Function
 
 End Class
