@@ -16,13 +16,13 @@ Public Class Mounting
         End Set
     End Property
 
-    Private _sequence As String
+    Private _machine As String
     Public Property machine() As String
         Get
-            Return _sequence
+            Return _machine
         End Get
         Set(ByVal value As String)
-            _sequence = value
+            _machine = value
         End Set
     End Property
 
