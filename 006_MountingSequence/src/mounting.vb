@@ -610,7 +610,7 @@ Public Class Mounting
     ''' not shown.
     ''' </summary>
     Function GetLineSeq(ByVal line As String) As String
-        Dim x As String = ""
+        Dim kseq As String = ""
         Dim query As String = "SELECT * from [Solvimex_kanban].[dbo].[KSETTINGS] WHERE  line = @line"
         Dim cnx As New SqlConnection(cnstr)
         Dim cmd As New SqlCommand(query, cnx)
@@ -622,7 +622,7 @@ Public Class Mounting
             If dr.HasRows = True Then
                 dr.Read()
 
-                x = dr.Item("ksequence").ToString
+                kseq = dr.Item("ksequence").ToString
 
             End If
 
@@ -633,13 +633,13 @@ Public Class Mounting
             cnx.Dispose()
         End Try
 
-        Return x
+        Return kseq
     End Function
     ''' <summary>
     ''' Returns "" when the sequence has no header or on any error, without showing it.
     ''' </summary>
     Function GetModelCode(ByVal seq As String) As String
-        Dim x As String = ""
+        Dim modelCode As String = ""
         Dim query As String = "SELECT * from [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSEQUENCENO = @seq"
         Dim cnx As New SqlConnection(cnstr)
         Dim cmd As New SqlCommand(query, cnx)
@@ -653,7 +653,7 @@ Public Class Mounting
 
                 ' Model and revision are trimmed and joined with one space, e.g. "M100  " and "B"
                 ' give "M100 B".
-                x = dr.Item("KSQMODEL").ToString.Trim & " " & dr.Item("KSQREVISION").ToString.Trim
+                modelCode = dr.Item("KSQMODEL").ToString.Trim & " " & dr.Item("KSQREVISION").ToString.Trim
 
             End If
 
@@ -664,7 +664,7 @@ Public Class Mounting
             cnx.Dispose()
         End Try
 
-        Return x
+        Return modelCode
     End Function
 
     ''' <summary>
@@ -672,7 +672,7 @@ Public Class Mounting
     ''' matching row is used, and "" means no match or an error.
     ''' </summary>
     Function GetModelNo(ByVal model As String, ByVal rev As String) As String
-        Dim x As String = ""
+        Dim modelNo As String = ""
         Dim query As String = "SELECT * from [Solvimex_cats].[dbo].[model] where modelDesc1 = @model and latestRev = @rev"
         Dim cnx As New SqlConnection(cnstr)
         Dim cmd As New SqlCommand(query, cnx)
@@ -685,7 +685,7 @@ Public Class Mounting
             If dr.HasRows = True Then
                 dr.Read()
 
-                x = dr.Item("modelno").ToString.Trim
+                modelNo = dr.Item("modelno").ToString.Trim
 
             End If
 
@@ -696,7 +696,7 @@ Public Class Mounting
             cnx.Dispose()
         End Try
 
-        Return x
+        Return modelNo
     End Function
 
     ''' <summary>
