@@ -160,7 +160,6 @@ Public Class Mounting
 
     Sub add(ByVal reload As Boolean, ByVal qacheck As Boolean, ByVal status As Boolean)
         Dim cnx As New SqlConnection(cnstr)
-        Dim count As Integer = 0
 
         Dim query As String
         Dim pass As String = ""
@@ -246,7 +245,6 @@ Public Class Mounting
 
     Sub add_hist(ByVal reload As Boolean, ByVal qacheck As Boolean, ByVal status As Boolean)
         Dim cnx As New SqlConnection(cnstr)
-        Dim count As Integer = 0
 
         Dim query As String
         Dim pass As String = ""
@@ -320,10 +318,8 @@ Public Class Mounting
     Sub addSettings(ByVal line As String, ByVal ksequence As String)
 
         Dim cnx As New SqlConnection(cnstr)
-        Dim count As Integer = 0
 
         Dim query As String
-        Dim pass As String = ""
         query = "SELECT * from [Solvimex_kanban].[dbo].[KSETTINGS] WHERE line = @line"
         Dim cmd As New SqlCommand(query, cnx)
         cmd.Parameters.AddWithValue("@line", NoNull(line))
@@ -369,11 +365,9 @@ Public Class Mounting
     ''' </summary>
     Function getSettings(ByVal line As String) As String
         Dim cnx As New SqlConnection(cnstr)
-        Dim count As Integer = 0
 
         Dim query As String
         Dim row As String = ""
-        Dim rev As String = ""
 
         query = "SELECT * from [Solvimex_kanban].[dbo].[KSETTINGS] WHERE line = @line"
         Dim cmd As New SqlCommand(query, cnx)
@@ -413,11 +407,9 @@ Public Class Mounting
     ''' </summary>
     Function getSettings2(ByVal line As String) As String
         Dim cnx As New SqlConnection(cnstr)
-        Dim count As Integer = 0
 
         Dim query As String
         Dim row As String = ""
-        Dim rev As String = ""
 
         query = "SELECT * from [Solvimex_kanban].[dbo].[KSETTINGS] WHERE line = @line"
         Dim cmd As New SqlCommand(query, cnx)
@@ -456,11 +448,9 @@ Public Class Mounting
     ''' </summary>
     Function getSequencePN(ByVal line As String) As String()
         Dim cnx As New SqlConnection(cnstr)
-        Dim count As Integer = 0
 
         Dim parts(0) As String
         Dim query As String
-        Dim row As String = ""
         Dim c As Integer = 0
 
         query = "SELECT * from [Solvimex_kanban].[dbo].[KSETTINGS] WHERE line = @line"
@@ -514,12 +504,8 @@ Public Class Mounting
     ''' </summary>
     Function getKseq(ByVal line As String) As String
         Dim cnx As New SqlConnection(cnstr)
-        Dim count As Integer = 0
 
-        Dim parts(0) As String
         Dim query As String
-        Dim row As String = ""
-        Dim c As Integer = 0
         Dim kseq As String
         query = "SELECT * from [Solvimex_kanban].[dbo].[KSETTINGS] WHERE line = @line"
         Dim cmd As New SqlCommand(query, cnx)
@@ -556,10 +542,8 @@ Public Class Mounting
     ''' </summary>
     Function checkOldLabel(ByVal part_no As String, ByVal label As String, ByVal machine As String, ByVal feeder As String, ByVal rev As String, ByVal kseqno As String) As Boolean
         Dim cnx As New SqlConnection(cnstr)
-        Dim count As Integer = 0
         Dim result As Boolean = False
         Dim query As String
-        Dim row As String = ""
         Dim pn As String
         ' '%-pass' matches status values ending in -pass, such as 'op-pass', 'qa-pass' and
         ' 'reload-pass', and excludes any -fail row.
