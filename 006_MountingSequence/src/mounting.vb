@@ -367,7 +367,7 @@ Public Class Mounting
         Dim cnx As New SqlConnection(cnstr)
 
         Dim query As String
-        Dim row As String = ""
+        Dim revision As String = ""
 
         query = "SELECT * from [Solvimex_kanban].[dbo].[KSETTINGS] WHERE line = @line"
         Dim cmd As New SqlCommand(query, cnx)
@@ -386,7 +386,7 @@ Public Class Mounting
             dr = cmd.ExecuteReader()
             dr.Read()
 
-            row = dr.Item("KSQREVISION").ToString
+            revision = dr.Item("KSQREVISION").ToString
 
             dr.Close()
 
@@ -397,7 +397,7 @@ Public Class Mounting
             cnx.Dispose()
         End Try
 
-        Return row
+        Return revision
 
     End Function
 
@@ -409,7 +409,7 @@ Public Class Mounting
         Dim cnx As New SqlConnection(cnstr)
 
         Dim query As String
-        Dim row As String = ""
+        Dim model As String = ""
 
         query = "SELECT * from [Solvimex_kanban].[dbo].[KSETTINGS] WHERE line = @line"
         Dim cmd As New SqlCommand(query, cnx)
@@ -428,7 +428,7 @@ Public Class Mounting
             dr = cmd.ExecuteReader()
             dr.Read()
 
-            row = dr.Item("KSQMODEL").ToString
+            model = dr.Item("KSQMODEL").ToString
 
             dr.Close()
 
@@ -439,7 +439,7 @@ Public Class Mounting
             cnx.Dispose()
         End Try
 
-        Return row
+        Return model
 
     End Function
 
