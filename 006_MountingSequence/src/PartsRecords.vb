@@ -25,7 +25,7 @@ Public Class PartsRecords
     Private _Makercode As String
     Private _modelCode As String
     Dim _result As String
-    Dim _yesterday As String
+    Dim _today As String
     Dim _thaw As Date
 
     Public Property SerialNum() As String
@@ -194,12 +194,12 @@ Public Class PartsRecords
             _result = Value
         End Set
     End Property
-    Public Property Yesterday() As String
+    Public Property Today() As String
         Get
-            Return _yesterday
+            Return _today
         End Get
         Set(ByVal Value As String)
-            _yesterday = Value
+            _today = Value
         End Set
     End Property
     Public Property Thaw() As Date
@@ -408,7 +408,7 @@ Public Class PartsRecords
         Dim reel As Integer
         Dim dateFormat = "yyyy-MM-dd"
         ' Holds today's date as yyyy-MM-dd.
-        Yesterday = DateTime.Now().ToString("yyyy-MM-dd")
+        Today = DateTime.Now().ToString("yyyy-MM-dd")
 
         sql = "SELECT * FROM [Solvimex_kanban].[dbo].[PartsRecords] WHERE SerialNum = @serial"
         Dim cmd As New SqlCommand(sql, cn)
