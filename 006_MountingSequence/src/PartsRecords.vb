@@ -403,7 +403,6 @@ Public Class PartsRecords
         Dim cn As New SqlConnection(cnstr)
         Dim sql As String
         Dim reader As SqlDataReader
-        Dim fifoOk As Boolean = False
         Dim printDate As Date
         Dim reel As Integer
         Dim dateFormat = "yyyy-MM-dd"
