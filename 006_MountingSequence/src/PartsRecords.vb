@@ -559,7 +559,7 @@ Public Class PartsRecords
         Dim cmd As SqlCommand
         Dim sql As String
         Dim reader As SqlDataReader
-        Dim result1 As Boolean = False
+        Dim issued As Boolean = False
 
         Try
             cn.Open()
@@ -603,7 +603,7 @@ Public Class PartsRecords
             reader.Close()
             cmd.ExecuteNonQuery()
 
-            result1 = True
+            issued = True
 
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -613,7 +613,7 @@ Public Class PartsRecords
 
         End Try
 
-        Return result1
+        Return issued
 
     End Function
     'Function for kit only
@@ -622,7 +622,7 @@ Public Class PartsRecords
         Dim cmd As SqlCommand
         Dim sql As String
         Dim reader As SqlDataReader
-        Dim result1 As Boolean = True
+        Dim issued As Boolean = True
 
         cn.Open()
 
@@ -679,13 +679,13 @@ Public Class PartsRecords
         cmd.ExecuteNonQuery()
 
 
-        result1 = True
+        issued = True
 
 
         cn.Close()
         cn.Dispose()
 
-        Return result1
+        Return issued
 
     End Function
 
