@@ -615,25 +615,25 @@ Public Class Sequence
     End Function
 
     ''' <summary>
-    ''' The argument is an account value matched against KSACCOUNT.
+    ''' Lines for one account, each once, sorted.
     ''' </summary>
-    Public Function getLines(sequence As String) As List(Of String)
+    Public Function getLines(account As String) As List(Of String)
         Dim cn As New SqlConnection(cnstr)
         Dim lst As New List(Of String)
         Dim cmd As SqlCommand
         Dim sql As String
-        Dim account As String
+        Dim line As String
 
         sql = "SELECT DISTINCT KSQLINE FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSACCOUNT = @account ORDER BY KSQLINE"
         cmd = New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@account", If(sequence, ""))
+        cmd.Parameters.AddWithValue("@account", If(account, ""))
         Try
             cn.Open()
             Dim dr As SqlDataReader
             dr = cmd.ExecuteReader()
             While dr.Read
-                account = dr("KSQLINE")
-                lst.Add(account)
+                line = dr("KSQLINE")
+                lst.Add(line)
             End While
             cn.Close()
         Catch ex As Exception
@@ -647,7 +647,7 @@ Public Class Sequence
     ''' <summary>
     ''' Revisions for one account, line, model and board side. Status is not checked.
     ''' </summary>
-    Public Function getRevisions(sequence As String, line As String, model As String, type As String) As List(Of String)
+    Public Function getRevisions(account As String, line As String, model As String, type As String) As List(Of String)
         Dim cn As New SqlConnection(cnstr)
         Dim lst As New List(Of String)
         Dim cmd As SqlCommand
@@ -656,7 +656,7 @@ Public Class Sequence
 
         sql = "SELECT DISTINCT KSQREVISION FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSACCOUNT = @account AND KSQLINE = @line AND KSQMODEL = @model AND KSQPCBSIDE = @type ORDER BY KSQREVISION"
         cmd = New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@account", If(sequence, ""))
+        cmd.Parameters.AddWithValue("@account", If(account, ""))
         cmd.Parameters.AddWithValue("@line", If(line, ""))
         cmd.Parameters.AddWithValue("@model", If(model, ""))
         cmd.Parameters.AddWithValue("@type", If(type, ""))
@@ -713,7 +713,7 @@ Public Class Sequence
     ''' <summary>
     ''' Returns "" when no approved sequence matches.
     ''' </summary>
-    Public Function getSeq(sequence As String, line As String, model As String, type As String, rev As String) As String
+    Public Function getSeq(account As String, line As String, model As String, type As String, rev As String) As String
         Dim cn As New SqlConnection(cnstr)
 
         Dim cmd As SqlCommand
@@ -724,7 +724,7 @@ Public Class Sequence
         ' number in text order is used.
         sql = "SELECT DISTINCT KSEQUENCENO FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSACCOUNT = @account AND KSQLINE = @line AND KSQMODEL = @model AND KSQPCBSIDE = @type AND KSQREVISION = @revision AND KSQSTATUS = '1' ORDER BY KSEQUENCENO"
         cmd = New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@account", If(sequence, ""))
+        cmd.Parameters.AddWithValue("@account", If(account, ""))
         cmd.Parameters.AddWithValue("@line", If(line, ""))
         cmd.Parameters.AddWithValue("@model", If(model, ""))
         cmd.Parameters.AddWithValue("@type", If(type, ""))
@@ -781,7 +781,7 @@ Public Class Sequence
     ''' <summary>
     ''' Models for one account and line, each once, sorted.
     ''' </summary>
-    Public Function getModel(sequence As String, line As String) As List(Of String)
+    Public Function getModel(account As String, line As String) As List(Of String)
         Dim cn As New SqlConnection(cnstr)
         Dim lst As New List(Of String)
         Dim cmd As SqlCommand
@@ -790,7 +790,7 @@ Public Class Sequence
 
         sql = "SELECT DISTINCT KSQMODEL FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSACCOUNT = @account AND KSQLINE = @line ORDER BY KSQMODEL"
         cmd = New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@account", If(sequence, ""))
+        cmd.Parameters.AddWithValue("@account", If(account, ""))
         cmd.Parameters.AddWithValue("@line", If(line, ""))
         Try
             cn.Open()
@@ -812,7 +812,7 @@ Public Class Sequence
     ''' <summary>
     ''' Board sides for one account, line and model, each once, sorted.
     ''' </summary>
-    Public Function getTypes(sequence As String, line As String, model As String) As List(Of String)
+    Public Function getTypes(account As String, line As String, model As String) As List(Of String)
         Dim cn As New SqlConnection(cnstr)
         Dim lst As New List(Of String)
         Dim cmd As SqlCommand
@@ -821,7 +821,7 @@ Public Class Sequence
 
         sql = "SELECT DISTINCT KSQPCBSIDE FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSACCOUNT = @account AND KSQLINE = @line AND KSQMODEL = @model ORDER BY KSQPCBSIDE"
         cmd = New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@account", If(sequence, ""))
+        cmd.Parameters.AddWithValue("@account", If(account, ""))
         cmd.Parameters.AddWithValue("@line", If(line, ""))
         cmd.Parameters.AddWithValue("@model", If(model, ""))
         Try
@@ -844,7 +844,7 @@ Public Class Sequence
     ''' <summary>
     ''' Board side is not part of this filter, so machines from both sides are listed together.
     ''' </summary>
-    Public Function getMachine(sequence As String, line As String, rev As String, model As String) As List(Of String)
+    Public Function getMachine(account As String, line As String, rev As String, model As String) As List(Of String)
         Dim cn As New SqlConnection(cnstr)
         Dim lst As New List(Of String)
         Dim cmd As SqlCommand
@@ -853,7 +853,7 @@ Public Class Sequence
 
         sql = "SELECT DISTINCT KSQMACHINE FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSACCOUNT = @account AND KSQREVISION = @revision AND KSQMODEL = @model AND KSQLINE = @line ORDER BY KSQMACHINE"
         cmd = New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@account", If(sequence, ""))
+        cmd.Parameters.AddWithValue("@account", If(account, ""))
         cmd.Parameters.AddWithValue("@revision", If(rev, ""))
         cmd.Parameters.AddWithValue("@model", If(model, ""))
         cmd.Parameters.AddWithValue("@line", If(line, ""))
@@ -943,14 +943,14 @@ Public Class Sequence
     ''' <summary>
     ''' Returns an empty list when nothing matches or the query fails.
     ''' </summary>
-    Public Function verificationDetails(sequence As String, line As String, model As String, type As String, rev As String) As List(Of String)
+    Public Function verificationDetails(account As String, line As String, model As String, type As String, rev As String) As List(Of String)
         Dim cn As New SqlConnection(cnstr)
         Dim lst As New List(Of String)
         Dim cmd As SqlCommand
         Dim sql As String
         sql = "SELECT * FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] WHERE KSACCOUNT = @account AND KSQLINE = @line AND KSQMODEL = @model AND KSQPCBSIDE = @type AND KSQREVISION = @revision "
         cmd = New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@account", If(sequence, ""))
+        cmd.Parameters.AddWithValue("@account", If(account, ""))
         cmd.Parameters.AddWithValue("@line", If(line, ""))
         cmd.Parameters.AddWithValue("@model", If(model, ""))
         cmd.Parameters.AddWithValue("@type", If(type, ""))
