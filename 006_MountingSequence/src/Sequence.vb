@@ -592,7 +592,7 @@ Public Class Sequence
         Dim lst As New List(Of String)
         Dim cmd As SqlCommand
         Dim sql As String
-        Dim account As String
+        Dim rev As String
 
         ' Lists every revision in the table, without filtering by account.
         sql = "SELECT DISTINCT KSQREVISION FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] ORDER BY KSQREVISION"
@@ -602,8 +602,8 @@ Public Class Sequence
             Dim dr As SqlDataReader
             dr = cmd.ExecuteReader()
             While dr.Read
-                account = dr("KSQREVISION")
-                lst.Add(account)
+                rev = dr("KSQREVISION")
+                lst.Add(rev)
             End While
             cn.Close()
         Catch ex As Exception
