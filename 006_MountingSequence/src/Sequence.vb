@@ -677,10 +677,7 @@ Public Class Sequence
         Return lst
     End Function
 
-    ''' <summary>
-    ''' The machine argument is matched against KSQMODULE, not KSQMACHINE.
-    ''' </summary>
-    Public Function getPartno(sequence As String, machine As String, feeder As String) As String
+    Public Function getPartno(sequence As String, sqModule As String, feeder As String) As String
         Dim cn As New SqlConnection(cnstr)
 
         Dim cmd As SqlCommand
@@ -690,7 +687,7 @@ Public Class Sequence
         sql = "SELECT DISTINCT KSQPARTNO FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] WHERE KSEQUENCENO = @seqno AND KSQMODULE = @module AND KSQFEEDERNO = @feeder"
         cmd = New SqlCommand(sql, cn)
         cmd.Parameters.AddWithValue("@seqno", If(sequence, ""))
-        cmd.Parameters.AddWithValue("@module", If(machine, ""))
+        cmd.Parameters.AddWithValue("@module", If(sqModule, ""))
         cmd.Parameters.AddWithValue("@feeder", If(feeder, ""))
         Try
             cn.Open()
