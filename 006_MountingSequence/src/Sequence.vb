@@ -744,19 +744,18 @@ Public Class Sequence
     End Function
 
     ''' <summary>
-    ''' The argument is a sequence number despite its name. Results are ordered by module, then
-    ''' feeder.
+    ''' Results are ordered by module, then feeder.
     ''' </summary>
-    Public Function getFeederno(feeder As String) As List(Of String)
+    Public Function getFeederno(sequenceno As String) As List(Of String)
         Dim cn As New SqlConnection(cnstr)
         Dim lst As New List(Of String)
         Dim cmd As SqlCommand
         Dim sql As String
-        Dim account As String
+        Dim feederNo As String
 
         sql = "SELECT DISTINCT [KSQMODULE], [KSQFEEDERNO] FROM  [Solvimex_kanban].[dbo].[KSEQUENCE_DETAIL] WHERE KSEQUENCENO = @seqno order by KSQMODULE, KSQFEEDERNO ASC "
         cmd = New SqlCommand(sql, cn)
-        cmd.Parameters.AddWithValue("@seqno", If(feeder, ""))
+        cmd.Parameters.AddWithValue("@seqno", If(sequenceno, ""))
         Try
             cn.Open()
             Dim dr As SqlDataReader
@@ -764,8 +763,8 @@ Public Class Sequence
             While dr.Read
                 ' Each entry is module and feeder joined by a hyphen. For example, module "M1"
                 ' with feeder "12" gives "M1-12".
-                account = dr("KSQMODULE") & "-" & dr("KSQFEEDERNO")
-                lst.Add(account)
+                feederNo = dr("KSQMODULE") & "-" & dr("KSQFEEDERNO")
+                lst.Add(feederNo)
             End While
             cn.Close()
         Catch ex As Exception
