@@ -335,11 +335,11 @@ Public Class Sequence
             dr = cmd.ExecuteReader
             If dr.HasRows Then
                 dr.Read()
-                Dim tempString As String = dr("KSEQUENCENO").ToString
+                Dim lastNo As String = dr("KSEQUENCENO").ToString
                 ' The number is taken from the text after the first hyphen, so the code passed in
                 ' must not itself contain a hyphen. The part after that hyphen must parse as an
                 ' Integer.
-                seqno = tempString.Split("-"c)(1)
+                seqno = lastNo.Split("-"c)(1)
                 Dim num As Integer = Integer.Parse(seqno) + 1
                 ' Numbers are padded to five digits so that text order matches numeric order,
                 ' which the ORDER BY ... DESC above relies on. For example, if the last number is
