@@ -67,7 +67,7 @@ Public Class InventoryTests
         Dim f = MyProject.Forms.PPInventoryForm
         Raise(f.dg_inventory, "OnCellContentClick", New DataGridViewCellEventArgs(1, FindRow(f.dg_inventory, "INV-PN-F").Index))
         f.txtSearch.Text = "F-2"
-        Raise(f.txtSearch, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Raise(f.txtSearch, "OnKeyPress", New KeyPressEventArgs(ControlChars.Cr))
         Same("INVF-2", Column(f.dg_inventory, 0), "reels found by serial")
         Main.tsClose.PerformClick() : Pump()
     End Sub
@@ -79,7 +79,7 @@ Public Class InventoryTests
         Main.SerialOnlyToolStripMenuItem.PerformClick() : Pump()
         Dim f = MyProject.Forms.PPInventoryForm
         f.txtSearch.Text = "INVS-1"
-        Raise(f.txtSearch, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Raise(f.txtSearch, "OnKeyPress", New KeyPressEventArgs(ControlChars.Cr))
         Same("INVS-1", Column(f.dg_inventory, 0), "serials")
         Same("40", Column(f.dg_inventory, 4), "quantity")
         Main.tsClose.PerformClick() : Pump()
@@ -93,12 +93,12 @@ Public Class InventoryTests
         Main.InventoryLogsToolStripMenuItem.PerformClick() : Pump()
         Dim logs = MyProject.Forms.Logs
         logs.txtSearch.Text = "INVL-1"
-        Raise(logs.txtSearch, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Raise(logs.txtSearch, "OnKeyPress", New KeyPressEventArgs(ControlChars.Cr))
         Same("INV-PN-L", Column(logs.dg_inventory, 2), "Inventory Logs part")
         Main.InventoryLogsToolStripMenuItem1.PerformClick() : Pump()
         Dim ent = MyProject.Forms.LogsEnterprise
         ent.txtSearch.Text = "INV-PN-L"
-        Raise(ent.txtSearch, "OnKeyPress", New KeyPressEventArgs(ChrW(13)))
+        Raise(ent.txtSearch, "OnKeyPress", New KeyPressEventArgs(ControlChars.Cr))
         Same("INVL-1", Column(ent.dg_inventory, 0), "Enterprise Inventory Logs serial")
         Main.tsClose.PerformClick() : Pump()
         Check(ent.IsDisposed, "Close left Enterprise Inventory Logs open")

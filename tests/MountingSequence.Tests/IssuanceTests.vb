@@ -417,7 +417,7 @@ Public Class IssuanceTests
     Private Shared Sub Scan(f As Form, text As String)
         Dim box = CType(f.Controls.Find("txtSerial", True)(0), TextBox)
         box.Text = text
-        Invoke(f, "txtSerial_KeyPress", box, New KeyPressEventArgs(ChrW(13)))
+        Invoke(f, "txtSerial_KeyPress", box, New KeyPressEventArgs(ControlChars.Cr))
         Pump()
     End Sub
 

@@ -101,7 +101,7 @@ Public Class MountingTests
             For Each d In {"LA0000C001", "LA0000C002", ""}
                 If d <> "" Then Exec("INSERT INTO PartsLog VALUES (@p0, @p1, '', '', 'L', 1, 'Issued', '', '3', 'R1', GETDATE(), 'pp')", d, If(d.EndsWith("1"), "PN-A", "PN-B"))
                 s.txtDID.Text = d
-                Invoke(s, "txtDID_KeyPress", s.txtDID, New KeyPressEventArgs(ChrW(13)))
+                Invoke(s, "txtDID_KeyPress", s.txtDID, New KeyPressEventArgs(ControlChars.Cr))
             Next
             Same(2, Scalar("SELECT COUNT(*) FROM KSEQ_HISTORY WHERE LineNum = '3' AND ModelRev = 'R1' AND Result = 'PASS' AND ScannedBy = 'op1' AND MaterialID LIKE 'LA0000C00%'"), "PASS history rows")
             Dim c = MyProject.Forms.completeform
@@ -165,7 +165,7 @@ Public Class MountingTests
                 End If
                 Exec("INSERT INTO PartsLog VALUES (@p0, @p1, '', '', 'L', 1, 'Issued', '', '3', 'R1', GETDATE(), 'pp')", d, If(d.EndsWith("3"), "PN-B", "PN-A"))
                 s.txtDID.Text = d
-                Invoke(s, "txtDID_KeyPress", s.txtDID, New KeyPressEventArgs(ChrW(13)))
+                Invoke(s, "txtDID_KeyPress", s.txtDID, New KeyPressEventArgs(ControlChars.Cr))
             Next
             Same(2, Scalar("SELECT COUNT(*) FROM KSEQ_HISTORY WHERE LineNum = '3' AND Result = 'PASS' AND MaterialID IN ('LA0000L002', 'LA0000L003')"), "PASS rows after the line change")
             s.Dispose()
