@@ -106,7 +106,7 @@ Public Module Functions
             Case "bit" : Return If(r <> 0, 1, 0)
             Case "int" : If r > Integer.MaxValue OrElse r < Integer.MinValue Then Throw Overflow(type)
             Case "smallint" : If r > Short.MaxValue OrElse r < Short.MinValue Then Throw Overflow(type)
-            Case "tinyint" : If r > 255 OrElse r < 0 Then Throw Overflow(type)
+            Case "tinyint" : If r > Byte.MaxValue OrElse r < Byte.MinValue Then Throw Overflow(type)
         End Select
         Return r
     End Function
