@@ -17,7 +17,7 @@ Public Class SPThawing
     ''' paste (WHS, or INV after an inventory reset) can be thawed.
     ''' </summary>
     Private Sub txtSerial_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtSerial.KeyPress
-        If (Microsoft.VisualBasic.Asc(e.KeyChar) = 13) Then
+        If (Microsoft.VisualBasic.Asc(e.KeyChar) = Keys.Enter) Then
             If (txtSerial.Text.Length < 10) Then
                 MsgBox("Wrong DID format!")
                 reset()

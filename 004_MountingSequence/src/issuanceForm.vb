@@ -21,7 +21,7 @@ Public Class issuanceForm
 
     Private Sub txtSerial_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles txtSerial.KeyPress
         Dim expired As Boolean = False
-        If (Microsoft.VisualBasic.Asc(e.KeyChar) = 13) Then
+        If (Microsoft.VisualBasic.Asc(e.KeyChar) = Keys.Enter) Then
 
             ' Only Enter starts the lookup, and the ID must be at least 10 characters. IDs not
             ' starting with LA are cut to their first 10 characters. Example: a 13-character scan

@@ -19,7 +19,7 @@ Public Class issuanceFormMobile
         Dim hold As Boolean = False
         ' A scan is processed only when Enter arrives, which a label scanner sends after the code.
         ' Any other key just edits the text.
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
 
             If txtSerial.Text.StartsWith("LA") = False Then
                 ' Serials that do not start with "LA" are cut to their first 10 characters before
