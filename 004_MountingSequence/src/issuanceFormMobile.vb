@@ -230,7 +230,7 @@ Public Class issuanceFormMobile
         isUpdate = True
     End Sub
 
-    Private Sub issuanceForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub issuanceFormMobile_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         MdiParent = mainForm
         Control.CheckForIllegalCrossThreadCalls = False
 
