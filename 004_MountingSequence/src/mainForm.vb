@@ -137,10 +137,10 @@ Public Class mainForm
     ''' active the button does nothing.
     ''' </summary>
     Private Sub tsFirst_Click(sender As Object, e As EventArgs) Handles tsFirst.Click
-        Dim tsje As String
+        Dim activeWin As String
         Try
-            tsje = ActiveMdiChild.Name
-            Select Case tsje
+            activeWin = ActiveMdiChild.Name
+            Select Case activeWin
                 Case "machineForm"
                     machineForm.moveFirst()
                 Case "userForm"
@@ -158,10 +158,10 @@ Public Class mainForm
     ''' child is swallowed by the Catch.
     ''' </summary>
     Private Sub tsPrevious_Click(sender As Object, e As EventArgs) Handles tsPrevious.Click
-        Dim tsje As String
+        Dim activeWin As String
         Try
-            tsje = ActiveMdiChild.Name
-            Select Case tsje
+            activeWin = ActiveMdiChild.Name
+            Select Case activeWin
                 Case "machineForm"
                     machineForm.movePrevious()
                 Case "userForm"
@@ -178,10 +178,10 @@ Public Class mainForm
     ''' child is swallowed by the Catch.
     ''' </summary>
     Private Sub tsNext_Click(sender As Object, e As EventArgs) Handles tsNext.Click
-        Dim tsje As String
+        Dim activeWin As String
         Try
-            tsje = ActiveMdiChild.Name
-            Select Case tsje
+            activeWin = ActiveMdiChild.Name
+            Select Case activeWin
                 Case "machineForm"
                     machineForm.moveNext()
                 Case "userForm"
@@ -198,10 +198,10 @@ Public Class mainForm
     ''' child is swallowed by the Catch.
     ''' </summary>
     Private Sub tsLast_Click(sender As Object, e As EventArgs) Handles tsLast.Click
-        Dim tsje As String
+        Dim activeWin As String
         Try
-            tsje = ActiveMdiChild.Name
-            Select Case tsje
+            activeWin = ActiveMdiChild.Name
+            Select Case activeWin
                 Case "machineForm"
                     machineForm.moveLast()
                 Case "userForm"
