@@ -272,9 +272,9 @@ Public Class mainForm
     ''' </summary>
     Private Sub ResetInventoryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ResetInventoryToolStripMenuItem.Click
         If MessageBox.Show("Are you sure you want to reset the inventory?", "Warning", MessageBoxButtons.YesNo, MessageBoxIcon.Warning) = Windows.Forms.DialogResult.Yes Then
-            Dim reset As New PartsRecords()
+            Dim records As New PartsRecords()
             ' PartsRecords.reset reports success as a Boolean, and False shows the error message.
-            If reset.reset() Then
+            If records.reset() Then
                 MessageBox.Show("Inventory Successfully Reset!", "Message", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Else
                 MessageBox.Show("Something went wrong please contact your administrator!", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
