@@ -631,24 +631,24 @@ Public Class issuanceForm
                             If cmbLine.Text.ToString = "7" Or cmbLine.Text.ToString = "9" Or cmbLine.Text.ToString = "10" Or cmbLine.Text.ToString = "11" Or cmbLine.Text.ToString = "12" Or cmbLine.Text.ToString = "13" Then
                                 Dim arrstr() As Char = txtPN.Text
                                 If arrstr(0) = "M" Or arrstr(0) = "G" Then
-                                    Dim tosh As String
+                                    Dim desc As String
                                     Dim makerco As String
-                                    Dim textveri As String
-                                    Dim addline As String
-                                    Dim addline2 As String
+                                    Dim shortPN As String
+                                    Dim labelFile As String
+                                    Dim sharedLabelFile As String
                                     Dim addline3 As String
-                                    tosh = txtDesc.Text
-                                    tosh = tosh.Trim
-                                    addline = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
-                                    Dim sw As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(addline, False, System.Text.Encoding.ASCII)
+                                    desc = txtDesc.Text
+                                    desc = desc.Trim
+                                    labelFile = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
+                                    Dim sw As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(labelFile, False, System.Text.Encoding.ASCII)
                                     ' The fields are serial, part number, supplier PN, lot,
                                     ' trimmed description, maker code, three blank fields and
                                     ' quantity, joined by commas without quoting.
-                                    sw.WriteLine(txtSerial.Text & "," & txtPN.Text & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & tosh & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
+                                    sw.WriteLine(txtSerial.Text & "," & txtPN.Text & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & desc & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                     sw.Close()
-                                    addline2 = My.Settings.SharedMaterialIDFolder + txtSerial.Text + ".csv"
-                                    Dim sw2 As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(addline2, False, System.Text.Encoding.ASCII)
-                                    sw2.WriteLine(txtSerial.Text & "," & txtPN.Text & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & tosh & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
+                                    sharedLabelFile = My.Settings.SharedMaterialIDFolder + txtSerial.Text + ".csv"
+                                    Dim sw2 As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(sharedLabelFile, False, System.Text.Encoding.ASCII)
+                                    sw2.WriteLine(txtSerial.Text & "," & txtPN.Text & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & desc & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                     sw2.Close()
                                     ' A count above zero means older stock of the same part number
                                     ' exists, and the issue stops here. The comparison converts
@@ -668,26 +668,26 @@ Public Class issuanceForm
                                         txtSerial.Focus()
                                     End If
                                 Else
-                                    Dim tosh As String
+                                    Dim desc As String
                                     Dim makerco As String
-                                    Dim textveri As String
-                                    Dim addline As String
-                                    Dim addline2 As String
+                                    Dim shortPN As String
+                                    Dim labelFile As String
+                                    Dim sharedLabelFile As String
                                     Dim addline3 As String
                                     ' Part numbers not starting with M or G are written without
                                     ' their first two characters, as characters 3 to 14. txtPN
                                     ' must then hold at least 14 characters. Example: a
                                     ' 14-character PN becomes its last 12.
-                                    textveri = arrstr(2) & arrstr(3) & arrstr(4) & arrstr(5) & arrstr(6) & arrstr(7) & arrstr(8) & arrstr(9) & arrstr(10) & arrstr(11) & arrstr(12) & arrstr(13)
-                                    tosh = txtDesc.Text
-                                    tosh = tosh.Trim
-                                    addline = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
-                                    Dim sw As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(addline, False, System.Text.Encoding.ASCII)
-                                    sw.WriteLine(txtSerial.Text & "," & textveri & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & tosh & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
+                                    shortPN = arrstr(2) & arrstr(3) & arrstr(4) & arrstr(5) & arrstr(6) & arrstr(7) & arrstr(8) & arrstr(9) & arrstr(10) & arrstr(11) & arrstr(12) & arrstr(13)
+                                    desc = txtDesc.Text
+                                    desc = desc.Trim
+                                    labelFile = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
+                                    Dim sw As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(labelFile, False, System.Text.Encoding.ASCII)
+                                    sw.WriteLine(txtSerial.Text & "," & shortPN & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & desc & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                     sw.Close()
-                                    addline2 = My.Settings.SharedMaterialIDFolder + txtSerial.Text + ".csv"
-                                    Dim sw2 As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(addline2, False, System.Text.Encoding.ASCII)
-                                    sw2.WriteLine(txtSerial.Text & "," & textveri & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & tosh & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
+                                    sharedLabelFile = My.Settings.SharedMaterialIDFolder + txtSerial.Text + ".csv"
+                                    Dim sw2 As StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(sharedLabelFile, False, System.Text.Encoding.ASCII)
+                                    sw2.WriteLine(txtSerial.Text & "," & shortPN & "," & SupplierTextBox.Text & "," & txtLot.Text & "," & desc & "," & txtMC.Text & ", , , ," & txtQuantity.Text)
                                     sw2.Close()
                                     Dim rcount As String = part.checkFifo(txtSerial.Text, txtPN.Text)
                                     If (rcount > 0) Then
