@@ -94,15 +94,15 @@ Public Class verifypn
 
                             ' Both files are already written at this point, so they exist even
                             ' when older stock stops the issue.
-                            Dim fif As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
+                            Dim olderCount As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             ' checkFifo returns a String, so this comparison converts it to a
                             ' number at run time. A non-numeric result throws
                             ' InvalidCastException.
-                            If fif > 0 Then
+                            If olderCount > 0 Then
                                 ans = True
                                 ' When older stock exists, nothing is recorded. This form stays
                                 ' open and issuanceForm is not reset.
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -124,7 +124,7 @@ Public Class verifypn
                             ' Keeps characters 2 through 13, which is 12 characters, so the part
                             ' number must be at least 14 long. For example, "XY123456789012Z"
                             ' gives "123456789012".
-                            Dim paste As String = chars1(2) & chars1(3) & chars1(4) & chars1(5) & chars1(6) & chars1(7) & chars1(8) & chars1(9) & chars1(10) & chars1(11) & chars1(12) & chars1(13)
+                            Dim shortPN As String = chars1(2) & chars1(3) & chars1(4) & chars1(5) & chars1(6) & chars1(7) & chars1(8) & chars1(9) & chars1(10) & chars1(11) & chars1(12) & chars1(13)
                             Dim desc As String = issuanceForm.txtDesc.Text
                             desc = desc.Trim
 
@@ -133,14 +133,14 @@ Public Class verifypn
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
                             ' The shortened part number goes in column two. The FIFO check below
                             ' still uses the full txtPN text.
-                            objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
+                            objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & shortPN & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
                             Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
-                            objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
+                            objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & shortPN & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA1.Close()
 
 
@@ -172,10 +172,10 @@ Public Class verifypn
                         If Not records.issue(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text, Date.Parse(issuanceForm.lblPDate.Text), loginForm.username, issuanceForm.cmbLine.Text.ToString, issuanceForm.cmbRev.Text.ToString, issuanceForm.txtOperator.Text) Then
                             Dim ans As Boolean = False
                             ' Only reached after issue returned False.
-                            Dim fif As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
-                            If fif > 0 Then
+                            Dim olderCount As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
+                            If olderCount > 0 Then
                                 ans = True
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -242,10 +242,10 @@ Public Class verifypn
                             Dim ans As Boolean = False
 
                             ' Files are already written when this check runs.
-                            Dim fif As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
-                            If fif > 0 Then
+                            Dim olderCount As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
+                            If olderCount > 0 Then
                                 ans = True
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -261,21 +261,21 @@ Public Class verifypn
 
                         Else
                             ' Characters 2 through 13 of the part number, as in the GDM branch.
-                            Dim paste As String = chars1(2) & chars1(3) & chars1(4) & chars1(5) & chars1(6) & chars1(7) & chars1(8) & chars1(9) & chars1(10) & chars1(11) & chars1(12) & chars1(13)
+                            Dim shortPN As String = chars1(2) & chars1(3) & chars1(4) & chars1(5) & chars1(6) & chars1(7) & chars1(8) & chars1(9) & chars1(10) & chars1(11) & chars1(12) & chars1(13)
                             Dim desc As String = issuanceForm.txtDesc.Text
                             desc = desc.Trim
 
                             Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
-                            objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
+                            objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & shortPN & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
                             Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
-                            objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
+                            objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & shortPN & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA1.Close()
 
                             ' checkFifo gets the full part number, not the shortened one written
@@ -369,10 +369,10 @@ Public Class verifypn
                             Dim ans As Boolean = False
 
                             ' Files are already written when this check runs.
-                            Dim fif As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
-                            If fif > 0 Then
+                            Dim olderCount As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
+                            If olderCount > 0 Then
                                 ans = True
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -388,21 +388,21 @@ Public Class verifypn
 
                         Else
                             ' Characters 2 through 13 of the part number.
-                            Dim paste As String = chars1(2) & chars1(3) & chars1(4) & chars1(5) & chars1(6) & chars1(7) & chars1(8) & chars1(9) & chars1(10) & chars1(11) & chars1(12) & chars1(13)
+                            Dim shortPN As String = chars1(2) & chars1(3) & chars1(4) & chars1(5) & chars1(6) & chars1(7) & chars1(8) & chars1(9) & chars1(10) & chars1(11) & chars1(12) & chars1(13)
                             Dim desc As String = issuanceForm.txtDesc.Text
                             desc = desc.Trim
 
                             Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
-                            objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
+                            objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & shortPN & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
                             Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
-                            objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
+                            objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & shortPN & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA1.Close()
 
                             ' checkFifo gets the full part number.
@@ -501,10 +501,10 @@ Public Class verifypn
                             Dim ans As Boolean = False
 
                             ' Files are already written when this check runs.
-                            Dim fif As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
-                            If fif > 0 Then
+                            Dim olderCount As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
+                            If olderCount > 0 Then
                                 ans = True
-                                If MessageBox.Show("There are older " & fif & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
+                                If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
@@ -521,21 +521,21 @@ Public Class verifypn
 
                         Else
                             ' Characters 2 through 13 of the part number.
-                            Dim paste As String = chars1(2) & chars1(3) & chars1(4) & chars1(5) & chars1(6) & chars1(7) & chars1(8) & chars1(9) & chars1(10) & chars1(11) & chars1(12) & chars1(13)
+                            Dim shortPN As String = chars1(2) & chars1(3) & chars1(4) & chars1(5) & chars1(6) & chars1(7) & chars1(8) & chars1(9) & chars1(10) & chars1(11) & chars1(12) & chars1(13)
                             Dim desc As String = issuanceForm.txtDesc.Text
                             desc = desc.Trim
 
                             Dim path As String = My.Settings.MaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path, False, System.Text.Encoding.ASCII)
-                            objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
+                            objWriterA.WriteLine(issuanceForm.txtSerial.Text & "," & shortPN & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA.Close()
 
 
                             Dim path1 As String = My.Settings.SharedMaterialIDFolder & issuanceForm.txtSerial.Text & ".csv"
 
                             Dim objWriterA1 As IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(path1, False, System.Text.Encoding.ASCII)
-                            objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & paste & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
+                            objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & shortPN & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA1.Close()
 
                             ' checkFifo gets the full part number.
