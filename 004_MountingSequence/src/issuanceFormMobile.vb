@@ -465,20 +465,20 @@ Public Class issuanceFormMobile
 
                                 obj.issue2(txtSerial.Text, txtPN.Text, Date.Parse(lblPDate.Text), loginForm.username, cmbLine.SelectedItem.ToString, cmbRev.Text.ToString(), cbopetname.Text.ToString(), txtOperator.Text)
                             Else
-                                Dim str2, desc As String
-                                str2 = a(2) + a(3) + a(4) + a(5) + a(6) + a(7) + a(8) + a(9) + a(10) + a(11) + a(12) + a(13)
+                                Dim shortPN, desc As String
+                                shortPN = a(2) + a(3) + a(4) + a(5) + a(6) + a(7) + a(8) + a(9) + a(10) + a(11) + a(12) + a(13)
                                 desc = txtDesc.Text
                                 desc = desc.Trim
 
                                 Dim str As String
                                 str = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
                                 Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str, False, System.Text.Encoding.ASCII)
-                                objWriter.WriteLine(txtSerial.Text + "," + str2 + "," + SupplierTextBox.Text + "," + txtLot.Text + "," + desc + "," + txtMC.Text + ", , , ," + txtQuantity.Text)
+                                objWriter.WriteLine(txtSerial.Text + "," + shortPN + "," + SupplierTextBox.Text + "," + txtLot.Text + "," + desc + "," + txtMC.Text + ", , , ," + txtQuantity.Text)
                                 objWriter.Close()
 
                                 str = My.Settings.SharedMaterialIDFolder + txtSerial.Text + ".csv"
                                 Dim objWriter2 As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter(str, False, System.Text.Encoding.ASCII)
-                                objWriter2.WriteLine(txtSerial.Text + "," + str2 + "," + SupplierTextBox.Text + "," + txtLot.Text + "," + desc + "," + txtMC.Text + ", , , ," + txtQuantity.Text)
+                                objWriter2.WriteLine(txtSerial.Text + "," + shortPN + "," + SupplierTextBox.Text + "," + txtLot.Text + "," + desc + "," + txtMC.Text + ", , , ," + txtQuantity.Text)
                                 objWriter2.Close()
 
                                 obj.issue2(txtSerial.Text, txtPN.Text, Date.Parse(lblPDate.Text), loginForm.username, cmbLine.SelectedItem.ToString, cmbRev.Text.ToString(), cbopetname.Text.ToString(), txtOperator.Text)
@@ -489,11 +489,11 @@ Public Class issuanceFormMobile
                         ' any exists, the user must confirm before the FIFO check form opens.
                         ' Otherwise the part is issued through issue2 and the form is reset.
                         If Not obj.issue(txtSerial.Text, txtPN.Text, Date.Parse(lblPDate.Text), loginForm.username, cmbLine.SelectedItem.ToString, cmbRev.Text.ToString(), txtOperator.Text) Then
-                            Dim ifo As String
-                            ifo = obj.checkFifo(txtSerial.Text, txtPN.Text, txtFamily.Text)
-                            If ifo > 0 Then
+                            Dim olderCount As String
+                            olderCount = obj.checkFifo(txtSerial.Text, txtPN.Text, txtFamily.Text)
+                            If olderCount > 0 Then
                                 proceed = True
-                                If MessageBox.Show("There are older " + ifo + " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes Then
+                                If MessageBox.Show("There are older " + olderCount + " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
                             Else
