@@ -38,24 +38,24 @@ Public Class verifymc
                         Dim tempDesc As String = issuanceForm.txtDesc.Text
                         tempDesc = tempDesc.Trim
                         'label Receiver Exporter
-                        Dim laberReceive As String
-                        laberReceive = labelPath(My.Settings.MaterialIDFolder, issuanceForm.txtSerial.Text)
+                        Dim labelFile As String
+                        labelFile = labelPath(My.Settings.MaterialIDFolder, issuanceForm.txtSerial.Text)
                         Dim outputLabel1 As System.IO.StreamWriter
                         ' Append is False, so an existing label file for the same serial is
                         ' overwritten. ASCII encoding writes any non-ASCII character as "?".
-                        outputLabel1 = My.Computer.FileSystem.OpenTextFileWriter(laberReceive, False, System.Text.Encoding.ASCII)
+                        outputLabel1 = My.Computer.FileSystem.OpenTextFileWriter(labelFile, False, System.Text.Encoding.ASCII)
                         ' Fields are joined unquoted, so a comma inside any value adds a column.
                         ' The ", , , ," puts single spaces in columns 7 to 9, making quantity the
                         ' 10th column.
                         outputLabel1.WriteLine(issuanceForm.txtSerial.Text + "," + issuanceForm.txtPN.Text + "," + issuanceForm.SupplierTextBox.Text + "," + issuanceForm.txtLot.Text + "," + tempDesc + "," + issuanceForm.txtMC.Text + ", , , ," + issuanceForm.txtQuantity.Text)
                         outputLabel1.Close()
 
-                        Dim laberReceive2 As String
-                        laberReceive2 = labelPath(My.Settings.SharedMaterialIDFolder, issuanceForm.txtSerial.Text)
+                        Dim sharedLabelFile As String
+                        sharedLabelFile = labelPath(My.Settings.SharedMaterialIDFolder, issuanceForm.txtSerial.Text)
                         Dim outputLabel2 As System.IO.StreamWriter
                         ' The second folder gets the same record. If the first write throws, this
                         ' one is never reached.
-                        outputLabel2 = My.Computer.FileSystem.OpenTextFileWriter(laberReceive2, False, System.Text.Encoding.ASCII)
+                        outputLabel2 = My.Computer.FileSystem.OpenTextFileWriter(sharedLabelFile, False, System.Text.Encoding.ASCII)
                         outputLabel2.WriteLine(issuanceForm.txtSerial.Text + "," + issuanceForm.txtPN.Text + "," + issuanceForm.SupplierTextBox.Text + "," + issuanceForm.txtLot.Text + "," + tempDesc + "," + issuanceForm.txtMC.Text + ", , , ," + issuanceForm.txtQuantity.Text)
                         outputLabel2.Close()
 
@@ -90,17 +90,17 @@ Public Class verifymc
                         'label Receiver Exporter
                         Dim tempDesc As String = issuanceForm.txtDesc.Text
                         tempDesc = tempDesc.Trim
-                        Dim laberReceive As String
-                        laberReceive = labelPath(My.Settings.MaterialIDFolder, issuanceForm.txtSerial.Text)
+                        Dim labelFile As String
+                        labelFile = labelPath(My.Settings.MaterialIDFolder, issuanceForm.txtSerial.Text)
                         Dim outputLabel1 As System.IO.StreamWriter
-                        outputLabel1 = My.Computer.FileSystem.OpenTextFileWriter(laberReceive, False, System.Text.Encoding.ASCII)
+                        outputLabel1 = My.Computer.FileSystem.OpenTextFileWriter(labelFile, False, System.Text.Encoding.ASCII)
                         outputLabel1.WriteLine(issuanceForm.txtSerial.Text + "," + checkPN2 + "," + issuanceForm.SupplierTextBox.Text + "," + issuanceForm.txtLot.Text + "," + tempDesc + "," + issuanceForm.txtMC.Text + ", , , ," + issuanceForm.txtQuantity.Text)
                         outputLabel1.Close()
 
-                        Dim laberReceive2 As String
-                        laberReceive2 = labelPath(My.Settings.SharedMaterialIDFolder, issuanceForm.txtSerial.Text)
+                        Dim sharedLabelFile As String
+                        sharedLabelFile = labelPath(My.Settings.SharedMaterialIDFolder, issuanceForm.txtSerial.Text)
                         Dim outputLabel2 As System.IO.StreamWriter
-                        outputLabel2 = My.Computer.FileSystem.OpenTextFileWriter(laberReceive2, False, System.Text.Encoding.ASCII)
+                        outputLabel2 = My.Computer.FileSystem.OpenTextFileWriter(sharedLabelFile, False, System.Text.Encoding.ASCII)
                         outputLabel2.WriteLine(issuanceForm.txtSerial.Text + "," + checkPN2 + "," + issuanceForm.SupplierTextBox.Text + "," + issuanceForm.txtLot.Text + "," + tempDesc + "," + issuanceForm.txtMC.Text + ", , , ," + issuanceForm.txtQuantity.Text)
                         outputLabel2.Close()
 
