@@ -83,18 +83,11 @@ Public Class issuanceForm
                             Dim cmd70 = New SqlCommand(sqlstr70, cn70)
                             cmd70.Parameters.AddWithValue("@serial", txtSerial.Text)
                             Dim reader70 As SqlDataReader
-                            Dim X As Date
                             Dim dateofissue As Date
-                            Dim sdateofissue As String
-                            Dim NewDateString As String
-                            Dim dateofexpiration As Date
-                            Dim sdateofexpiration As String
-                            Dim Diff As Long
                             Try
                                 cn70.Open()
                                 reader70 = cmd70.ExecuteReader()
                                 reader70.Read()
-                                X = X.AddDays(3)
 
                                 spdid.Text = reader70.Item("MaterialID")
                                 splotno.Text = reader70.Item("LotNo")
@@ -130,18 +123,11 @@ Public Class issuanceForm
                             Dim cmd70 = New SqlCommand(sqlstr70, cn70)
                             cmd70.Parameters.AddWithValue("@serial", txtSerial.Text)
                             Dim reader70 As SqlDataReader
-                            Dim X As Date
                             Dim dateofissue As Date
-                            Dim sdateofissue As String
-                            Dim NewDateString As String
-                            Dim dateofexpiration As Date
-                            Dim sdateofexpiration As String
-                            Dim Diff As Long
                             Try
                                 cn70.Open()
                                 reader70 = cmd70.ExecuteReader()
                                 reader70.Read()
-                                X = X.AddDays(2)
 
                                 spdid.Text = reader70.Item("MaterialID")
                                 splotno.Text = reader70.Item("LotNo")
@@ -413,7 +399,6 @@ Public Class issuanceForm
         End If
         Dim mount As New Mounting
         Dim sequencecn = 0
-        Dim pn_exist = False
         Dim seqconfirmation = False
         Dim ptnverification = False
         Dim dtesol As Date
@@ -492,7 +477,6 @@ Public Class issuanceForm
                     'Issuing
                     Dim part As New PartsRecords(txtSerial.Text)
                     Dim goodpn = False
-                    Dim goodmc = False
                     Dim gotVerify = False
 
                     Dim maker As New makerCode
@@ -632,11 +616,8 @@ Public Class issuanceForm
                                 Dim arrstr() As Char = txtPN.Text
                                 If arrstr(0) = "M" Or arrstr(0) = "G" Then
                                     Dim desc As String
-                                    Dim makerco As String
-                                    Dim shortPN As String
                                     Dim labelFile As String
                                     Dim sharedLabelFile As String
-                                    Dim addline3 As String
                                     desc = txtDesc.Text
                                     desc = desc.Trim
                                     labelFile = My.Settings.MaterialIDFolder + txtSerial.Text + ".csv"
@@ -669,11 +650,9 @@ Public Class issuanceForm
                                     End If
                                 Else
                                     Dim desc As String
-                                    Dim makerco As String
                                     Dim shortPN As String
                                     Dim labelFile As String
                                     Dim sharedLabelFile As String
-                                    Dim addline3 As String
                                     ' Part numbers not starting with M or G are written without
                                     ' their first two characters, as characters 3 to 14. txtPN
                                     ' must then hold at least 14 characters. Example: a
@@ -845,18 +824,11 @@ Public Class issuanceForm
         Dim cmd70 = New SqlCommand(sqlstr70, cn70)
         cmd70.Parameters.AddWithValue("@line", cmbLine.Text)
         Dim reader70 As SqlDataReader
-        Dim X As Date
         Dim dateofissue As Date
-        Dim sdateofissue As String
-        Dim NewDateString As String
-        Dim dateofexpiration As Date
-        Dim sdateofexpiration As String
-        Dim Diff As Long
         Try
             cn70.Open()
             reader70 = cmd70.ExecuteReader()
             reader70.Read()
-            X = X.AddDays(4)
 
             spdid.Text = reader70.Item("MaterialID")
             splotno.Text = reader70.Item("LotNo")
