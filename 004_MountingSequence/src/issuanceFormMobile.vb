@@ -60,9 +60,7 @@ Public Class issuanceFormMobile
                         conn.Open()
                         Dim reader As SqlClient.SqlDataReader = cmd.ExecuteReader()
                         reader.Read()
-                        Dim dateTime As DateTime
                         Dim dateTime2 As DateTime
-                        dateTime = dateTime.AddDays(3)
                         spdid.Text = reader.Item("MaterialID")
                         splotno.Text = reader.Item("LotNo")
                         lbldo.Text = reader.Item("lastupdated")
@@ -95,9 +93,7 @@ Public Class issuanceFormMobile
                         conn.Open()
                         Dim reader As SqlClient.SqlDataReader = cmd.ExecuteReader()
                         reader.Read()
-                        Dim dateTime As DateTime
                         Dim dateTime2 As DateTime
-                        dateTime = dateTime.AddDays(2)
                         spdid.Text = reader.Item("MaterialID")
                         splotno.Text = reader.Item("LotNo")
                         lbldo.Text = reader.Item("lastupdated")
@@ -633,13 +629,11 @@ Public Class issuanceFormMobile
         Dim sql As String = "SELECT * FROM PartsLog WHERE JalvivexPN = 'M705PCIS4000' AND  line = @Line AND Status  = 'Issued' ORDER BY lastupdated DESC"
         Dim cmd As New SqlClient.SqlCommand(sql, conn)
         cmd.Parameters.AddWithValue("@Line", cmbLine.Text)
-        Dim dateTime As DateTime
         Dim dateTime2 As DateTime
         Try
             conn.Open()
             Dim reader As SqlClient.SqlDataReader = cmd.ExecuteReader()
             reader.Read()
-            dateTime = dateTime.AddDays(4)
             spdid.Text = reader.Item("MaterialID")
             splotno.Text = reader.Item("LotNo")
             lbldo.Text = reader.Item("lastupdated")
