@@ -23,7 +23,6 @@ Public Class verifypn
             Dim records As New PartsRecords(txtsecret.Text)
 
 
-            Dim issued As Boolean = False
             Dim cans As New makerCode
 
 
@@ -90,7 +89,6 @@ Public Class verifypn
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA1.Close()
 
-                            Dim ans As Boolean = False
 
                             ' Both files are already written at this point, so they exist even
                             ' when older stock stops the issue.
@@ -99,7 +97,6 @@ Public Class verifypn
                             ' number at run time. A non-numeric result throws
                             ' InvalidCastException.
                             If olderCount > 0 Then
-                                ans = True
                                 ' When older stock exists, nothing is recorded. This form stays
                                 ' open and issuanceForm is not reset.
                                 If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
@@ -170,11 +167,9 @@ Public Class verifypn
                         ' returns False. When it returns True, this handler does nothing more and
                         ' the form stays open.
                         If Not records.issue(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text, Date.Parse(issuanceForm.lblPDate.Text), loginForm.username, issuanceForm.cmbLine.Text.ToString, issuanceForm.cmbRev.Text.ToString, issuanceForm.txtOperator.Text) Then
-                            Dim ans As Boolean = False
                             ' Only reached after issue returned False.
                             Dim olderCount As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If olderCount > 0 Then
-                                ans = True
                                 If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
@@ -239,12 +234,10 @@ Public Class verifypn
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA1.Close()
 
-                            Dim ans As Boolean = False
 
                             ' Files are already written when this check runs.
                             Dim olderCount As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If olderCount > 0 Then
-                                ans = True
                                 If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
@@ -300,11 +293,9 @@ Public Class verifypn
                     Else
                         ' On other lines, FIFO and issue2 run only when issue returns False.
                         If Not records.issue(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text, Date.Parse(issuanceForm.lblPDate.Text), loginForm.username, issuanceForm.cmbLine.Text.ToString, issuanceForm.cmbRev.Text.ToString, issuanceForm.txtOperator.Text) Then
-                            Dim fifo As Boolean = False
 
                             Dim myfifo As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If myfifo > 0 Then
-                                fifo = True
                                 If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
@@ -366,12 +357,10 @@ Public Class verifypn
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA1.Close()
 
-                            Dim ans As Boolean = False
 
                             ' Files are already written when this check runs.
                             Dim olderCount As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If olderCount > 0 Then
-                                ans = True
                                 If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
@@ -427,12 +416,10 @@ Public Class verifypn
                         ' This call passes cmbLine.SelectedItem rather than cmbLine.Text, so an
                         ' item must be picked in cmbLine.
                         If Not records.issue(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text, Date.Parse(issuanceForm.lblPDate.Text), loginForm.username, issuanceForm.cmbLine.SelectedItem.ToString, issuanceForm.cmbRev.Text.ToString, issuanceForm.txtOperator.Text) Then
-                            Dim fifo As Boolean = False
 
                             ' Only reached after issue returned False.
                             Dim myfifo As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If myfifo > 0 Then
-                                fifo = True
                                 If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
@@ -498,12 +485,10 @@ Public Class verifypn
                             objWriterA1.WriteLine(issuanceForm.txtSerial.Text & "," & issuanceForm.txtPN.Text & "," & issuanceForm.SupplierTextBox.Text & "," & issuanceForm.txtLot.Text & "," & desc & "," & issuanceForm.txtMC.Text & ", , , ," & issuanceForm.txtQuantity.Text)
                             objWriterA1.Close()
 
-                            Dim ans As Boolean = False
 
                             ' Files are already written when this check runs.
                             Dim olderCount As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If olderCount > 0 Then
-                                ans = True
                                 If MessageBox.Show("There are older " & olderCount & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
@@ -558,12 +543,10 @@ Public Class verifypn
                     Else
                         ' On other lines, FIFO and issue2 run only when issue returns False.
                         If Not records.issue(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text, Date.Parse(issuanceForm.lblPDate.Text), loginForm.username, issuanceForm.cmbLine.Text.ToString, issuanceForm.cmbRev.Text.ToString, issuanceForm.txtOperator.Text) Then
-                            Dim fifo As Boolean = False
 
                             ' Only reached after issue returned False.
                             Dim myfifo As String = records.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                             If myfifo > 0 Then
-                                fifo = True
                                 If MessageBox.Show("There are older " & myfifo & " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = System.Windows.Forms.DialogResult.Yes Then
                                     fifoverify.Show()
                                 End If
