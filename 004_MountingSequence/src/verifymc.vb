@@ -9,9 +9,7 @@ Public Class verifymc
 
         If e.KeyCode = Keys.Enter Then
 
-            Dim checkPN() As Char = txtsecret.Text
             Dim part As New PartsRecords(txtsecret.Text)
-            Dim ismatch As Boolean = False
             Dim mc As New makerCode()
             Dim mc_code As String
             mc_code = mc.getmakercode(issuanceForm.txtPN.Text, txtsecret.Text).ToString()
@@ -60,12 +58,10 @@ Public Class verifymc
                         outputLabel2.Close()
 
                         Dim fifo2 As String
-                        Dim ok2 As Boolean = False
                         fifo2 = part.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                         ' fifo2 is a String, so this comparison converts it to a number. A
                         ' non-numeric result throws.
                         If fifo2 > 0 Then
-                            ok2 = True
                             ' Answering Yes only opens fifoverify, non-modally. No issue2 call
                             ' happens on this path, and this dialog stays open.
                             If MessageBox.Show("There are older " + fifo2 + " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
@@ -125,10 +121,8 @@ Public Class verifymc
                     ' issue returns False.
                     If Not part.issue(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text, DateTime.Parse(issuanceForm.lblPDate.Text), loginForm.username, issuanceForm.cmbLine.SelectedItem.ToString, issuanceForm.cmbRev.SelectedItem.ToString, issuanceForm.txtOperator.Text) Then
                         Dim fifo22 As String
-                        Dim ok22 As Boolean = False
                         fifo22 = part.checkFifo(issuanceForm.txtSerial.Text, issuanceForm.txtPN.Text)
                         If fifo22 > 0 Then
-                            ok22 = True
                             If MessageBox.Show("There are older " + fifo22 + " items are you sure you want to continue?", "Error", MessageBoxButtons.YesNo, MessageBoxIcon.Error) = Windows.Forms.DialogResult.Yes Then
                                 fifoverify.Show()
                             End If
