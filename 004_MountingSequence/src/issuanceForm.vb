@@ -162,13 +162,13 @@ Public Class issuanceForm
                             ' Only a remark of exactly three dash-separated parts, as written by
                             ' btnUpdate, restores line, rev and operator. The four-part remark
                             ' built at issue time leaves these fields as they are.
-                            Dim cs() As String = parts.Remarks.Split("-")
+                            Dim remarkParts() As String = parts.Remarks.Split("-")
                             cmbStatus.Text = parts.Status
                             enable(parts)
-                            If (cs.Length = 3) Then
-                                cmbLine.Text = cs(0)
-                                cmbRev.Text = cs(1)
-                                txtOperator.Text = cs(2)
+                            If (remarkParts.Length = 3) Then
+                                cmbLine.Text = remarkParts(0)
+                                cmbRev.Text = remarkParts(1)
+                                txtOperator.Text = remarkParts(2)
                             End If
 
                             ' Issuing is allowed only for WHS, SMT, INV, INV-PDN, INV-SMT and
