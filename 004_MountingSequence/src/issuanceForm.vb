@@ -401,7 +401,7 @@ Public Class issuanceForm
         Dim sequencecn = 0
         Dim seqconfirmation = False
         Dim ptnverification = False
-        Dim dtesol As Date
+        Dim thawDone As Date
         Dim validpn As Boolean = False
         If (txtDesc.Text.Trim = "PWB") Then
             validpn = True
@@ -416,9 +416,9 @@ Public Class issuanceForm
             ElseIf (txtPN.Text.Trim = "M705PCIS4000" And lblStatus.Text.Trim.ToUpper = "THAW") Then
                 ' Paste must have thawed for at least 2 hours. Example: thawed at 09:15, issue is
                 ' allowed from 11:15 on. lblthaw must hold a parsable date.
-                dtesol = lblthaw.Text
-                dtesol = dtesol.AddHours(2)
-                If dtesol > Date.Now Then
+                thawDone = lblthaw.Text
+                thawDone = thawDone.AddHours(2)
+                If thawDone > Date.Now Then
                     MsgBox("Thawing time is not yet complete!")
                     reset()
                     Exit Sub
