@@ -153,7 +153,7 @@ Public Class NewKitting
             statuslabel.Text = "IDLE"
         End Sub
 
-    Private Sub btnIssue_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKit.Click
+    Private Sub btnKit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnKit.Click
 
     End Sub
 
@@ -321,7 +321,7 @@ Public Class NewKitting
   ''' <summary>
   ''' Clears all scans but keeps the line, model, type and revision choice.
   ''' </summary>
-  Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
+  Private Sub ClearButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearButton.Click
         txtSerial.Text = ""
         txtPN.Text = ""
         txtDesc.Text = ""
