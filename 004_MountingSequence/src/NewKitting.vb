@@ -106,13 +106,11 @@ Public Class NewKitting
 
         Sub getSequence()
             Dim sln As New Sequence
-            Dim list As String = ""
-            Dim i = 0
+            Dim sequenceText As String = ""
             ' The sequence text is what the feeder lookup passes to Part.
-            list = sln.getSeq("Solvimex", CStr(cmbLine.SelectedItem), CStr(cmbModel.SelectedItem), CStr(cmbType.SelectedItem), CStr(cmbRev.SelectedItem))
+            sequenceText = sln.getSeq("Solvimex", CStr(cmbLine.SelectedItem), CStr(cmbModel.SelectedItem), CStr(cmbType.SelectedItem), CStr(cmbRev.SelectedItem))
             cmbSeq.Clear()
-            cmbSeq.Text = list
-            i = i + 1
+            cmbSeq.Text = sequenceText
         End Sub
 
         Private Sub btnReset_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnReset.Click
@@ -168,9 +166,9 @@ Public Class NewKitting
             StatusPanel.BackColor = Color.Transparent
             statuslabel.Text = "IDLE"
 
-            Dim ivar As String = String.Empty
+            Dim firstChar As String = String.Empty
             Dim serial As String = txtSerial.Text
-            ivar = Mid(serial, 1, 1)
+            firstChar = Mid(serial, 1, 1)
 
             If (txtSerial.Text <> "") Then
                 If (serial.Contains("*")) Then
@@ -192,7 +190,7 @@ Public Class NewKitting
                     txtSerial.Text = String.Empty
                     txtSerial.Focus()
 
-                ElseIf ivar = "@" Then
+                ElseIf firstChar = "@" Then
                     ' Drops the leading "@". Mid accepts a length past the end of the string.
                     txtOperator.Text = Mid(serial, 2, Len(serial))
                     txtSerial.Text = String.Empty
