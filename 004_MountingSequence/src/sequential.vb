@@ -4,7 +4,7 @@ Imports System.Text
 
 
 Public Class sequential
-    Private count1 As Integer = 0
+    Private filledRows As Integer = 0
     Public count2 As Integer = 0
     Private complete As Boolean = False
     Private ComPort As String = ""
@@ -26,19 +26,19 @@ Public Class sequential
     Private Sub cmbLine_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbLine.SelectedIndexChanged
         If cmbLine.Text <> vbNullString Then
             dgPN.Rows.Clear()
-            count1 = 0
+            filledRows = 0
             complete = False
             lblrev.Text = New Mounting().getSettings(cmbLine.SelectedItem.ToString)
             getSeq.Text = New Mounting().getKseq(cmbLine.SelectedItem.ToString)
 
-            Dim Model() As String = New Mounting().getSequencePN(cmbLine.SelectedItem.ToString)
+            Dim partNumbers() As String = New Mounting().getSequencePN(cmbLine.SelectedItem.ToString)
             Try
                 ' Empty entries are skipped, but the array index is kept as the sequence number.
                 ' For example, {"A", "", "C"} gives rows with sequences 0 and 2. Only the first
                 ' grid row is exempt from the previous-row check.
-                For i As Integer = 0 To Model.Length - 1
-                    If Model(i) <> "" Then
-                        dgPN.Rows.Add(Model(i), "", i)
+                For i As Integer = 0 To partNumbers.Length - 1
+                    If partNumbers(i) <> "" Then
+                        dgPN.Rows.Add(partNumbers(i), "", i)
                     End If
                 Next
 
@@ -148,7 +148,7 @@ Public Class sequential
             ' instead of a lookup. The grid keeps its trailing new row, so Rows.Count - 1 is the
             ' number of part rows. Setting complete lets the hourly check hand over to
             ' mountingForm.
-            If count1 = dgPN.Rows.Count - 1 Then
+            If filledRows = dgPN.Rows.Count - 1 Then
                 btnComplete.PerformClick()
                 complete = True
             Else
@@ -234,7 +234,7 @@ Public Class sequential
                                     dgPN.Rows(i).Cells(0).Style.BackColor = Color.Green
                                     dgPN.Rows(i).Cells(1).Style.BackColor = Color.Green
                                     dgPN.Rows(i).Cells(2).Style.BackColor = Color.Green
-                                    count1 = count1 + 1
+                                    filledRows = filledRows + 1
                                     conn.Open()
                                     sql = "INSERT INTO KSEQ_HISTORY(LineNum, ModelRev, MaterialID, JalvivexPN, SequenceNo, Result, ScannedBy, DateScan) VALUES (@LineNum, @ModelRev, @MaterialID, @JalvivexPN, @SequenceNo, @Result, @ScannedBy, @DateScan)"
                                     cmb = New SqlCommand(sql, conn)
@@ -263,7 +263,7 @@ Public Class sequential
                                     dgPN.Rows(i).Cells(0).Style.BackColor = Color.Green
                                     dgPN.Rows(i).Cells(1).Style.BackColor = Color.Green
                                     dgPN.Rows(i).Cells(2).Style.BackColor = Color.Green
-                                    count1 = count1 + 1
+                                    filledRows = filledRows + 1
                                     conn.Open()
                                     sql = "INSERT INTO KSEQ_HISTORY(LineNum, ModelRev, MaterialID, JalvivexPN, SequenceNo, Result, ScannedBy, DateScan) VALUES (@LineNum, @ModelRev, @MaterialID, @JalvivexPN, @SequenceNo, @Result, @ScannedBy, @DateScan)"
                                     cmb = New SqlCommand(sql, conn)
