@@ -31,7 +31,7 @@ Public Class Logs
     End Sub
 
     Private Sub txtSearch_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
-        If Asc(e.KeyChar) = 13 Then
+        If Asc(e.KeyChar) = Keys.Enter Then
             ' Columns are rebuilt on every search, so they must be cleared first or each Enter
             ' would add another eleven.
             dg_inventory.Columns.Clear()

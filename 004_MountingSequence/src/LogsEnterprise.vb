@@ -180,8 +180,8 @@ Public Class LogsEnterprise
     End Sub
 
     Private Sub txtSearch_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
-        ' 13 is the carriage return sent by Enter; other keys only edit the text.
-        If Asc(e.KeyChar) = 13 Then
+        ' Only Enter runs a search; other keys only edit the text.
+        If Asc(e.KeyChar) = Keys.Enter Then
             ' The columns are removed before being rebuilt, because each Enter would otherwise add
             ' another 11 columns.
             dg_inventory.Columns.Clear()

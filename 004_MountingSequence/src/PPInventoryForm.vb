@@ -575,8 +575,8 @@ Public Class PPInventoryForm
     End Sub
 
     Private Sub txtSearch_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtSearch.KeyPress
-        ' Only Enter (character 13) runs a search; typing alone does nothing.
-        If Asc(e.KeyChar) = 13 Then
+        ' Only Enter runs a search; typing alone does nothing.
+        If Asc(e.KeyChar) = Keys.Enter Then
             If serialOnly Then
                 dg_inventory.Columns.Clear()
                 initializeDG_inventory3()

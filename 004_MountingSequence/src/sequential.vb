@@ -137,8 +137,8 @@ Public Class sequential
     End Sub
 
     Private Sub txtDID_KeyPress(sender As Object, e As KeyPressEventArgs) Handles txtDID.KeyPress
-        If Asc(e.KeyChar) = 13 Then
-            ' Enter (13) submits a scan. IDs not starting with "LA" are cut to their first 10
+        If Asc(e.KeyChar) = Keys.Enter Then
+            ' Enter submits a scan. IDs not starting with "LA" are cut to their first 10
             ' characters and uppercased, for example "abcdefghijkl" becomes "ABCDEFGHIJ".
             If Not txtDID.Text.StartsWith("LA") Then
                 txtDID.Text = txtDID.Text.Substring(0, Math.Min(10, txtDID.Text.Length)).ToUpper
