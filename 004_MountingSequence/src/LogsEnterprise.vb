@@ -26,7 +26,7 @@ Public Class LogsEnterprise
     Public serialOnly As Boolean = False
     Dim status() As Object = {"WHS", "PDN", "SMT"}
 
-    Private Sub Logs_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub LogsEnterprise_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' Shows the form inside the main window, at its top-left corner.
         MdiParent = mainForm
         Control.CheckForIllegalCrossThreadCalls = False
