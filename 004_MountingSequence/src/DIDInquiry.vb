@@ -7,7 +7,7 @@ Public Class DIDInquiry
         dg.Rows.Clear()
     End Sub
 
-    Private Sub DIDhistory_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+    Private Sub DIDInquiry_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         ' Opens inside mainForm as an MDI child, pinned to the top-left of its client area.
         Me.MdiParent = mainForm
         Control.CheckForIllegalCrossThreadCalls = False
