@@ -30,7 +30,7 @@ Public Class PPInventoryForm2
     ''' </summary>
     Public serialOnly As Boolean = False
 
-    Private Sub PPInventoryForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub PPInventoryForm2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         Me.MdiParent = mainForm
         Form.CheckForIllegalCrossThreadCalls = False
