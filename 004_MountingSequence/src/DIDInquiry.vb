@@ -32,7 +32,7 @@ Public Class DIDInquiry
 
             Do While reader.Read()
                 ' Values must follow the designer's column order, DID through Lastupdated by.
-                dg.Rows.Add(CStr(reader("SerialNum").ToString), CStr(reader("JalvivexPN").ToString), CStr(reader("Description").ToString), CStr(reader("Supplier").ToString), CStr(reader("MakerCode").ToString), CStr(reader("LotNo").ToString), CStr(reader("qty").ToString), CStr(reader("Status").ToString), CStr(reader("family").ToString), CStr(reader("line").ToString), CStr(reader("rev").ToString), CStr(reader("lastupdated").ToString), CStr(reader("lastupdatedby").ToString))
+                dg.Rows.Add(reader("SerialNum").ToString, reader("JalvivexPN").ToString, reader("Description").ToString, reader("Supplier").ToString, reader("MakerCode").ToString, reader("LotNo").ToString, reader("qty").ToString, reader("Status").ToString, reader("family").ToString, reader("line").ToString, reader("rev").ToString, reader("lastupdated").ToString, reader("lastupdatedby").ToString)
             Loop
         Catch ex As Exception
             MessageBox.Show(ex.Message)
