@@ -1367,7 +1367,7 @@ Public Class mountingForm
         getRevisions()
     End Sub
 
-    Private Sub Button1_Click_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         sequential.MdiParent = mainForm
         sequential.Show()
     End Sub
