@@ -192,8 +192,6 @@ Public Class mountingForm
                                 conn.Open()
                                 Dim reader As SqlDataReader = cmd.ExecuteReader
                                 reader.Read()
-                                Dim expiry As DateTime
-                                expiry = expiry.AddDays(2)
 
                                 spdid.Text = reader("MaterialID")
                                 splotno.Text = reader("LotNo")
@@ -232,8 +230,6 @@ Public Class mountingForm
                                 conn.Open()
                                 Dim reader As SqlDataReader = cmd.ExecuteReader
                                 reader.Read()
-                                Dim expiry As DateTime
-                                expiry = expiry.AddDays(3)
 
                                 spdid.Text = reader("MaterialID")
                                 splotno.Text = reader("LotNo")
@@ -284,7 +280,6 @@ Public Class mountingForm
                 If code_Test.Contains("*") Then
 
                     txtFeeder.Text = code_Test.Replace("*", "")
-                    Dim part() As String = Split(Me.txtFeeder.Text, "-")
                     txtStart.Text = String.Empty
                     txtStart.Focus()
                 ElseIf code = "@" Then
@@ -327,8 +322,6 @@ Public Class mountingForm
                                 conn.Open()
                                 Dim reader As SqlDataReader = cmd.ExecuteReader
                                 reader.Read()
-                                Dim expiry As DateTime
-                                expiry = expiry.AddDays(2)
 
                                 spdid.Text = reader("MaterialID")
                                 splotno.Text = reader("LotNo")
@@ -365,8 +358,6 @@ Public Class mountingForm
                                 conn.Open()
                                 Dim reader As SqlDataReader = cmd.ExecuteReader
                                 reader.Read()
-                                Dim expiry As DateTime
-                                expiry = expiry.AddDays(3)
 
                                 spdid.Text = reader("MaterialID")
                                 splotno.Text = reader("LotNo")
@@ -901,8 +892,6 @@ Public Class mountingForm
             Dim reader As SqlDataReader = cmd.ExecuteReader
 
             reader.Read()
-            Dim expiry As DateTime
-            expiry = expiry.AddDays(2)
 
             spdid.Text = reader("KMTLABEL")
             splotno.Text = reader("KMTLOT")
@@ -1076,8 +1065,6 @@ Public Class mountingForm
             ' instead of appending them.
             ds.Clear()
             da.Fill(ds)
-            Dim i As Integer = 0
-            Dim j As Integer = ds.Tables(0).Rows.Count - 1
         Catch ex As Exception
             MessageBox.Show(ex.Message, "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Finally
