@@ -61,61 +61,61 @@ Public Class mountingForm
 
     Private Sub getSequence()
         Dim sequence As New Sequence
-        Dim X As List(Of String) = New List(Of String)
-        Dim y As Integer = 0
+        Dim accounts As List(Of String) = New List(Of String)
+        Dim i As Integer = 0
         cmbRev.Items.Clear()
-        X = sequence.getValidSequence
+        accounts = sequence.getValidSequence
         cmbSeq.Items.Clear()
-        Do While y < X.Count
-            cmbSeq.Items.Add(X.Item(y))
-            y += 1
+        Do While i < accounts.Count
+            cmbSeq.Items.Add(accounts.Item(i))
+            i += 1
         Loop
     End Sub
     Public Sub getRevisions()
         Dim sequence As New Sequence
-        Dim X As List(Of String) = New List(Of String)
-        Dim y As Integer = 0
-        X = sequence.getRevisions(cmbSeq.SelectedItem, cmbLine.SelectedItem, cmbModel.SelectedItem, cmbType.SelectedItem)
+        Dim revisions As List(Of String) = New List(Of String)
+        Dim i As Integer = 0
+        revisions = sequence.getRevisions(cmbSeq.SelectedItem, cmbLine.SelectedItem, cmbModel.SelectedItem, cmbType.SelectedItem)
         cmbRev.Items.Clear()
-        Do While y < X.Count
-            cmbRev.Items.Add(X.Item(y))
-            y += 1
+        Do While i < revisions.Count
+            cmbRev.Items.Add(revisions.Item(i))
+            i += 1
         Loop
     End Sub
 
     Public Sub getModels()
         Dim sequence As New Sequence
-        Dim X As List(Of String) = New List(Of String)
-        Dim y As Integer = 0
-        X = sequence.getModel(cmbSeq.SelectedItem, cmbLine.SelectedItem)
+        Dim models As List(Of String) = New List(Of String)
+        Dim i As Integer = 0
+        models = sequence.getModel(cmbSeq.SelectedItem, cmbLine.SelectedItem)
         cmbModel.Items.Clear()
-        Do While y < X.Count
-            cmbModel.Items.Add(X.Item(y))
-            y += 1
+        Do While i < models.Count
+            cmbModel.Items.Add(models.Item(i))
+            i += 1
         Loop
     End Sub
     Public Sub getTypes()
         Dim sequence As New Sequence
-        Dim X As List(Of String) = New List(Of String)
-        Dim y As Integer = 0
-        X = sequence.getTypes(cmbSeq.SelectedItem, cmbLine.SelectedItem, cmbModel.SelectedItem)
+        Dim types As List(Of String) = New List(Of String)
+        Dim i As Integer = 0
+        types = sequence.getTypes(cmbSeq.SelectedItem, cmbLine.SelectedItem, cmbModel.SelectedItem)
         cmbType.Items.Clear()
-        Do While y < X.Count
-            cmbType.Items.Add(X.Item(y))
-            y += 1
+        Do While i < types.Count
+            cmbType.Items.Add(types.Item(i))
+            i += 1
         Loop
     End Sub
 
     'Get lines available for the selected account:
     Public Sub getLines()
         Dim sequence As New Sequence
-        Dim X As List(Of String) = New List(Of String)
-        Dim y As Integer = 0
-        X = sequence.getLines(cmbSeq.SelectedItem)
+        Dim lines As List(Of String) = New List(Of String)
+        Dim i As Integer = 0
+        lines = sequence.getLines(cmbSeq.SelectedItem)
         cmbLine.Items.Clear()
-        Do While y < X.Count
-            cmbLine.Items.Add(X.Item(y))
-            y += 1
+        Do While i < lines.Count
+            cmbLine.Items.Add(lines.Item(i))
+            i += 1
         Loop
     End Sub
 
