@@ -122,8 +122,8 @@ Public Class mountingForm
     Private Sub txtStart_KeyUp(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles txtStart.KeyUp
         If e.KeyCode = Keys.Enter Then
 
-            Dim code As String = String.Empty
-            Dim code_Test As String = txtStart.Text
+            Dim prefix As String = String.Empty
+            Dim scanned As String = txtStart.Text
 
             ' After a shown result, the next Enter clears all fields and stops the blinking before
             ' the new code is read.
@@ -137,31 +137,31 @@ Public Class mountingForm
             End If
             ' The first character selects the scan type. A code containing "*" anywhere is taken
             ' as a feeder before the "@" operator test, so an operator code must not contain "*".
-            code = Mid(code_Test, 1, 1)
+            prefix = Mid(scanned, 1, 1)
             If reload Then
-                If code_Test.Contains("*") Then
+                If scanned.Contains("*") Then
                     ' Every "*" is removed, and the rest should be "module-feeder". For example,
                     ' "*01-23*" becomes "01-23", giving machine "01" and feeder "23". The Split
                     ' below appends a hyphen, so a code without one gives an empty feeder that no
                     ' sequence row matches.
-                    txtFeeder.Text = code_Test.Replace("*", "")
+                    txtFeeder.Text = scanned.Replace("*", "")
                     txtStart.Text = String.Empty
                     txtStart.Focus()
-                ElseIf code = "@" Then
+                ElseIf prefix = "@" Then
                     ' Everything after the leading "@" becomes the operator ID. For example,
                     ' "@12345" gives "12345".
-                    txtOperator.Text = Mid(code_Test, 2, Len(code_Test))
+                    txtOperator.Text = Mid(scanned, 2, Len(scanned))
                     txtStart.Text = String.Empty
                     txtStart.Focus()
-                ElseIf IsSerialNumber(code_Test, isVerification, cmbLine.SelectedItem.ToString) And (txtFeeder.Text.Length > 0) Then
+                ElseIf IsSerialNumber(scanned, isVerification, cmbLine.SelectedItem.ToString) And (txtFeeder.Text.Length > 0) Then
 
-                        Dim X As Mounting = New Mounting
+                        Dim labelChecker As Mounting = New Mounting
                         Dim part() As String = Split(Me.txtFeeder.Text & "-", "-")
                         'check if serial starts with LA
-                        If code_Test.StartsWith("LA") = False Then
-                            txtSerial.Text = code_Test.Substring(0, Math.Min(10, code_Test.Length))
+                        If scanned.StartsWith("LA") = False Then
+                            txtSerial.Text = scanned.Substring(0, Math.Min(10, scanned.Length))
                         Else
-                            txtSerial.Text = code_Test
+                            txtSerial.Text = scanned
                         End If
                         Dim partsM As PartsRecords = New PartsRecords(txtSerial.Text)
                         txtPartNo.Text = partsM.JalvivexPN
@@ -266,7 +266,7 @@ Public Class mountingForm
                             ' In reload mode the old label on the feeder is compared with the new
                             ' reel. The result is stored in match and mismatch, which choose
                             ' between FAIL and MIS MATCH below.
-                            If X.checkOldLabel(txtPartNo.Text, txtSerial.Text, part(0), part(1), cmbRev.SelectedItem.ToString, kseqno) Then
+                            If labelChecker.checkOldLabel(txtPartNo.Text, txtSerial.Text, part(0), part(1), cmbRev.SelectedItem.ToString, kseqno) Then
                                 match = True
                                 mismatch = False
                             Else
@@ -277,23 +277,23 @@ Public Class mountingForm
 
                 End If
             Else
-                If code_Test.Contains("*") Then
+                If scanned.Contains("*") Then
 
-                    txtFeeder.Text = code_Test.Replace("*", "")
+                    txtFeeder.Text = scanned.Replace("*", "")
                     txtStart.Text = String.Empty
                     txtStart.Focus()
-                ElseIf code = "@" Then
-                    txtOperator.Text = Mid(code_Test, 2, Len(code_Test))
+                ElseIf prefix = "@" Then
+                    txtOperator.Text = Mid(scanned, 2, Len(scanned))
                     txtStart.Text = String.Empty
                     txtStart.Focus()
-                ElseIf IsSerialNumber(code_Test, isVerification, cmbLine.SelectedItem.ToString) Then
+                ElseIf IsSerialNumber(scanned, isVerification, cmbLine.SelectedItem.ToString) Then
 
 
                         'check if serial starts with LA
-                        If code_Test.StartsWith("LA") = False Then
-                            txtSerial.Text = code_Test.Substring(0, Math.Min(10, code_Test.Length))
+                        If scanned.StartsWith("LA") = False Then
+                            txtSerial.Text = scanned.Substring(0, Math.Min(10, scanned.Length))
                         Else
-                            txtSerial.Text = code_Test
+                            txtSerial.Text = scanned
                         End If
                         Dim partsM As PartsRecords = New PartsRecords(txtSerial.Text)
                         txtPartNo.Text = partsM.JalvivexPN
@@ -397,18 +397,18 @@ Public Class mountingForm
                 ' reaches the else branch, which reports any pending flags.
                 If mountStart AndAlso validateInput() Then
                     Dim part() As String = Split(Me.txtFeeder.Text & "-", "-")
-                    Dim dis As Mounting = New Mounting
-                    dis.mDate = DateTime.Now
-                    dis.machine = part(0)
-                    dis.revision = sequence.revision
-                    dis.feeder = part(1)
-                    dis.partno = txtPartNo.Text
-                    dis.quantity = txtQuantity.Text
-                    dis.lotNumber = txtLotNum.Text
-                    dis.mOperator = txtOperator.Text
-                    dis.lblserial = txtSerial.Text
-                    dis.sequenceno = kseqno
-                    dis.threePL = 0
+                    Dim mountRecord As Mounting = New Mounting
+                    mountRecord.mDate = DateTime.Now
+                    mountRecord.machine = part(0)
+                    mountRecord.revision = sequence.revision
+                    mountRecord.feeder = part(1)
+                    mountRecord.partno = txtPartNo.Text
+                    mountRecord.quantity = txtQuantity.Text
+                    mountRecord.lotNumber = txtLotNum.Text
+                    mountRecord.mOperator = txtOperator.Text
+                    mountRecord.lblserial = txtSerial.Text
+                    mountRecord.sequenceno = kseqno
+                    mountRecord.threePL = 0
 
                     sequence.sequenceno = kseqno
                     ' The machine and feeder from the scanned feeder code are checked against the
@@ -420,7 +420,7 @@ Public Class mountingForm
                                 lbl_Pass.Visible = True
                                 lbl_fail.Visible = False
                                 lblMatch.Visible = False
-                                dis.verify = 1
+                                mountRecord.verify = 1
                                 status = True
                                 mountAfter = True
                                 Timer1.Enabled = True
@@ -449,7 +449,7 @@ Public Class mountingForm
                             lbl_Pass.Visible = True
                             lbl_fail.Visible = False
                             lblMatch.Visible = False
-                            dis.verify = 1
+                            mountRecord.verify = 1
                             status = True
                             mountAfter = True
                             Timer1.Enabled = True
@@ -478,7 +478,7 @@ Public Class mountingForm
                                 lbl_Pass.Visible = False
                                 lbl_fail.Visible = True
                                 lblMatch.Visible = False
-                                dis.verify = 0
+                                mountRecord.verify = 0
                                 status = False
                                 mountAfter = True
                                 Timer1.Enabled = True
@@ -490,7 +490,7 @@ Public Class mountingForm
                                 lbl_Pass.Visible = False
                                 lbl_fail.Visible = False
 
-                                dis.verify = 0
+                                mountRecord.verify = 0
                                 status = False
                                 mountAfter = True
                                 Timer1.Enabled = True
@@ -515,7 +515,7 @@ Public Class mountingForm
                             lbl_Pass.Visible = False
                             lbl_fail.Visible = True
                             lblMatch.Visible = False
-                            dis.verify = 0
+                            mountRecord.verify = 0
                             status = False
                             mountAfter = True
                             Timer1.Enabled = True
@@ -526,7 +526,7 @@ Public Class mountingForm
                     End If
                     ' Every verified scan is logged, pass or fail. status and mounted are taken
                     ' from this scan.
-                    dis.add(Me.mounted, Me.isQA, status)
+                    mountRecord.add(Me.mounted, Me.isQA, status)
                     ' Run after each logged scan so that a fully checked grid ends the round
                     ' automatically.
                     checkComplete()
