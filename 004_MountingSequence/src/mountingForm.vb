@@ -826,8 +826,8 @@ Public Class mountingForm
                 txtStart.Focus()
                 ' Yes resumes in reload mode with the next verification due in two hours, for
                 ' example 09:15 gives 11:15. No starts a fresh QA round with both timers stopped.
-                Dim x As DialogResult = MessageBox.Show("Do you want to resume mounting sequence?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
-                If x = Windows.Forms.DialogResult.Yes Then
+                Dim answer As DialogResult = MessageBox.Show("Do you want to resume mounting sequence?", "Message", MessageBoxButtons.YesNo, MessageBoxIcon.Question)
+                If answer = Windows.Forms.DialogResult.Yes Then
                     checkComplete()
                     reloadMode()
                     reload = True
