@@ -56,10 +56,10 @@ Public Class NewKitting
         End Sub
 
         Sub getLines()
-            Dim sln As New Sequence
+            Dim seq As New Sequence
             Dim list As New List(Of String)
             Dim i = 0
-            list = sln.getLines("Solvimex")
+            list = seq.getLines("Solvimex")
             cmbLine.Items.Clear()
             While i < list.Count
                 cmbLine.Items.Add(list(i))
@@ -68,10 +68,10 @@ Public Class NewKitting
         End Sub
 
         Sub getModels()
-            Dim sln As New Sequence
+            Dim seq As New Sequence
             Dim list As New List(Of String)
             Dim i = 0
-            list = sln.getModel("Solvimex", CStr(cmbLine.SelectedItem))
+            list = seq.getModel("Solvimex", CStr(cmbLine.SelectedItem))
             cmbModel.Items.Clear()
             While i < list.Count
                 cmbModel.Items.Add(list(i))
@@ -80,10 +80,10 @@ Public Class NewKitting
         End Sub
 
         Sub getTypes()
-            Dim sln As New Sequence
+            Dim seq As New Sequence
             Dim list As New List(Of String)
             Dim i = 0
-            list = sln.getTypes("Solvimex", CStr(cmbLine.SelectedItem), CStr(cmbModel.SelectedItem))
+            list = seq.getTypes("Solvimex", CStr(cmbLine.SelectedItem), CStr(cmbModel.SelectedItem))
             cmbType.Items.Clear()
             While i < list.Count
                 cmbType.Items.Add(list(i))
@@ -92,10 +92,10 @@ Public Class NewKitting
         End Sub
 
         Sub getRevisions()
-            Dim sln As New Sequence
+            Dim seq As New Sequence
             Dim list As New List(Of String)
             Dim i = 0
-            list = sln.getRevisions("Solvimex", CStr(cmbLine.SelectedItem), CStr(cmbModel.SelectedItem), CStr(cmbType.SelectedItem))
+            list = seq.getRevisions("Solvimex", CStr(cmbLine.SelectedItem), CStr(cmbModel.SelectedItem), CStr(cmbType.SelectedItem))
             cmbRev.Items.Clear()
             While i < list.Count
                 cmbRev.Items.Add(list(i))
@@ -105,10 +105,10 @@ Public Class NewKitting
         End Sub
 
         Sub getSequence()
-            Dim sln As New Sequence
+            Dim seq As New Sequence
             Dim sequenceText As String = ""
             ' The sequence text is what the feeder lookup passes to Part.
-            sequenceText = sln.getSeq("Solvimex", CStr(cmbLine.SelectedItem), CStr(cmbModel.SelectedItem), CStr(cmbType.SelectedItem), CStr(cmbRev.SelectedItem))
+            sequenceText = seq.getSeq("Solvimex", CStr(cmbLine.SelectedItem), CStr(cmbModel.SelectedItem), CStr(cmbType.SelectedItem), CStr(cmbRev.SelectedItem))
             cmbSeq.Clear()
             cmbSeq.Text = sequenceText
         End Sub
