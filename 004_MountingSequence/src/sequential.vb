@@ -56,12 +56,12 @@ Public Class sequential
             Dim sql As String
             sql = "SELECT * FROM [dbo].[RelayCom] WHERE LineId = @LineId"
 
-            Dim cmb As SqlCommand = New SqlCommand(sql, conn)
-            cmb.Parameters.AddWithValue("@LineId", cmbLine.Text)
+            Dim cmd As SqlCommand = New SqlCommand(sql, conn)
+            cmd.Parameters.AddWithValue("@LineId", cmbLine.Text)
             Dim dr As SqlDataReader
-            dr = cmb.ExecuteReader
+            dr = cmd.ExecuteReader
             dr.Close()
-            dr = cmb.ExecuteReader
+            dr = cmd.ExecuteReader
             ' If the line has no RelayCom row, ComTextBox keeps its earlier value, and the port
             ' below is set from that.
             If dr.HasRows Then
@@ -160,13 +160,13 @@ Public Class sequential
                 Dim sql As String
                 sql = "SELECT * FROM PartsLog WHERE MaterialID = @MaterialID"
 
-                Dim cmb As SqlCommand = New SqlCommand(sql, conn)
+                Dim cmd As SqlCommand = New SqlCommand(sql, conn)
                 ' The lookup uses the uppercased ID. The history rows store txtDID.Text as it
                 ' stands, so "LA" scans keep their typed case there.
-                cmb.Parameters.AddWithValue("@MaterialID", txtDID.Text.ToUpper)
+                cmd.Parameters.AddWithValue("@MaterialID", txtDID.Text.ToUpper)
                 conn.Open()
                 Dim dr As SqlDataReader
-                dr = cmb.ExecuteReader
+                dr = cmd.ExecuteReader
                 If dr.HasRows Then
                     dr.Read()
                     ' Only the first PartsLog row for the material ID is used. If none exists,
@@ -193,32 +193,32 @@ Public Class sequential
                                             If dgPN.Rows(j).Cells(2).Value = "0" Then
                                                 conn.Open()
                                                 sql = "INSERT INTO KSEQ_HISTORY(LineNum, ModelRev, MaterialID, JalvivexPN, SequenceNo, Result, ScannedBy, DateScan) VALUES (@LineNum, @ModelRev, @MaterialID, @JalvivexPN, @SequenceNo, @Result, @ScannedBy, @DateScan)"
-                                                cmb = New SqlCommand(sql, conn)
-                                                cmb.Parameters.AddWithValue("@LineNum", cmbLine.Text)
-                                                cmb.Parameters.AddWithValue("@ModelRev", lblrev.Text)
-                                                cmb.Parameters.AddWithValue("@MaterialID", txtDID.Text)
-                                                cmb.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(j).Cells(0).Value)
-                                                cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
-                                                cmb.Parameters.AddWithValue("@Result", "FAIL")
-                                                cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
+                                                cmd = New SqlCommand(sql, conn)
+                                                cmd.Parameters.AddWithValue("@LineNum", cmbLine.Text)
+                                                cmd.Parameters.AddWithValue("@ModelRev", lblrev.Text)
+                                                cmd.Parameters.AddWithValue("@MaterialID", txtDID.Text)
+                                                cmd.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(j).Cells(0).Value)
+                                                cmd.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
+                                                cmd.Parameters.AddWithValue("@Result", "FAIL")
+                                                cmd.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
                                                 ' DateScan is the local clock, while the hourly
                                                 ' check reads the server clock.
-                                                cmb.Parameters.AddWithValue("@DateScan", Date.Now)
-                                                cmb.ExecuteNonQuery()
+                                                cmd.Parameters.AddWithValue("@DateScan", Date.Now)
+                                                cmd.ExecuteNonQuery()
                                                 conn.Close()
                                             Else
                                                 conn.Open()
                                                 sql = "INSERT INTO KSEQ_HISTORY(LineNum, ModelRev, MaterialID, JalvivexPN, SequenceNo, Result, ScannedBy, DateScan) VALUES (@LineNum, @ModelRev, @MaterialID, @JalvivexPN, @SequenceNo, @Result, @ScannedBy, @DateScan)"
-                                                cmb = New SqlCommand(sql, conn)
-                                                cmb.Parameters.AddWithValue("@LineNum", cmbLine.Text)
-                                                cmb.Parameters.AddWithValue("@ModelRev", lblrev.Text)
-                                                cmb.Parameters.AddWithValue("@MaterialID", txtDID.Text)
-                                                cmb.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(j).Cells(0).Value)
-                                                cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
-                                                cmb.Parameters.AddWithValue("@Result", "FAIL")
-                                                cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                                cmb.Parameters.AddWithValue("@DateScan", Date.Now)
-                                                cmb.ExecuteNonQuery()
+                                                cmd = New SqlCommand(sql, conn)
+                                                cmd.Parameters.AddWithValue("@LineNum", cmbLine.Text)
+                                                cmd.Parameters.AddWithValue("@ModelRev", lblrev.Text)
+                                                cmd.Parameters.AddWithValue("@MaterialID", txtDID.Text)
+                                                cmd.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(j).Cells(0).Value)
+                                                cmd.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
+                                                cmd.Parameters.AddWithValue("@Result", "FAIL")
+                                                cmd.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
+                                                cmd.Parameters.AddWithValue("@DateScan", Date.Now)
+                                                cmd.ExecuteNonQuery()
                                                 conn.Close()
                                             End If
                                             Exit For
@@ -237,16 +237,16 @@ Public Class sequential
                                     filledRows = filledRows + 1
                                     conn.Open()
                                     sql = "INSERT INTO KSEQ_HISTORY(LineNum, ModelRev, MaterialID, JalvivexPN, SequenceNo, Result, ScannedBy, DateScan) VALUES (@LineNum, @ModelRev, @MaterialID, @JalvivexPN, @SequenceNo, @Result, @ScannedBy, @DateScan)"
-                                    cmb = New SqlCommand(sql, conn)
-                                    cmb.Parameters.AddWithValue("@LineNum", cmbLine.Text)
-                                    cmb.Parameters.AddWithValue("@ModelRev", lblrev.Text)
-                                    cmb.Parameters.AddWithValue("@MaterialID", txtDID.Text)
-                                    cmb.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(i).Cells(0).Value)
-                                    cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(i).Cells(2).Value)
-                                    cmb.Parameters.AddWithValue("@Result", "PASS")
-                                    cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                    cmb.Parameters.AddWithValue("@DateScan", Date.Now)
-                                    cmb.ExecuteNonQuery()
+                                    cmd = New SqlCommand(sql, conn)
+                                    cmd.Parameters.AddWithValue("@LineNum", cmbLine.Text)
+                                    cmd.Parameters.AddWithValue("@ModelRev", lblrev.Text)
+                                    cmd.Parameters.AddWithValue("@MaterialID", txtDID.Text)
+                                    cmd.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(i).Cells(0).Value)
+                                    cmd.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(i).Cells(2).Value)
+                                    cmd.Parameters.AddWithValue("@Result", "PASS")
+                                    cmd.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
+                                    cmd.Parameters.AddWithValue("@DateScan", Date.Now)
+                                    cmd.ExecuteNonQuery()
                                     conn.Close()
                                     ' The box is cleared only on a pass. After a fail the scanned
                                     ' text stays for the operator to see.
@@ -266,16 +266,16 @@ Public Class sequential
                                     filledRows = filledRows + 1
                                     conn.Open()
                                     sql = "INSERT INTO KSEQ_HISTORY(LineNum, ModelRev, MaterialID, JalvivexPN, SequenceNo, Result, ScannedBy, DateScan) VALUES (@LineNum, @ModelRev, @MaterialID, @JalvivexPN, @SequenceNo, @Result, @ScannedBy, @DateScan)"
-                                    cmb = New SqlCommand(sql, conn)
-                                    cmb.Parameters.AddWithValue("@LineNum", cmbLine.Text)
-                                    cmb.Parameters.AddWithValue("@ModelRev", lblrev.Text)
-                                    cmb.Parameters.AddWithValue("@MaterialID", txtDID.Text)
-                                    cmb.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(i).Cells(0).Value)
-                                    cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(i).Cells(2).Value)
-                                    cmb.Parameters.AddWithValue("@Result", "PASS")
-                                    cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                    cmb.Parameters.AddWithValue("@DateScan", Date.Now)
-                                    cmb.ExecuteNonQuery()
+                                    cmd = New SqlCommand(sql, conn)
+                                    cmd.Parameters.AddWithValue("@LineNum", cmbLine.Text)
+                                    cmd.Parameters.AddWithValue("@ModelRev", lblrev.Text)
+                                    cmd.Parameters.AddWithValue("@MaterialID", txtDID.Text)
+                                    cmd.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(i).Cells(0).Value)
+                                    cmd.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(i).Cells(2).Value)
+                                    cmd.Parameters.AddWithValue("@Result", "PASS")
+                                    cmd.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
+                                    cmd.Parameters.AddWithValue("@DateScan", Date.Now)
+                                    cmd.ExecuteNonQuery()
                                     conn.Close()
                                     txtDID.Text = ""
                                     Exit For
@@ -293,30 +293,30 @@ Public Class sequential
                                             If dgPN.Rows(j).Cells(2).Value = "0" Then
                                                 conn.Open()
                                                 sql = "INSERT INTO KSEQ_HISTORY(LineNum, ModelRev, MaterialID, JalvivexPN, SequenceNo, Result, ScannedBy, DateScan) VALUES (@LineNum, @ModelRev, @MaterialID, @JalvivexPN, @SequenceNo, @Result, @ScannedBy, @DateScan)"
-                                                cmb = New SqlCommand(sql, conn)
-                                                cmb.Parameters.AddWithValue("@LineNum", cmbLine.Text)
-                                                cmb.Parameters.AddWithValue("@ModelRev", lblrev.Text)
-                                                cmb.Parameters.AddWithValue("@MaterialID", txtDID.Text)
-                                                cmb.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(j).Cells(0).Value)
-                                                cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
-                                                cmb.Parameters.AddWithValue("@Result", "FAIL")
-                                                cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                                cmb.Parameters.AddWithValue("@DateScan", Date.Now)
-                                                cmb.ExecuteNonQuery()
+                                                cmd = New SqlCommand(sql, conn)
+                                                cmd.Parameters.AddWithValue("@LineNum", cmbLine.Text)
+                                                cmd.Parameters.AddWithValue("@ModelRev", lblrev.Text)
+                                                cmd.Parameters.AddWithValue("@MaterialID", txtDID.Text)
+                                                cmd.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(j).Cells(0).Value)
+                                                cmd.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
+                                                cmd.Parameters.AddWithValue("@Result", "FAIL")
+                                                cmd.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
+                                                cmd.Parameters.AddWithValue("@DateScan", Date.Now)
+                                                cmd.ExecuteNonQuery()
                                                 conn.Close()
                                             Else
                                                 conn.Open()
                                                 sql = "INSERT INTO KSEQ_HISTORY(LineNum, ModelRev, MaterialID, JalvivexPN, SequenceNo, Result, ScannedBy, DateScan) VALUES (@LineNum, @ModelRev, @MaterialID, @JalvivexPN, @SequenceNo, @Result, @ScannedBy, @DateScan)"
-                                                cmb = New SqlCommand(sql, conn)
-                                                cmb.Parameters.AddWithValue("@LineNum", cmbLine.Text)
-                                                cmb.Parameters.AddWithValue("@ModelRev", lblrev.Text)
-                                                cmb.Parameters.AddWithValue("@MaterialID", txtDID.Text)
-                                                cmb.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(j).Cells(0).Value)
-                                                cmb.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
-                                                cmb.Parameters.AddWithValue("@Result", "FAIL")
-                                                cmb.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
-                                                cmb.Parameters.AddWithValue("@DateScan", Date.Now)
-                                                cmb.ExecuteNonQuery()
+                                                cmd = New SqlCommand(sql, conn)
+                                                cmd.Parameters.AddWithValue("@LineNum", cmbLine.Text)
+                                                cmd.Parameters.AddWithValue("@ModelRev", lblrev.Text)
+                                                cmd.Parameters.AddWithValue("@MaterialID", txtDID.Text)
+                                                cmd.Parameters.AddWithValue("@JalvivexPN", "" & dgPN.Rows(j).Cells(0).Value)
+                                                cmd.Parameters.AddWithValue("@SequenceNo", "" & dgPN.Rows(j).Cells(2).Value)
+                                                cmd.Parameters.AddWithValue("@Result", "FAIL")
+                                                cmd.Parameters.AddWithValue("@ScannedBy", "" & loginForm.username)
+                                                cmd.Parameters.AddWithValue("@DateScan", Date.Now)
+                                                cmd.ExecuteNonQuery()
                                                 conn.Close()
                                             End If
                                             Exit For
