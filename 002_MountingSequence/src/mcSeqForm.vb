@@ -16,7 +16,6 @@ Public Class mcSeqForm
     Dim i, limit As Integer
     Dim oldMchName As String = String.Empty
     Dim addMode, editMode As Integer
-    Dim saved As Boolean
 
     Private Sub mcSeqForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.MdiParent = mainForm
@@ -384,7 +383,7 @@ Public Class mcSeqForm
     ''' deleted, so the grid must hold the full revision. AllowUserToAddRows is off, so there is no
     ''' blank trailing row to write.
     ''' </summary>
-    Private Sub save()
+    Private Function save() As Boolean
         Dim obj As New Sequence
         Dim count As Integer = 0
 
@@ -396,7 +395,6 @@ Public Class mcSeqForm
         ' Approval is withdrawn before any detail is touched. The details are replaced only when
         ' disApprove returns True.
         Dim message As Boolean = obj.disApprove()
-        saved = message
 
         If message = True Then
             obj.deleteDetail()
@@ -416,15 +414,15 @@ Public Class mcSeqForm
             Loop
 
         End If
-    End Sub
+        Return message
+    End Function
 
     Private Sub ts_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_save.Click
 
         Dim message As Boolean = MessageBox.Show("Are you sure you want to save the updates to this Sequence Number: " & cmbSeq.SelectedItem & " with Revision Number: " & cmbRev.SelectedItem & "?", "Save Sequence Number", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes
 
         If message = True Then
-            save()
-            If saved Then
+            If save() Then
                 MessageBox.Show("Successfully Saved.", "Save Sequence Number", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 toNormalMode()
                 enableControls()

@@ -13,7 +13,6 @@ Public Class mcSeqForm
     Dim oldMchName As String = String.Empty
     Dim addMode, editMode As Integer
     Dim currseq As String
-    Dim saveOk As Boolean
 
 
     ''' <summary>
@@ -522,7 +521,7 @@ Public Class mcSeqForm
         enableControls()
     End Sub
 
-    Private Sub save()
+    Private Function save() As Boolean
         Dim sequence As New Sequence
         Dim i As Integer = 0
         sequence.sequenceno = currseq
@@ -533,7 +532,7 @@ Public Class mcSeqForm
         ' Saving first clears checked-by and check date. Any saved edit therefore removes
         ' approval, and the sequence has to be approved again. Nothing is written when disApprove
         ' returns False.
-        saveOk = sequence.disApprove
+        Dim saveOk As Boolean = sequence.disApprove
         If saveOk Then
             ' The detail rows are replaced, not updated: all are deleted, then every grid row is
             ' added back.
@@ -557,12 +556,12 @@ Public Class mcSeqForm
                 i += 1
             End While
         End If
-    End Sub
+        Return saveOk
+    End Function
     Private Sub ts_save_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ts_save.Click
         If MessageBox.Show("Are you sure you want to save the updates to this Sequence Number: " & cmbSeq.SelectedItem & " with Revision Number: " & cmbRev.SelectedItem & "?", "Save Sequence Number", _
                    MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
-            save()
-            If Not saveOk Then
+            If Not save() Then
                 MessageBox.Show("The updates could not be saved.", "Save Sequence Number", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Return
             End If
