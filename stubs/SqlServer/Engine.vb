@@ -180,7 +180,7 @@ Public Class Engine
         Dim t As List(Of Token) = Tokenize(sqlText)
         Dim i As Integer = 0
         Dim stmts As List(Of Stmt) = ParseList(t, i, False)
-        Dim temps As List(Of String) = If(params Is Nothing, Nothing, TempTables())
+        Dim temps As List(Of String) = If(params IsNot Nothing AndAlso t.Any(Function(x) x.Text.StartsWith("#")), TempTables(), Nothing)
         Try
             For Each s As Stmt In stmts
                 ExecStmt(s)
