@@ -260,20 +260,20 @@ Public Class Mounting
         ' The final Else covers reload and qacheck both True as well as both False.
         If reload = True And qacheck = False Then
             query = "INSERT INTO kmounting_hist VALUES (@date,@machine,@revision,@feeder,@partno,@quantity,@lot,@operator,@verify,'reload" & pass & "')"
-            query = "INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
+            query &= " INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
             logDesc = mountingForm.txtPartDesc.Text
             logLine = mountingForm.cmbLine.Text
             logModel = mountingForm.cmbRev.Text
         ElseIf reload = False And qacheck = True Then
             query = "INSERT INTO kmounting_hist VALUES (@date,@machine,@revision,@feeder,@partno,0,'',@operator,@verify,'check" & pass & "')"
-            query = "INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
+            query &= " INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
             logDesc = mountingForm.txtPartDesc.Text
             logLine = mountingForm.cmbLine.Text
             logModel = mountingForm.cmbRev.Text
         Else
             '3PL
             query = "INSERT INTO kmounting_hist VALUES (@date,@machine,@revision,@feeder,@partno,@quantity,@lot,@operator,@verify,@status)"
-            query = "INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
+            query &= " INSERT INTO [Solvimex_kanban].[dbo].[PartsLog] VALUES (@serial,@partno,@logdesc,'',@lot,@qtytext,'Mounted','',@logline,@logmodel,@date,@operator)"
             logDesc = mountingForm.txtPartDesc.Text
             ' This branch takes the selected items of cmbLine and cmbModel rather than the Text of
             ' cmbLine and cmbRev; with nothing selected, NoNull turns the value into an empty
