@@ -129,6 +129,7 @@ Public Class mountingForm
                 obj.feeder = Me.txtFeeder.Text
                 obj.partno = Me.txtPartNo.Text
                 obj.quantity = Me.txtQuantity.Text
+                obj.lotNumber = Me.txtLotNum.Text
                 obj.mOperator = Me.txtOperator.Text
                 obj.threePL = 0
 
