@@ -24,11 +24,10 @@ Public Class completeform
     End Sub
 
     Private Sub completeform_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Click
-        My.Forms.sequential.Close()
         My.Forms.mountingForm.Enabled = True
 
-        ' If Open throws here, the sequential form is already closed, but the timers are not
-        ' restarted and this form stays open.
+        ' If Open throws here, mountingForm is already enabled, but sequential and this form stay
+        ' open and mountingForm.Timer3 is not restarted.
         SerialPort1.Open()
         SerialPort1.Write("B")
         SerialPort1.Close()
@@ -36,6 +35,7 @@ Public Class completeform
         My.Forms.sequential.Timer1.Start()
         My.Forms.mountingForm.Timer3.Start()
 
+        My.Forms.sequential.Close()
         Me.Close()
     End Sub
 
@@ -45,7 +45,6 @@ Public Class completeform
     ''' </summary>
     Private Sub Panel1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Panel1.Click
 
-        My.Forms.sequential.Close()
         My.Forms.mountingForm.Enabled = True
 
         SerialPort1.Open()
@@ -55,11 +54,11 @@ Public Class completeform
         My.Forms.sequential.Timer1.Start()
         My.Forms.mountingForm.Timer3.Start()
 
+        My.Forms.sequential.Close()
         Me.Close()
     End Sub
 
     Private Sub Label1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.Click
-        My.Forms.sequential.Close()
         My.Forms.mountingForm.Enabled = True
 
         SerialPort1.Open()
@@ -69,11 +68,11 @@ Public Class completeform
         My.Forms.sequential.Timer1.Start()
         My.Forms.mountingForm.Timer3.Start()
 
+        My.Forms.sequential.Close()
         Me.Close()
     End Sub
 
     Private Sub Label2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label2.Click
-        My.Forms.sequential.Close()
         My.Forms.mountingForm.Enabled = True
 
         SerialPort1.Open()
@@ -83,6 +82,7 @@ Public Class completeform
         My.Forms.sequential.Timer1.Start()
         My.Forms.mountingForm.Timer3.Start()
 
+        My.Forms.sequential.Close()
         Me.Close()
     End Sub
 End Class

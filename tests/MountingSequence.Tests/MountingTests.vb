@@ -110,9 +110,11 @@ Public Class MountingTests
             Pump()
             Same("B", relay.Received, "relay after completeform")
             Check(f.Enabled AndAlso Application.OpenForms("sequential") Is Nothing, "mountingForm not enabled or sequential still open")
-            ' completeform restarts Timer1 of a new, never shown sequential (the hourly check with
-            ' no line and no port); it is let go so it doesn't tick through the other tests.
-            MyProject.Forms.sequential.Dispose()
+            ' The default sequential is still the closed one: the click made no new, never shown
+            ' sequential whose hourly Timer1 runs on with no line and no port. Any such is let go.
+            Dim left = MyProject.Forms.m_sequential
+            left.Dispose()
+            Check(left Is s, "completeform made a new sequential")
         End Using
     End Sub
 
