@@ -46,11 +46,12 @@ Public Class issuanceFormMobile
                 txtMC.Text = obj.MakerCode
                 cbopetname.Text = obj.modelCode
 
-                ' For the solder paste part, the earliest "Issued" log row for this material sets
+                ' For solder paste not at SMT, the earliest "Issued" log row for this material sets
                 ' the expiry, three days after that row's last update. For example, an issue
                 ' logged at 08:00 expires at 08:00 three days later. If no row exists, Read finds
-                ' nothing, the Item access throws, and the empty Catch leaves hold False.
-                If Me.txtPN.Text = "M705PCIS4000" Then
+                ' nothing, the Item access throws, and the empty Catch leaves hold False. Paste at
+                ' SMT goes to the next branch, two days after its earliest "Mounted" row.
+                If Me.txtPN.Text = "M705PCIS4000" And Me.lblStatus.Text <> "SMT" Then
                     Dim constr As String = mainForm.cnstr
                     Dim conn As New SqlClient.SqlConnection(constr)
                     Dim sql As String = "SELECT * FROM PartsLog WHERE MaterialID = @MaterialID and Status = 'Issued' order by lastupdated asc"

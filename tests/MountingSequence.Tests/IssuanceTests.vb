@@ -215,6 +215,19 @@ Public Class IssuanceTests
         Threshold("GRM1885MMC", Nothing)
     End Sub
 
+    ''' <summary>Issuance (Mobile): solder paste at SMT whose first Mounted log lies over 48 hours back is held, not offered for issue.</summary>
+    Public Shared Sub MobileMountedPastePast48HoursIsHeld()
+        Dim f = OpenMobile()
+        AddReel("LA000M0001", "M705PCIS4000", "M705PCIS4000", "SMT", "Mobile")
+        Exec("INSERT INTO PartsLog (MaterialID, JalvivexPN, LotNo, Status, line, lastupdated) VALUES (@p0, 'M705PCIS4000', 'LOT-1', 'Mounted', '3', @p1)", "LA000M0001", DateTime.Now.AddHours(-49))
+        f.reset()
+        Scan(f, "LA000M0001")
+        Check(Dialogs.SeenText("48 HOURS EXPIRED SOLDER PASTE"), "no expiry shown: " & String.Join(" | ", Dialogs.Seen))
+        Check(Not f.btnIssue.Enabled AndAlso Not f.cmbLine.Enabled, "held paste offered for issue")
+        Exec("DELETE FROM PartsLog WHERE MaterialID = @p0", "LA000M0001")
+        Exec("DELETE FROM PartsRecords WHERE SerialNum = @p0", "LA000M0001")
+    End Sub
+
     ''' <summary>
     ''' Save (the second Update) on a WHS reel with no line chosen throws in its Click handler; the
     ''' handler the program's start sets shows the unhandled-exception dialog, Ignore goes on, the reel stays.
