@@ -23,8 +23,8 @@ Public Class issuanceFormMobile
 
             If txtSerial.Text.StartsWith("LA") = False Then
                 ' Serials that do not start with "LA" are cut to their first 10 characters before
-                ' the lookup. Such a serial must have at least 10 characters, or Substring throws.
-                txtSerial.Text = txtSerial.Text.Substring(0, 10)
+                ' the lookup. A shorter serial is looked up as it is.
+                txtSerial.Text = txtSerial.Text.Substring(0, Math.Min(10, txtSerial.Text.Length))
             End If
 
             Dim obj As New PartsRecords(txtSerial.Text)

@@ -228,6 +228,16 @@ Public Class IssuanceTests
         Exec("DELETE FROM PartsRecords WHERE SerialNum = @p0", "LA000M0001")
     End Sub
 
+    ''' <summary>Issuance (Mobile): Enter on a serial shorter than 10 characters finds no reel, as an unknown serial does.</summary>
+    Public Shared Sub MobileShortSerialFindsNoReel()
+        Dim f = OpenMobile()
+        f.reset()
+        Scan(f, "MOB12")
+        Same("MOB12", f.txtSerial.Text, "serial")
+        Same("", f.txtPN.Text, "part number")
+        Check(Dialogs.Seen.Count = 0 AndAlso Not f.btnIssue.Enabled, "dialogs: " & String.Join(" | ", Dialogs.Seen))
+    End Sub
+
     ''' <summary>
     ''' Save (the second Update) on a WHS reel with no line chosen throws in its Click handler; the
     ''' handler the program's start sets shows the unhandled-exception dialog, Ignore goes on, the reel stays.
