@@ -179,8 +179,8 @@ Public Class Plant
 
         Try
             con1.Open()
-            ' The update runs only when no row already has the plantCode in the properties.
-            If Not (checkExistplant(plantCode)) Then
+            ' The update runs when the code is kept, or when no row already has the new plantCode.
+            If plantCode = oldPlant OrElse Not (checkExistplant(plantCode)) Then
                 cmd1.ExecuteNonQuery()
             Else
                 MessageBox.Show("Plant already exists in the database.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)

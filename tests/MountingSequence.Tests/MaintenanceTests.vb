@@ -224,4 +224,21 @@ Public Class MaintenanceTests
         Check(f.dg.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(0).Value) = "P9"), "P9 not listed")
         f.Close()
     End Sub
+
+    ''' <summary>A plant edited and saved with its code kept is stored with the new date, not refused as a duplicate.</summary>
+    Public Shared Sub PlantEditedWithCodeKeptIsSaved()
+        Exec("INSERT INTO PLANTS VALUES ('P7', 'Plant 7', 'admin', @p0)", New Date(2000, 1, 1))
+        Main().PlantToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.PlantMaintenanceForm
+        f.findLocation("P7")
+        f.ts_edit.PerformClick()
+        f.ts_save.PerformClick()
+        Pump()
+        f.Close()
+        Dim saved = CDate(Scalar("SELECT createddate FROM PLANTS WHERE plantCode = @p0", "P7"))
+        Exec("DELETE FROM PLANTS WHERE plantCode = @p0", "P7")
+        Check(Not Dialogs.SeenText("Error"), "edit plant: " & String.Join(" | ", Dialogs.Seen))
+        Same(Date.Today, saved.Date, "date saved")
+    End Sub
 End Class
