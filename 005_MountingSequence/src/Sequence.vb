@@ -263,20 +263,18 @@ Public Class Sequence
     End Function
 
     ''' <summary>
-    ''' Resets status to 0 for every header with this account and revision, across all lines,
-    ''' models, sides and machines. The sequence number is not used.
+    ''' Resets one sequence, selected by its sequence number as in approve, to status 0 and
+    ''' overwrites its checker and check date.
     ''' </summary>
     Public Function disApprove() As Boolean
         Dim cn As New SqlConnection(cnstr)
         Dim query As String = "UPDATE KSEQUENCE_HEADER SET KSQSTATUS = 0," & _
                               "KSQCHECKBY = @checkby," & _
-                              "KSQCHKDATE = @chkdate WHERE KSACCOUNT = @account" & _
-                              " AND KSQREVISION = @revision"
+                              "KSQCHKDATE = @chkdate WHERE KSEQUENCENO = @seqno"
         Dim cmd As New SqlCommand(query, cn)
         cmd.Parameters.AddWithValue("@checkby", If(checkby, String.Empty))
         cmd.Parameters.AddWithValue("@chkdate", If(chkdate, String.Empty))
-        cmd.Parameters.AddWithValue("@account", If(account, String.Empty))
-        cmd.Parameters.AddWithValue("@revision", If(revision, String.Empty))
+        cmd.Parameters.AddWithValue("@seqno", If(sequenceno, String.Empty))
         Try
             cn.Open()
             cmd.ExecuteNonQuery()
@@ -612,8 +610,8 @@ Public Class Sequence
 
 #Region "Header"
     ''' <summary>
-    ''' The sequence number is the key used by addHeader, addDetail, the deletes, verify and
-    ''' approve. Set it before calling them.
+    ''' The sequence number is the key used by addHeader, addDetail, the deletes, verify, approve
+    ''' and disApprove. Set it before calling them.
     ''' </summary>
     Public Property sequenceno() As String
         Get
@@ -625,7 +623,7 @@ Public Class Sequence
     End Property
 
     ''' <summary>
-    ''' The account and revision together select the rows that disApprove resets.
+    ''' The account that addHeader writes to the header row.
     ''' </summary>
     Public Property account() As String
         Get

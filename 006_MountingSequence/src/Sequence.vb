@@ -511,15 +511,13 @@ Public Class Sequence
         Dim cmd As SqlCommand
         Dim sql As String
         Dim result As Boolean
-        ' Unlike approve, this resets every header with this account and revision, across all
-        ' lines, models, board sides and machines, not just one sequence number.
-        sql = "UPDATE [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] SET KSQSTATUS = 0,KSQCHECKBY = @checkby,KSQCHKDATE = @chkdate WHERE KSACCOUNT = @account AND KSQREVISION = @revision"
+        ' Like approve, this resets exactly one sequence number.
+        sql = "UPDATE [Solvimex_kanban].[dbo].[KSEQUENCE_HEADER] SET KSQSTATUS = 0,KSQCHECKBY = @checkby,KSQCHKDATE = @chkdate WHERE KSEQUENCENO = @seqno"
 
         cmd = New SqlCommand(sql, cn)
         cmd.Parameters.AddWithValue("@checkby", If(Me.checkby, ""))
         cmd.Parameters.AddWithValue("@chkdate", If(Me.chkdate, ""))
-        cmd.Parameters.AddWithValue("@account", If(Me.account, ""))
-        cmd.Parameters.AddWithValue("@revision", If(Me.revision, ""))
+        cmd.Parameters.AddWithValue("@seqno", If(Me.sequenceno, ""))
         Try
             cn.Open()
             cmd.ExecuteNonQuery()

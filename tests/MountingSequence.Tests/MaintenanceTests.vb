@@ -136,6 +136,23 @@ Public Class MaintenanceTests
         f.Close()
     End Sub
 
+    ''' <summary>Saving an edit withdraws the approval of that sequence only, not of another model under the same account and revision.</summary>
+    Public Shared Sub SequenceEditKeepsOtherModelApproved()
+        Dim f = UploadAndFind("DELTA")
+        Dim seqno = CStr(Scalar("SELECT KSEQUENCENO FROM KSEQUENCE_HEADER WHERE KSACCOUNT = @p0", "DELTA"))
+        Exec("UPDATE KSEQUENCE_HEADER SET KSQSTATUS = 1, KSQCHECKBY = 'qc' WHERE KSEQUENCENO = @p0", seqno)
+        Exec("INSERT INTO KSEQUENCE_HEADER (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQCHECKBY, KSQLINE, KSEQUENCENO) VALUES ('DELTA', 'R01', 'TOP', 'BRD-200', 1, 'qc', 4, 'SEQ-DELTA2')")
+        f.ts_edit.PerformClick()
+        Dialogs.Answers.Enqueue(DialogResult.Yes)
+        f.ts_save.PerformClick()
+        Pump()
+        f.Close()
+        Dim other = CInt(Scalar("SELECT KSQSTATUS FROM KSEQUENCE_HEADER WHERE KSEQUENCENO = 'SEQ-DELTA2'"))
+        Exec("DELETE FROM KSEQUENCE_DETAIL WHERE KSEQUENCENO = @p0", seqno)
+        Exec("DELETE FROM KSEQUENCE_HEADER WHERE KSACCOUNT = 'DELTA'")
+        Same(1, other, "status of the other model")
+    End Sub
+
     ' ---- Maintenance > Threshold Maintenance ----
 
     ''' <summary>A threshold changed in the grid and saved reads back once, with the new value, also on a second save.</summary>
