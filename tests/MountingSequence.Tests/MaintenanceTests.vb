@@ -136,6 +136,23 @@ Public Class MaintenanceTests
         f.Close()
     End Sub
 
+    ''' <summary>Saving an edit withdraws the approval of that sequence only, not of another model under the same account and revision.</summary>
+    Public Shared Sub SequenceEditKeepsOtherModelApproved()
+        Dim f = UploadAndFind("DELTA")
+        Dim seqno = CStr(Scalar("SELECT KSEQUENCENO FROM KSEQUENCE_HEADER WHERE KSACCOUNT = @p0", "DELTA"))
+        Exec("UPDATE KSEQUENCE_HEADER SET KSQSTATUS = 1, KSQCHECKBY = 'qc' WHERE KSEQUENCENO = @p0", seqno)
+        Exec("INSERT INTO KSEQUENCE_HEADER (KSACCOUNT, KSQREVISION, KSQPCBSIDE, KSQMODEL, KSQSTATUS, KSQCHECKBY, KSQLINE, KSEQUENCENO) VALUES ('DELTA', 'R01', 'TOP', 'BRD-200', 1, 'qc', 4, 'SEQ-DELTA2')")
+        f.ts_edit.PerformClick()
+        Dialogs.Answers.Enqueue(DialogResult.Yes)
+        f.ts_save.PerformClick()
+        Pump()
+        f.Close()
+        Dim other = CInt(Scalar("SELECT KSQSTATUS FROM KSEQUENCE_HEADER WHERE KSEQUENCENO = 'SEQ-DELTA2'"))
+        Exec("DELETE FROM KSEQUENCE_DETAIL WHERE KSEQUENCENO = @p0", seqno)
+        Exec("DELETE FROM KSEQUENCE_HEADER WHERE KSACCOUNT = 'DELTA'")
+        Same(1, other, "status of the other model")
+    End Sub
+
     ' ---- Maintenance > Threshold Maintenance ----
 
     ''' <summary>A threshold changed in the grid and saved reads back once, with the new value, also on a second save.</summary>
@@ -223,5 +240,22 @@ Public Class MaintenanceTests
         Check(Not Dialogs.SeenText("Error"), "add plant: " & String.Join(" | ", Dialogs.Seen))
         Check(f.dg.Rows.Cast(Of DataGridViewRow).Any(Function(r) CStr(r.Cells(0).Value) = "P9"), "P9 not listed")
         f.Close()
+    End Sub
+
+    ''' <summary>A plant edited and saved with its code kept is stored with the new date, not refused as a duplicate.</summary>
+    Public Shared Sub PlantEditedWithCodeKeptIsSaved()
+        Exec("INSERT INTO PLANTS VALUES ('P7', 'Plant 7', 'admin', @p0)", New Date(2000, 1, 1))
+        Main().PlantToolStripMenuItem.PerformClick()
+        Pump()
+        Dim f = MyProject.Forms.PlantMaintenanceForm
+        f.findLocation("P7")
+        f.ts_edit.PerformClick()
+        f.ts_save.PerformClick()
+        Pump()
+        f.Close()
+        Dim saved = CDate(Scalar("SELECT createddate FROM PLANTS WHERE plantCode = @p0", "P7"))
+        Exec("DELETE FROM PLANTS WHERE plantCode = @p0", "P7")
+        Check(Not Dialogs.SeenText("Error"), "edit plant: " & String.Join(" | ", Dialogs.Seen))
+        Same(Date.Today, saved.Date, "date saved")
     End Sub
 End Class
