@@ -27,7 +27,7 @@ Public Class completeform
         My.Forms.mountingForm.Enabled = True
 
         ' If Open throws here, mountingForm is already enabled, but sequential and this form stay
-        ' open and mountingForm.Timer3 is not restarted.
+        ' open and the timers are not restarted.
         SerialPort1.Open()
         SerialPort1.Write("B")
         SerialPort1.Close()
